@@ -1,0 +1,10 @@
+Partial Class DSSALE
+    Partial Public Class dtBillTax1DataTable
+
+    End Class
+
+    Partial Public Class dtBillSendDataTable
+
+    End Class
+
+End Class

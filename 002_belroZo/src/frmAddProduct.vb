@@ -1,0 +1,313 @@
+Imports MySql.Data.MySqlClient
+Imports System.Data.OleDb
+Imports System.Drawing
+
+Partial Public Class frmAddProduct
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tpromo_qty As System.Windows.Forms.TextBox
+    Friend WithEvents Tbuy_qty As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Cpromotion As System.Windows.Forms.CheckBox
+    Friend WithEvents Tdiscount_buy_qty As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Lprice_copy As System.Windows.Forms.LinkLabel
+    Friend WithEvents Ldis_cal1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Ldis_cal4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Ldis_cal3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Ldis_cal2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents BsplitUnit As System.Windows.Forms.Button
+    Friend WithEvents PsplitUnit As System.Windows.Forms.Panel
+    Friend WithEvents TcostSplit As System.Windows.Forms.TextBox
+    Friend WithEvents TqtySplit As System.Windows.Forms.TextBox
+    Friend WithEvents TcostPacket As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents BClosePsplitUnit As System.Windows.Forms.Button
+    Friend WithEvents Bok As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Tdiscount_unit_net As System.Windows.Forms.TextBox
+    Friend WithEvents lblTopicFrm As System.Windows.Forms.Label
+
+    Private Sub frmAddProduct_Disposed(sender As System.Object, e As System.EventArgs)
+        frmBG.Dispose()
+    End Sub
+    Private Sub frmAddProduct_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        ' Clearing the flag returns the form to add mode, and errors while closing the connection
+        ' are ignored.
+        Flag_Product = False
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then
+                    .Close()
+                End If
+            End With
+        Catch ex As Exception
+        End Try
+        frmBG.Dispose()
+    End Sub
+    ''' <summary>
+    ''' This always closes and reopens Conn, and any error is ignored silently, unlike Load, which
+    ''' shows a message.
+    ''' </summary>
+    Sub db_conn_now()
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then
+                    .Close()
+                End If
+                .ConnectionString = strconn
+                .Open()
+            End With
+
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub frmAddProduct_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+        If Pcode.Focus() = True Then
+            Pname1.Focus()
+        End If
+
+    End Sub
+
+    Private Sub frmAddProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then
+                    .Close()
+                End If
+                .ConnectionString = strconn
+                .Open()
+            End With
+        Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
+        End Try
+        ' The caller sets Flag_Product before opening the form: True opens the fields for editing,
+        ' and False opens them disabled.
+        If Flag_Product = True Then
+            enable_txt()
+        Else
+            disable_txt()
+        End If
+
+        Me.Text = program_name
+        LpriceA.Text = PriceLevel(1)
+        LpriceB.Text = PriceLevel(2)
+        LpriceC.Text = PriceLevel(3)
+        LpriceD.Text = PriceLevel(4)
+
+        dis_type.Items.AddRange(DisType)
+        dis_type.Text = DisType(0)
+
+        ' frmBG is shown behind this form and disposed when this form closes, and TopMost keeps
+        ' this form above it.
+        frmBG.Show()
+        Me.TopMost = True
+
+    End Sub
+
+    ''' <summary>
+    ''' These flags tell frmProductType which form receives the chosen type; only the flag for this
+    ''' form is set to True.
+    ''' </summary>
+    Private Sub BStype_Click(sender As Object, e As System.EventArgs) Handles BStype.Click
+        Type_to_AddProduct = True
+        Type_to_Product = False
+        Type_to_ProductPromo = False
+        frmProductType.Show()
+        frmProductType.TopMost = True
+    End Sub
+
+    Private Sub Bsave_Click(sender As Object, e As System.EventArgs) Handles Bsave.Click
+        Call db_conn_now()
+        Dim strIN As String
+        Dim strEDIT As String
+
+        If Me.Pcode.Text.Trim.Length = 0 Then
+            MsgBox("กรุณาใส่รหัสสินค้า", MsgBoxStyle.Exclamation, msgbox_warning)
+            Exit Sub
+        ElseIf Cauto_code.Checked = False Then
+            If Me.Pcode.Text.Trim.Length = len_id_code Then
+                Lcodelen.Visible = True
+                Lcodelen.Text = "รหัสสินค้าที่กำหนดเองต้องมีความยาวไม่เท่ากับ 7 ตัวอักษร"
+                Exit Sub
+            Else
+                Lcodelen.Visible = False
+            End If
+        End If
+        If type_id.Text = "" Then
+            MsgBox("กรุณาใส่ประเภทสินค้า   ", MsgBoxStyle.Exclamation, msgbox_warning)
+            Exit Sub
+        End If
+        ' The duplicate check runs only when adding, because an edit matches the existing row on
+        ' Pcode.
+        If Flag_Product = False Then
+            Call Check_Code_Already()
+            If Code_Already = True Then
+                ' Yes loads the existing product read-only with Save off, and No returns focus to
+                ' the code box; neither choice saves anything.
+                If MsgBox("มีสินค้ารหัส: " & Pcode.Text & " อยู่ในระบบแล้ว ต้องการดูข้อมูลสินค้าหรือไม่?", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo, msgbox_warning) = MsgBoxResult.Yes Then
+                    show_Select_Pro()
+                    Badd.Enabled = True
+                    Bcopy.Enabled = True
+                    Bsave.Enabled = False
+                    disable_txt()
+                    Exit Sub
+                Else
+                    Pcode.Focus()
+                    Exit Sub
+                End If
+
+            End If
+        End If
+
+        Try
+            With Cmd
+                ' The transaction is begun on the connection that db_conn_now has just closed and
+                ' reopened.
+                Tr = Conn.BeginTransaction()
+
+                .CommandType = CommandType.Text
+
+                If Flag_Product = False Then
+
+                    strIN = "insert into product(Pcode, type_id, Pname1, Pname2, Pqty, Punit, Pcost, Pprice, Pprice1, Pprice2, Pprice3, Pprice4, Pwarn1, Pwarn2, Psn, Paddby, Pdate, Ptime, Ppromotion)"
+                    strIN = strIN & "Values(@Pcode,"
+                    strIN = strIN & "@type_id,"
+                    strIN = strIN & "@Pname1,"
+                    strIN = strIN & "@Pname2,"
+                    strIN = strIN & "@Pqty,"
+                    strIN = strIN & "@Punit,"
+                    strIN = strIN & "@Pcost,"
+                    strIN = strIN & "@Pprice,"
+                    strIN = strIN & "@Pprice1,"
+                    strIN = strIN & "@Pprice2,"
+                    strIN = strIN & "@Pprice3,"
+                    strIN = strIN & "@Pprice4,"
+                    strIN = strIN & "@Pwarn1,"
+                    strIN = strIN & "@Pwarn2,"
+                    ' The serial-number and promotion flags go into the SQL text as the literals
+                    ' '1' or '0', so only those two values can appear there.
+                    If Psn.Checked = True Then
+                        strIN = strIN & "'1',"
+                    Else
+                        strIN = strIN & "'0',"
+                    End If
+                    strIN = strIN & "@Paddby,"
+                    strIN = strIN & "@Pdate,"
+                    strIN = strIN & "@Ptime,"
+
+                    If Cpromotion.Checked = True Then
+                        strIN = strIN & "'1')"
+                    Else
+                        strIN = strIN & "'0')"
+                    End If
+                    .CommandText = strIN
+
+                Else
+                    strEDIT = "update product set type_id=@type_id,"
+                    strEDIT = strEDIT & "Pname1=@Pname1,"
+                    strEDIT = strEDIT & "Pname2=@Pname2,"
+                    strEDIT = strEDIT & "Pqty=@Pqty,"
+                    strEDIT = strEDIT & "Punit=@Punit,"
+                    strEDIT = strEDIT & "Pcost=@Pcost,"
+                    strEDIT = strEDIT & "Pprice=@Pprice,"
+                    strEDIT = strEDIT & "Pprice1=@Pprice1,"
+                    strEDIT = strEDIT & "Pprice2=@Pprice2,"
+                    strEDIT = strEDIT & "Pprice3=@Pprice3,"
+                    strEDIT = strEDIT & "Pprice4=@Pprice4,"
+                    strEDIT = strEDIT & "Pwarn1=@Pwarn1,"
+                    strEDIT = strEDIT & "Pwarn2=@Pwarn2,"
+                    If Psn.Checked = True Then
+                        strEDIT = strEDIT & "Psn='1',"
+                    Else
+                        strEDIT = strEDIT & "Psn='0',"
+                    End If
+                    If Cpromotion.Checked = True Then
+                        ' The closing quote ends the literal, so Where still parses without a
+                        ' space before it.
+                        strEDIT = strEDIT & "Ppromotion='1'Where Pcode=@Pcode"
+                    Else
+                        strEDIT = strEDIT & "Ppromotion='0'Where Pcode=@Pcode"
+                    End If
+
+                    .CommandText = strEDIT
+                End If
+                .Connection = Conn
+                ' Cmd is shared, so parameters left over from an earlier command must be cleared
+                ' before these are added.
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@Pcode", Pcode.Text.ToString.Trim)
+                .Parameters.AddWithValue("@type_id", type_id.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Pname1", Pname1.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Pname2", Pname2.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Pqty", Pqty.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Punit", Punit.Text.ToString.Trim)
+                ' Cost and the price levels go through CommaCut, while quantity and warning levels
+                ' are passed as trimmed text.
+                .Parameters.AddWithValue("@Pcost", CommaCut(Pcost.Text.ToString.Trim))
+                .Parameters.AddWithValue("@Pprice", CommaCut(Pprice.Text.ToString.Trim))
+                .Parameters.AddWithValue("@Pprice1", CommaCut(Pprice1.Text.ToString.Trim))
+                .Parameters.AddWithValue("@Pprice2", CommaCut(Pprice2.Text.ToString.Trim))
+                .Parameters.AddWithValue("@Pprice3", CommaCut(Pprice3.Text.ToString.Trim))
+                .Parameters.AddWithValue("@Pprice4", CommaCut(Pprice4.Text.ToString.Trim))
+                .Parameters.AddWithValue("@Pwarn1", Pwarn1.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Pwarn2", Pwarn2.Text.ToString.Trim)
+                ' Only the insert text uses @Paddby, @Pdate and @Ptime, so they are added only in
+                ' add mode.
+                If Flag_Product = False Then
+                    .Parameters.AddWithValue("@Paddby", login_name)
+                    ' The date is formatted with dten as yyyy-MM-dd, while the time uses the
+                    ' current culture's short time format.
+                    .Parameters.AddWithValue("@Pdate", Now.Date.ToString("yyyy-MM-dd", dten))
+                    .Parameters.AddWithValue("@Ptime", Now.ToShortTimeString)
+                End If
+                .Transaction = Tr
+                .ExecuteNonQuery()
+                Tr.Commit()
+                Badd.Enabled = True
+                Bcopy.Enabled = True
+                Bsave.Enabled = False
+                ' These run after Tr.Commit, so the product row stays saved whatever happens in
+                ' them.
+                If Flag_Product = False Then
+
+                    save_promotion() '--- save promotion price
+                    save_first_log()
+
+                Else
+                    edit_promotion() '--- edit promotion price
+                End If
+
+                MsgBox("บันทึกข้อมูลสินค้าเสร็จสมบูรณ์", MsgBoxStyle.Information, msgbox_info)
+                ' Clearing Flag_Product means the next time the form opens, it opens in add mode.
+                Flag_Product = False
+                disable_txt()
+                ' Cost and quantity are locked and given the read-only colour after a save.
+                Pcost.ReadOnly = True
+                Pqty.ReadOnly = True
+                Pcost.BackColor = Color.FromArgb(255, 255, 192)
+                Pqty.BackColor = Color.FromArgb(255, 255, 192)
+
+                Close()
+
+
+            End With
+
+        Catch ex As Exception
+            ' Only the product insert or update is inside Tr; the promotion and log writes are
+            ' outside it.
+            Tr.Rollback()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+
+End Class

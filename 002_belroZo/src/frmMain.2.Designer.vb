@@ -1,0 +1,50 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MENUBAR_QU As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MENU_QU As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents MENU_INVbill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENUBAR_INVbill As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MENU_ReturnData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_POData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_QUData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_StockLog As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_INVbillData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_CancelData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_StockIn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_StockInData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU_ChequeData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_TaxInvBuy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_BestSale As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_BankCompany As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_Product As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_ProductType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU_Salelist As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU_Summary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_Barcode2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU_ClearData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_Chart As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENUBAR_summary As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU_StockLog2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimerCheckConn As System.Windows.Forms.Timer
+    Friend WithEvents MENU_DatashopBranch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_BuySoftware As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU_StockLogTrans As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents bttn_colorbar As System.Windows.Forms.Button
+    Friend WithEvents bttn_exit As System.Windows.Forms.Button
+    Friend WithEvents bttn_summary As System.Windows.Forms.Button
+    Friend WithEvents bttn_Barcode As System.Windows.Forms.Button
+    Friend WithEvents bttn_Credit As System.Windows.Forms.Button
+End Class

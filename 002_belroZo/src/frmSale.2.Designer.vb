@@ -1,0 +1,57 @@
+Partial Class frmSale
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tcus_id As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Tid As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Tcus_name As System.Windows.Forms.TextBox
+    Friend WithEvents BScus As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents dtpdate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Tuser As System.Windows.Forms.TextBox
+    Friend WithEvents Rcash As System.Windows.Forms.RadioButton
+    Friend WithEvents Rcredit As System.Windows.Forms.RadioButton
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Tcredit As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Ttime As System.Windows.Forms.TextBox
+    Friend WithEvents dgvSale As System.Windows.Forms.DataGridView
+    Friend WithEvents Tbarcode As System.Windows.Forms.TextBox
+    Friend WithEvents Bbrowse_pro As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents CMS_sale As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMS_price1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMS_price2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMS_price As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMS_price3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMS_price4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tprice As System.Windows.Forms.ComboBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Tdis_rate As System.Windows.Forms.TextBox
+    Friend WithEvents Tvat As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Ttotal As System.Windows.Forms.TextBox
+    Friend WithEvents Tdis_del As System.Windows.Forms.TextBox
+    Friend WithEvents Bopen As System.Windows.Forms.Button
+    Friend WithEvents Bclose As System.Windows.Forms.Button
+    Friend WithEvents Bsave As System.Windows.Forms.Button
+    Friend WithEvents Bcal As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Tsum_row As System.Windows.Forms.TextBox
+    Friend WithEvents dgvSale2 As System.Windows.Forms.DataGridView
+    Friend WithEvents RvatOut As System.Windows.Forms.RadioButton
+    Friend WithEvents RvatIn As System.Windows.Forms.RadioButton
+    Friend WithEvents Tvat_rate As System.Windows.Forms.TextBox
+    Friend WithEvents CMS_pro_name As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMS_del As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents CMS_serial As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+End Class
