@@ -64,9 +64,9 @@ Public Class frmManageDBbelroZo
                         If File.Exists(Application.StartupPath & "\compactDB\" & temp_file1) = True Then
                             Try
                                 Dim dbEngine As JRO.JetEngine
-                                ' Creates JRO.JetEngine late-bound from its COM class ID.
+                                ' Creates JRO.JetEngine late-bound by its ProgID (creation by COM class ID aborts the runtime under Mono).
                                 Dim TypeGuid As Guid = New Guid("DE88C160-FF2C-11D1-BB6F-00C04FAE22DA")
-                                dbEngine = Activator.CreateInstance(Type.GetTypeFromCLSID(TypeGuid))
+                                dbEngine = CreateObject("JRO.JetEngine")
                                 ' Engine Type=5 writes the compacted file in Jet 4.0 format.
                                 dbEngine.CompactDatabase("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\compactDB\" & temp_file1 & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD", "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\compactDB\" & temp_file2 & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;Jet OLEDB:Engine Type=5")
                                 ' File.Replace moves temp_file2 over the live database and keeps
@@ -163,11 +163,11 @@ Public Class frmManageDBbelroZo
 
         If OFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtfilesource.Text = OFD.FileName
-            ' Scans from the end for the last backslash and keeps the path up to and including it.
-            ' For example, "D:\bak\shop.mdb" gives dir_restore "D:\bak\". With no backslash,
+            ' Scans from the end for the last backslash or slash and keeps the path up to and including it.
+            ' For example, "D:\bak\shop.mdb" gives dir_restore "D:\bak\". With no separator,
             ' dir_restore keeps its previous value.
             For i As Integer = Len(txtfilesource.Text) To 1 Step -1
-                If Mid(txtfilesource.Text, i, 1) = "\" Then
+                If Mid(txtfilesource.Text, i, 1) = "\" Or Mid(txtfilesource.Text, i, 1) = "/" Then
                     ctr += 1
                 End If
                 If ctr = 1 Then
