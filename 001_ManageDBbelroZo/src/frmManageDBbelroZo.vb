@@ -93,7 +93,7 @@ Public Class frmManageDBbelroZo
         End Try
     End Sub
 
-    Private Sub bttnRefresh1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnRefresh1.Click
+    Private Sub bttnRefresh1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnRefresh1.Click, bttnRefresh2.Click, bttnRefresh3.Click
         ' Restarting reruns the load checks, so the buttons unlock once the sales program has
         ' closed.
         Application.Restart()
