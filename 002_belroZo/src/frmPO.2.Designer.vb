@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmPO
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
@@ -59,4 +75,24 @@ Partial Class frmPO
     Friend WithEvents RvatOut As System.Windows.Forms.RadioButton
     Friend WithEvents RvatIn As System.Windows.Forms.RadioButton
     Friend WithEvents Tsum_row As System.Windows.Forms.TextBox
+    Friend WithEvents Ccode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ctype_name As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cqty As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cunit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ccost As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cdiscount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Ccostsum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Tdis_del As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Ttotal As System.Windows.Forms.TextBox
+    Friend WithEvents Tvat As System.Windows.Forms.TextBox
+    Friend WithEvents Tdis_rate As System.Windows.Forms.TextBox
+    Friend WithEvents cbox_remark As System.Windows.Forms.CheckBox
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Bprint As System.Windows.Forms.Button
+    Friend WithEvents BshowPproduct As System.Windows.Forms.Button
+    Friend WithEvents PanelUCproduct As System.Windows.Forms.Panel
 End Class
