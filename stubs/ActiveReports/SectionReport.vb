@@ -11,6 +11,8 @@ Namespace Global.GrapeCity.ActiveReports
         Friend ReadOnly Lines As New Global.System.Collections.Generic.List(Of String)
         Public ReadOnly Property Printer As New ReportPrinter
 
+        Friend Title As String = ""
+
         Public Sub Print(ByVal showPrintDialog As Boolean, ByVal showPrintProgressDialog As Boolean)
             Dim name As String = Printer.PrinterName
             If showPrintDialog Then
@@ -20,12 +22,12 @@ Namespace Global.GrapeCity.ActiveReports
                     name = dlg.PrinterSettings.PrinterName
                 End Using
             End If
-            Global.CrystalDecisions.CrystalReports.Engine.TextPrinting.PrintLines(Lines, name, 1, False, New System.Drawing.Printing.Margins(50, 50, 50, 50))
+            Global.CrystalDecisions.CrystalReports.Engine.TextPrinting.PrintLines(Title, Lines, name, 1, False, New System.Drawing.Printing.Margins(50, 50, 50, 50))
         End Sub
     End Class
 
     Public Class SectionReport
-        Public ReadOnly Property Document As New SectionDocument
+        Public ReadOnly Property Document As New SectionDocument With {.Title = Me.GetType().Name}
 
         ' Lays the report out into its document; the report classes of the program hold no fields, so it stays empty.
         Public Sub Run(Optional ByVal syncDocument As Boolean = True)

@@ -114,16 +114,23 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Friend Sub PrintTo(ByVal printerName As String, ByVal copies As Integer, ByVal collated As Boolean)
             Dim pm As Global.CrystalDecisions.Shared.PageMargins = PrintOptions.Margins
             Dim m As New System.Drawing.Printing.Margins(CInt(pm.Left / 14.4), CInt(pm.Right / 14.4), CInt(pm.Top / 14.4), CInt(pm.Bottom / 14.4))
-            TextPrinting.PrintLines(Lines(), printerName, copies, collated, m)
+            TextPrinting.PrintLines(Me.GetType().Name, Lines(), printerName, copies, collated, m)
         End Sub
     End Class
 
     ' Sends lines of text to a printer page by page (the default printer when the name is empty).
     Friend Module TextPrinting
-        Friend Sub PrintLines(ByVal lines As Global.System.Collections.Generic.List(Of String), ByVal printerName As String, ByVal copies As Integer, ByVal collated As Boolean, ByVal margins As System.Drawing.Printing.Margins)
+        Friend Sub PrintLines(ByVal title As String, ByVal lines As Global.System.Collections.Generic.List(Of String), ByVal printerName As String, ByVal copies As Integer, ByVal collated As Boolean, ByVal margins As System.Drawing.Printing.Margins)
             Using doc As New System.Drawing.Printing.PrintDocument, font As New System.Drawing.Font("Tahoma", 9)
-                If printerName <> "" Then doc.PrinterSettings.PrinterName = printerName
+                If printerName <> "" Then
+                    ' Mono fails with a NullReferenceException on a printer name it does not know.
+                    If Not Global.System.Linq.Enumerable.Contains(Global.System.Linq.Enumerable.Cast(Of String)(System.Drawing.Printing.PrinterSettings.InstalledPrinters), printerName) Then
+                        Throw New ArgumentException("ไม่พบเครื่องพิมพ์ " & printerName)
+                    End If
+                    doc.PrinterSettings.PrinterName = printerName
+                End If
                 If Not doc.PrinterSettings.IsValid Then Throw New System.Drawing.Printing.InvalidPrinterException(doc.PrinterSettings)
+                doc.DocumentName = title
                 doc.PrinterSettings.Copies = CShort(Math.Max(copies, 1))
                 doc.PrinterSettings.Collate = collated
                 doc.DefaultPageSettings.Margins = margins
