@@ -3,8 +3,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frmAddProductList
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As MySqlConnection
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
     Dim AutoProCodeText As String
     Dim code_dup As Color
     Dim code_dup_select_back As Color
@@ -14,7 +14,7 @@ Partial Public Class frmAddProductList
     ''' Read through its Pcode and Pname1 columns to mark grid codes and names that already exist as
     ''' products.
     ''' </summary>
-    Dim dt_prod As DataTable
+    Dim dt_prod As New DataTable
     ''' <summary>
     ''' Next free product number, set by auto_code from the highest five-character suffix plus one.
     ''' </summary>

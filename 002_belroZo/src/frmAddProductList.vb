@@ -359,6 +359,22 @@ Partial Public Class frmAddProductList
             show_type()
         End If
     End Sub
+    ''' <summary>
+    ''' This always closes and reopens Conn, and any error is ignored silently.
+    ''' </summary>
+    Sub db_conn_now()
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then
+                    .Close()
+                End If
+                .ConnectionString = strconn
+                .Open()
+            End With
+
+        Catch ex As Exception
+        End Try
+    End Sub
     Sub show_type()
         db_conn_now()
         Dim xTxt = Tsearch_type.Text.ToString

@@ -4,8 +4,8 @@ Imports System.Drawing.Printing
 Partial Public Class frmBarcode2
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As MySqlConnection
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
     Dim Tr As MySqlTransaction
     ''' <summary>
     ''' This is set outside these handlers and read by CMS_manager_Opening.

@@ -127,6 +127,86 @@ Partial Public Class frmBarcode2
             Tspace_row.Text = margin_barcodeA10(7).ToString
         End If
     End Sub
+    ''' <summary>
+    ''' Builds the grid for the A4 sheets (Rtype1): group A of barcodes, and hidden groups B (names)
+    ''' and C (prices), with 3, 4 or 5 columns each for RcolumnType1, 2 or 3. These counts and the
+    ''' row counts (10, 15 and 15) match the loops in target_barcode and the offsets in CMS_del.
+    ''' </summary>
+    Sub AddCellType1()
+
+        Panel1.BackColor = Color.Transparent
+
+        Dim col_count As Integer = 3
+        Dim row_count As Integer = 10
+        If RcolumnType2.Checked = True Then
+            col_count = 4
+            row_count = 15
+        ElseIf RcolumnType3.Checked = True Then
+            col_count = 5
+            row_count = 15
+        End If
+
+        For c As Integer = 1 To col_count
+            dgvData.Columns.Add("A" & c, "คอลัมน์ที่ " & c)
+        Next
+        For c As Integer = 1 To col_count
+            dgvData.Columns.Add("B" & c, "Column " & c)
+        Next
+        For c As Integer = 1 To col_count
+            dgvData.Columns.Add("C" & c, "Column " & c)
+        Next
+        For c As Integer = 1 To col_count
+            dgvData.Columns("B" & c).Visible = False
+            dgvData.Columns("C" & c).Visible = False
+            dgvData.Columns("A" & c).SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
+
+        For i As Integer = 0 To row_count - 1
+            dgvData.Rows.Add()
+            dgvData.Rows(i).Height = row_height
+        Next
+
+        RcolumnType1.Text = BarCodeTypeName(0)
+        RcolumnType2.Text = BarCodeTypeName(1)
+        RcolumnType3.Text = BarCodeTypeName(2)
+
+        If RcolumnType1.Checked = True Then
+            Lsave.Text = "บันทึกหน่วยวัดแบบ " & BarCodeTypeName(0)
+        ElseIf RcolumnType2.Checked = True Then
+            Lsave.Text = "บันทึกหน่วยวัดแบบ " & BarCodeTypeName(1)
+        ElseIf RcolumnType3.Checked = True Then
+            Lsave.Text = "บันทึกหน่วยวัดแบบ " & BarCodeTypeName(2)
+        End If
+
+        If RcolumnType1.Checked = True Then 'and 3
+            Tleft.Text = margin_barcode3(0).ToString
+            Tright.Text = margin_barcode3(1).ToString
+            Ttop.Text = margin_barcode3(2).ToString
+            Tbottom.Text = margin_barcode3(3).ToString
+            Tbox_width.Text = margin_barcode3(4).ToString
+            Tbox_height.Text = margin_barcode3(5).ToString
+            Tspace_col.Text = margin_barcode3(6).ToString
+            Tspace_row.Text = margin_barcode3(7).ToString
+        ElseIf RcolumnType2.Checked = True Then 'and 4
+            Tleft.Text = margin_barcode4(0).ToString
+            Tright.Text = margin_barcode4(1).ToString
+            Ttop.Text = margin_barcode4(2).ToString
+            Tbottom.Text = margin_barcode4(3).ToString
+            Tbox_width.Text = margin_barcode4(4).ToString
+            Tbox_height.Text = margin_barcode4(5).ToString
+            Tspace_col.Text = margin_barcode4(6).ToString
+            Tspace_row.Text = margin_barcode4(7).ToString
+        ElseIf RcolumnType3.Checked = True Then 'and 5
+            Tleft.Text = margin_barcode5(0).ToString
+            Tright.Text = margin_barcode5(1).ToString
+            Ttop.Text = margin_barcode5(2).ToString
+            Tbottom.Text = margin_barcode5(3).ToString
+            Tbox_width.Text = margin_barcode5(4).ToString
+            Tbox_height.Text = margin_barcode5(5).ToString
+            Tspace_col.Text = margin_barcode5(6).ToString
+            Tspace_row.Text = margin_barcode5(7).ToString
+        End If
+    End Sub
     Private Sub dgvData_CellClick(sender As Object, e As DataGridViewCellEventArgs)
 
     End Sub

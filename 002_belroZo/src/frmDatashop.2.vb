@@ -206,6 +206,23 @@ Partial Public Class frmDatashop
         save_remark()
     End Sub
 
+    ''' <summary>
+    ''' This always closes and reopens Conn, and any error is ignored silently.
+    ''' </summary>
+    Sub db_conn_now()
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then
+                    .Close()
+                End If
+                .ConnectionString = strconn
+                .Open()
+            End With
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Sub save_remark()
         Try
             Dim Sub_TEMP As String

@@ -142,8 +142,8 @@ Partial Public Class frmDatashop
     ''' the form. A reader left open on Conn blocks the next command on that connection, because
     ''' Connector/NET allows only one open MySqlDataReader per connection.
     ''' </summary>
-    Dim Conn As MySqlConnection
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
     Dim da As MySqlDataAdapter
     ''' <summary>
     ''' DataAdapter.Fill adds rows to an existing table rather than replacing it. Refilling the same

@@ -6,8 +6,8 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As MySqlConnection 'Class MySqlConnection ใน library MySql.Data.dll
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection 'Class MySqlConnection ใน library MySql.Data.dll
+    Dim Cmd As New MySqlCommand
     Dim Dr As MySqlDataReader
 
     Friend WithEvents TS_dbpath As System.Windows.Forms.ToolStripStatusLabel
@@ -19,7 +19,7 @@ Partial Public Class frmMain
     ''' Hides the start panel and closes every open MDI child except frmSale, so the sale screen is
     ''' the only child window.
     ''' </summary>
-    Private Sub MENUBAR_sale_Click(sender As System.Object, e As System.EventArgs) Handles bttn_sale.Click
+    Private Sub MENUBAR_sale_Click(sender As System.Object, e As System.EventArgs) Handles bttn_sale.Click, MENUBAR_sale.Click
         PStart.Visible = False
         Try
             For Each ChildForm As Form In MdiChildren
@@ -41,14 +41,14 @@ Partial Public Class frmMain
         frmSale.WindowState = FormWindowState.Normal
         frmSale.WindowState = FormWindowState.Maximized
     End Sub
-    Private Sub MENUBAR_saledata_Click(sender As System.Object, e As System.EventArgs) Handles bttn_saledata.Click
+    Private Sub MENUBAR_saledata_Click(sender As System.Object, e As System.EventArgs) Handles bttn_saledata.Click, MENUBAR_saledata.Click
         frmSaleData.MdiParent = Me
         frmSaleData.Show()
         frmSaleData.Activate()
         frmSaleData.WindowState = FormWindowState.Normal
         frmSaleData.WindowState = FormWindowState.Maximized
     End Sub
-    Private Sub MENU_Sale_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MENU_Sale_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Sale.Click
         frmSale.MdiParent = Me
         frmSale.Show()
         frmSale.Activate()
@@ -56,7 +56,7 @@ Partial Public Class frmMain
         frmSale.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub MENU_Return_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MENU_Return_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Return.Click
         frmReturn.MdiParent = Me
         frmReturn.Show()
         frmReturn.Activate()
@@ -64,7 +64,7 @@ Partial Public Class frmMain
         frmReturn.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub MENU_Credit_Click(sender As System.Object, e As System.EventArgs) Handles bttn_Credit.Click
+    Private Sub MENU_Credit_Click(sender As System.Object, e As System.EventArgs) Handles bttn_Credit.Click, MENU_Credit.Click, MENUBAR_Credit.Click
         frmSaleCredit.MdiParent = Me
         frmSaleCredit.Show()
         frmSaleCredit.Activate()
@@ -72,11 +72,11 @@ Partial Public Class frmMain
         frmSaleCredit.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Ltime.Text = Now.ToShortTimeString
     End Sub
 
-    Private Sub TS_Start_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub TS_Start_Click(sender As System.Object, e As System.EventArgs) Handles TS_Start.Click
         If PStart.Visible = False Then
             PStart.Visible = True
         Else
@@ -88,7 +88,7 @@ Partial Public Class frmMain
     ''' Keeps the Start button's caption matched to the panel, including when other code hides the
     ''' panel directly.
     ''' </summary>
-    Private Sub PStart_VisibleChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PStart_VisibleChanged(sender As System.Object, e As System.EventArgs) Handles PStart.VisibleChanged
         If PStart.Visible = False Then
             TS_Start.Text = "Start"
         Else
@@ -96,7 +96,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub MENU_Cancel_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MENU_Cancel_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Cancel.Click
         frmSaleCancel.MdiParent = Me
         frmSaleCancel.Show()
         frmSaleCancel.Activate()
@@ -108,7 +108,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub MENU_PO_Click(sender As System.Object, e As System.EventArgs) Handles bttn_PO.Click
+    Private Sub MENU_PO_Click(sender As System.Object, e As System.EventArgs) Handles bttn_PO.Click, MENU_PO.Click, MENUBAR_PO.Click
         frmPO.MdiParent = Me
         frmPO.Show()
         frmPO.Activate()
@@ -124,7 +124,7 @@ Partial Public Class frmMain
         frmQU.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub MENU_TaxInv_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MENU_TaxInv_Click(sender As System.Object, e As System.EventArgs) Handles MENU_TaxInv.Click
         frmTaxInv2.MdiParent = Me
         frmTaxInv2.Show()
         frmTaxInv2.Activate()
@@ -188,7 +188,7 @@ Partial Public Class frmMain
         frmCancelData.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub MENU_StockIn_Click(sender As System.Object, e As System.EventArgs) Handles MENU_StockIn.Click, bttn_stockin.Click
+    Private Sub MENU_StockIn_Click(sender As System.Object, e As System.EventArgs) Handles MENU_StockIn.Click, bttn_stockin.Click, MENUBAR_stockin.Click
         frmStockIn.MdiParent = Me
         frmStockIn.Show()
         frmStockIn.Activate()
@@ -227,7 +227,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Asks for confirmation before quitting.
     ''' </summary>
-    Private Sub MENU_Exit_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Exit.Click, bttn_exit.Click
+    Private Sub MENU_Exit_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Exit.Click, bttn_exit.Click, MENUBAR_exit.Click
         Dim st = MsgBox("ต้องการจบการทำงานของระบบใช่หรือไม่?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, msgbox_confirm)
         If st = MsgBoxResult.Yes Then
             End
@@ -261,7 +261,7 @@ Partial Public Class frmMain
         frmBankCompany.ShowDialog()
     End Sub
 
-    Private Sub MENU_Product_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Product.Click, bttn_product.Click
+    Private Sub MENU_Product_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Product.Click, bttn_product.Click, MENUBAR_product.Click
         frmProduct.MdiParent = Me
         frmProduct.Show()
         frmProduct.Activate()
@@ -277,7 +277,7 @@ Partial Public Class frmMain
         frmCashType.Show()
     End Sub
 
-    Private Sub MENU_Salelist_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Salelist.Click, bttn_salelist.Click
+    Private Sub MENU_Salelist_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Salelist.Click, bttn_salelist.Click, MENUBAR_salelist.Click
         frmSaleList.MdiParent = Me
         frmSaleList.Show()
         frmSaleList.Activate()
@@ -297,8 +297,8 @@ Partial Public Class frmMain
         frmSummary.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub MENU_Barcode2_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Barcode2.Click, bttn_Barcode.Click
-        frmBarcodeSelect.ShowDialog()
+    Private Sub MENU_Barcode2_Click(sender As System.Object, e As System.EventArgs) Handles MENU_Barcode2.Click, bttn_Barcode.Click, MENUBAR_Barcode.Click
+        frmBarcode2.ShowDialog()
     End Sub
     ''' <summary>
     ''' Loads per-printer settings from the printerdevice table. Rows 0, 1 and 2 fill slots 0, 1 and

@@ -20,12 +20,15 @@ Partial Public Class frmMain
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     Friend WithEvents MENU_Chart2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MENU_SNTrans As System.Windows.Forms.ToolStripMenuItem
+    ' The day the dashboard reports on: frmUCdashboard reads frmMain.dtpDateNow.Value as today.
+    ' It is not placed on the form; its Value is the time the main window was created.
+    Friend dtpDateNow As New System.Windows.Forms.DateTimePicker
 
-    Private Sub frmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.BackgroundImageLayout = ImageLayout.Center
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If MsgBox("ต้องการจบการทำงานของระบบใช่หรือไม่?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, msgbox_confirm) = MsgBoxResult.Yes Then
             Try
                 With Conn
@@ -42,7 +45,7 @@ Partial Public Class frmMain
             e.Cancel = True
         End If
     End Sub
-    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Limiting the maximized bounds to the working area keeps the window from covering the
         ' taskbar.
@@ -216,10 +219,10 @@ Partial Public Class frmMain
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
-    Private Sub STimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub STimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles STimer.Tick
         LStime.Text = Now.ToLongTimeString
     End Sub
-    Private Sub MENU_Customer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_Customer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_Customer.Click, MENUBAR_cus.Click
         With frmCustomer
             .MdiParent = Me
             .Show()
@@ -230,7 +233,7 @@ Partial Public Class frmMain
             .WindowState = FormWindowState.Maximized
         End With
     End Sub
-    Private Sub MENU_Datashop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_Datashop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_Datashop.Click
 
         ' Access is refused only when the right is exactly "0". Any other value, including empty,
         ' lets the user through.
@@ -248,7 +251,7 @@ Partial Public Class frmMain
             .WindowState = FormWindowState.Maximized
         End With
     End Sub
-    Private Sub MENU_Employee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_Employee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_Employee.Click
         With frmemployee
             .MdiParent = Me
             .Show()
@@ -257,7 +260,7 @@ Partial Public Class frmMain
             .WindowState = FormWindowState.Maximized
         End With
     End Sub
-    Private Sub MENU_Company_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_Company_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_Company.Click
         With frmCompany
             .MdiParent = Me
             .Show()
@@ -266,16 +269,16 @@ Partial Public Class frmMain
             .WindowState = FormWindowState.Maximized
         End With
     End Sub
-    Private Sub MENU_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_About.Click
         About.ShowDialog()
     End Sub
-    Private Sub MENU_Register_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_Register_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_Register.Click
         frmRegister.ShowDialog()
     End Sub
-    Private Sub MENU_DBaddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_DBaddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_DBaddress.Click
         frmDBaddress2.ShowDialog()
     End Sub
-    Private Sub MENU_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU_Help.Click
         Try
             ' If the help address cannot be opened, nothing is shown to the user.
             Process.Start(mywebsite_help)

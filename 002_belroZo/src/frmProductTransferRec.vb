@@ -2,8 +2,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frmProductTransferRec
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As MySqlConnection
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
     Dim Tr As MySqlTransaction
     Dim drag As Boolean
     Dim mousex As Integer
@@ -264,6 +264,68 @@ Partial Public Class frmProductTransferRec
         ' compare_product_name runs even when add_product exits early on missing details or an
         ' error.
         compare_product_name()
+    End Sub
+
+    ''' <summary>
+    ''' Checks each transferred row against the product table by its code. p_compare_code becomes
+    ''' "1" when the code is there under the same name, otherwise "0". The first row that does not
+    ''' match is put in the add panel, its details in ProdDetail for add_product; a code that is
+    ''' there under another name cannot be added again, so the button stays off. When every row
+    ''' matches, the panel stays hidden.
+    ''' </summary>
+    Sub compare_product_name()
+        Dim found As Boolean = False
+        Try
+            For i As Integer = 0 To dgvProductBranch.RowCount - 1
+                Dim row As DataGridViewRow = dgvProductBranch.Rows(i)
+                Dim code As String = ("" & row.Cells("p_code").Value).Trim
+                Dim name As String = ("" & row.Cells("p_name").Value).Trim
+                Dim name_db As Object
+                With Cmd
+                    .CommandType = CommandType.Text
+                    .Parameters.Clear()
+                    .Connection = Conn
+                    .CommandText = "Select Pname1 From product where Pcode=@Pcode"
+                    .Parameters.AddWithValue("@Pcode", code)
+                    name_db = .ExecuteScalar
+                End With
+                If IsNothing(name_db) = False AndAlso IsDBNull(name_db) = False AndAlso name_db.ToString.Trim = name Then
+                    row.Cells("p_compare_code").Value = "1"
+                Else
+                    row.Cells("p_compare_code").Value = "0"
+                    If found = False Then
+                        found = True
+                        lbl_add_code.Text = code
+                        lbl_add_name.Text = name
+                        If IsNothing(name_db) Or IsDBNull(name_db) Then
+                            lbl_add_name_exists.Text = "-"
+                            lbl_warning_topic.Visible = False
+                            BaddProduct.Enabled = True
+                        Else
+                            lbl_add_name_exists.Text = name_db.ToString
+                            lbl_warning_topic.Visible = True
+                            BaddProduct.Enabled = False
+                        End If
+                        ' A code of the automatic length gets a new automatic code in add_product.
+                        lbl_warning_autocode.Visible = (code.Length = len_id_code)
+                        ' Same order as the product columns add_product writes: code, type, type
+                        ' name, name, second name, quantity, unit, cost, prices, warnings, serial and
+                        ' promotion. The stock itself comes in with the transfer, so Pqty starts at 0.
+                        ProdDetail = New String() {code, "" & row.Cells("p_type_id").Value, "" & row.Cells("p_type_name").Value, name, "", "0", _
+                                                   "" & row.Cells("p_unit").Value, "" & row.Cells("p_cost").Value, "" & row.Cells("p_price").Value, _
+                                                   "" & row.Cells("p_price1").Value, "" & row.Cells("p_price2").Value, "" & row.Cells("p_price3").Value, _
+                                                   "" & row.Cells("p_price4").Value, "" & row.Cells("p_warn1").Value, "" & row.Cells("p_warn2").Value, _
+                                                   "" & row.Cells("p_sn").Value, "0"}
+                        PaddProduct.Visible = True
+                    End If
+                End If
+            Next
+            If found = False Then
+                PaddProduct.Visible = False
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If PaddProduct.Visible = True Then

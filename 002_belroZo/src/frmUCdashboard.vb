@@ -21,6 +21,79 @@ Partial Public Class frmUCdashboard
         AddHandler Load, AddressOf frmUCdashboard_Load
     End Sub
 
+    ''' <summary>
+    ''' Opens the connection and fills every panel. It runs on Load and again after each rebuild by
+    ''' the countdown or the refresh button, which restarts the countdown.
+    ''' </summary>
+    Private Sub frmUCdashboard_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then .Close()
+                .ConnectionString = strconn
+                .Open()
+            End With
+        Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
+        End Try
+
+        showProduct()
+        showType_summary()
+        showTopSale()
+        showSaleCredit()
+        ' Index 5 is the designer's Doughnut. Each combo reloads the chart when set; the period
+        ' kept in search_number (7 days at first) stays the same across a rebuild.
+        CBchartType.SelectedIndex = 5
+        CBchartPeriod.SelectedIndex = Array.IndexOf(New Integer() {7, 15, 30, 31, 32}, search_number)
+
+        TargetDT = DateTime.Now.Add(CountDownFrom)
+        tmrCountdown.Interval = 1000
+        tmrCountdown.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Each period sets search_number, moves dtpYearSelect to the first day and draws the chart
+    ''' from there. The day counts end on today (frmMain.dtpDateNow): 7 days run from 6 days ago.
+    ''' </summary>
+    Public Sub load7()
+        search_number = 7
+        dtpYearSelect.Value = frmMain.dtpDateNow.Value.Date.AddDays(-6)
+        showChart(7)
+    End Sub
+
+    Public Sub load15()
+        search_number = 15
+        dtpYearSelect.Value = frmMain.dtpDateNow.Value.Date.AddDays(-14)
+        showChart(15)
+    End Sub
+
+    Public Sub load30()
+        search_number = 30
+        dtpYearSelect.Value = frmMain.dtpDateNow.Value.Date.AddDays(-29)
+        showChart(30)
+    End Sub
+
+    ''' <summary>
+    ''' The current month, from its first day, one point for each day of the month.
+    ''' </summary>
+    Public Sub load31()
+        search_number = 31
+        SetDateBegin = New DateTime(frmMain.dtpDateNow.Value.Year, frmMain.dtpDateNow.Value.Month, 1)
+        Days_In_Month = DateTime.DaysInMonth(SetDateBegin.Year, SetDateBegin.Month)
+        dtpYearSelect.Value = SetDateBegin
+        showChart(Days_In_Month)
+    End Sub
+
+    ''' <summary>
+    ''' The month before the current one, from its first day to its last.
+    ''' </summary>
+    Public Sub load32()
+        search_number = 32
+        SetDateBegin = New DateTime(frmMain.dtpDateNow.Value.Year, frmMain.dtpDateNow.Value.Month, 1).AddMonths(-1)
+        Days_In_Month = DateTime.DaysInMonth(SetDateBegin.Year, SetDateBegin.Month)
+        dtpYearSelect.Value = SetDateBegin
+        showChart(Days_In_Month)
+    End Sub
+
     Public Sub showProduct()
         Dim warning1 As Integer = 0
         Dim warning2 As Integer = 0
