@@ -15,6 +15,14 @@ Partial Public Class frmAddProductList
     ''' products.
     ''' </summary>
     Dim dt_prod As New DataTable
+    Dim Dr As MySqlDataReader
+    ''' <summary>Units that match the search, laid out by unit_to_dgv.</summary>
+    Dim dt_unit As New DataTable
+    ''' <summary>Rows of the unit list: 30 matches at six a row.</summary>
+    Dim unit_row As Integer = 5
+    ''' <summary>True while Badd inserts a copy under the current row instead of adding one.</summary>
+    Dim add_copy As Boolean
+    Dim PinPanelType As Boolean
     ''' <summary>
     ''' Next free product number, set by auto_code from the highest five-character suffix plus one.
     ''' </summary>

@@ -97,7 +97,7 @@ Partial Public Class frmAddProductList
             ' Lays the matches out six per row. For example, u = 13 gives row 2, column 1.
             _row = Math.Floor(u / 6)
             _column = u Mod 6
-            dgvUnitView.Rows(_row).Cells(_column).Value = dt_unit(u)(0).ToString
+            dgvUnitView.Rows(_row).Cells(_column).Value = dt_unit.Rows(u)(0).ToString
         Next
     End Sub
 
