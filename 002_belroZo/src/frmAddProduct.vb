@@ -308,6 +308,292 @@ Partial Public Class frmAddProduct
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
+    Dim Tr As MySqlTransaction
+    Dim Dr As MySqlDataReader
+    Dim Code_Already As Boolean
 
+    ''' <summary>
+    ''' The title label under the name other forms use for it.
+    ''' </summary>
+    Friend ReadOnly Property lblTopicform As System.Windows.Forms.Label
+        Get
+            Return lblTopicFrm
+        End Get
+    End Property
+    ''' <summary>
+    ''' Other forms colour this button with the rest of the form's buttons; the screen holds no
+    ''' close button of this name, so it is a button of its own that is not on the form.
+    ''' </summary>
+    Friend WithEvents Bclose As New System.Windows.Forms.Button
 
+    ''' <summary>
+    ''' Opens the product fields for input. The code stays locked when an existing product is
+    ''' edited, because the save matches the row on Pcode. The promotion fields open as far as
+    ''' Cpromotion and the kind of promotion allow.
+    ''' </summary>
+    Sub enable_txt()
+        Pcode.Enabled = Not Flag_Product
+        Cauto_code.Enabled = Not Flag_Product
+        Pname1.Enabled = True
+        Pname2.Enabled = True
+        Pqty.Enabled = True
+        Punit.Enabled = True
+        Pcost.Enabled = True
+        Pprice.Enabled = True
+        Pprice1.Enabled = True
+        Pprice2.Enabled = True
+        Pprice3.Enabled = True
+        Pprice4.Enabled = True
+        Pwarn1.Enabled = True
+        Pwarn2.Enabled = True
+        Psn.Enabled = True
+        BStype.Enabled = True
+        BsplitUnit.Enabled = True
+        Tdis_cal1.Enabled = True
+        Cpromotion.Enabled = True
+        dtpBegin.Enabled = Cpromotion.Checked
+        dtpEnd.Enabled = Cpromotion.Checked
+        Rdiscount.Enabled = Cpromotion.Checked
+        Rproduct.Enabled = Cpromotion.Checked
+        Tdiscount_buy_qty.Enabled = Cpromotion.Checked And Rdiscount.Checked
+        Tdis_rate.Enabled = Cpromotion.Checked And Rdiscount.Checked
+        dis_type.Enabled = Cpromotion.Checked And Rdiscount.Checked
+        Tdis.Enabled = Cpromotion.Checked And Rdiscount.Checked
+        Cmyproduct.Enabled = Cpromotion.Checked And Rproduct.Checked
+        Pcode_promo.Enabled = Cpromotion.Checked And Rproduct.Checked
+        Pname_promo.Enabled = Cpromotion.Checked And Rproduct.Checked
+        BSpro_promo.Enabled = Cpromotion.Checked And Rproduct.Checked
+        Tbuy_qty.Enabled = Cpromotion.Checked And Rproduct.Checked
+        Tpromo_qty.Enabled = Cpromotion.Checked And Rproduct.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Locks every product and promotion field, as the form starts.
+    ''' </summary>
+    Sub disable_txt()
+        Pcode.Enabled = False
+        Cauto_code.Enabled = False
+        Pname1.Enabled = False
+        Pname2.Enabled = False
+        Pqty.Enabled = False
+        Punit.Enabled = False
+        Pcost.Enabled = False
+        Pprice.Enabled = False
+        Pprice1.Enabled = False
+        Pprice2.Enabled = False
+        Pprice3.Enabled = False
+        Pprice4.Enabled = False
+        Pwarn1.Enabled = False
+        Pwarn2.Enabled = False
+        Psn.Enabled = False
+        BStype.Enabled = False
+        BsplitUnit.Enabled = False
+        Tdis_cal1.Enabled = False
+        Cpromotion.Enabled = False
+        dtpBegin.Enabled = False
+        dtpEnd.Enabled = False
+        Rdiscount.Enabled = False
+        Rproduct.Enabled = False
+        Tdiscount_buy_qty.Enabled = False
+        Tdis_rate.Enabled = False
+        dis_type.Enabled = False
+        Tdis.Enabled = False
+        Cmyproduct.Enabled = False
+        Pcode_promo.Enabled = False
+        Pname_promo.Enabled = False
+        BSpro_promo.Enabled = False
+        Tbuy_qty.Enabled = False
+        Tpromo_qty.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Sets Code_Already when a product with the code in Pcode is in the table. A failed lookup
+    ''' counts as found, so nothing is saved over an unknown state.
+    ''' </summary>
+    Sub Check_Code_Already()
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select Pcode From product where Pcode=@Pcode"
+                .Parameters.AddWithValue("@Pcode", Pcode.Text.Trim)
+                Dr = .ExecuteReader
+                Code_Already = Dr.HasRows
+                Dr.Close()
+            End With
+        Catch ex As Exception
+            Code_Already = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the form with the product whose code is in Pcode: its row, its stock balance from
+    ''' stocklog, its type, and its promotion row.
+    ''' </summary>
+    Sub show_Select_Pro()
+        Try
+            Dim dt As New DataTable
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, IFNULL((SELECT SUM(sl.Pqty_balance) FROM stocklog sl WHERE sl.Pcode = p.Pcode), 0) AS Pqty_balance, p.Punit, p.Pcost, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion " &
+                               "FROM product p LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE p.Pcode=@Pcode"
+                .Parameters.AddWithValue("@Pcode", Pcode.Text.Trim)
+                Dr = .ExecuteReader
+                dt.Load(Dr)
+                Dr.Close()
+            End With
+            If dt.Rows.Count < 1 Then Exit Sub
+            With dt.Rows(0)
+                type_id.Text = .Item("type_id").ToString
+                type_name.Text = .Item("type_name").ToString
+                Pname1.Text = .Item("Pname1").ToString
+                Pname2.Text = .Item("Pname2").ToString
+                Pqty.Text = .Item("Pqty_balance").ToString
+                Punit.Text = .Item("Punit").ToString
+                Pcost.Text = Val(.Item("Pcost")).ToString("#,##0.00")
+                Pprice.Text = Val(.Item("Pprice")).ToString("#,##0.00")
+                Pprice1.Text = Val(.Item("Pprice1")).ToString("#,##0.00")
+                Pprice2.Text = Val(.Item("Pprice2")).ToString("#,##0.00")
+                Pprice3.Text = Val(.Item("Pprice3")).ToString("#,##0.00")
+                Pprice4.Text = Val(.Item("Pprice4")).ToString("#,##0.00")
+                Pwarn1.Text = .Item("Pwarn1").ToString
+                Pwarn2.Text = .Item("Pwarn2").ToString
+                Psn.Checked = (.Item("Psn").ToString = "1")
+                Cpromotion.Checked = (.Item("Ppromotion").ToString = "1")
+            End With
+
+            Dim dtp As New DataTable
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT pr.PdateBegin, pr.PdateEnd, pr.Pdiscount, pr.Pdis_rate, pr.Pdis_type, pr.Pdis, pr.Pproduct, pr.Pmyproduct, pr.Pprocode, pp.Pname1, pr.Pbuy_qty, pr.Ppromo_qty " &
+                               "FROM promotion pr LEFT JOIN product pp ON pr.Pprocode = pp.Pcode WHERE pr.Pcode=@Pcode"
+                .Parameters.AddWithValue("@Pcode", Pcode.Text.Trim)
+                Dr = .ExecuteReader
+                dtp.Load(Dr)
+                Dr.Close()
+            End With
+            If dtp.Rows.Count < 1 Then Exit Sub
+            With dtp.Rows(0)
+                dtpBegin.Value = CDate(.Item("PdateBegin"))
+                dtpEnd.Value = CDate(.Item("PdateEnd"))
+                Rdiscount.Checked = (.Item("Pdiscount").ToString = "1")
+                Rproduct.Checked = (.Item("Pproduct").ToString = "1")
+                Tdis_rate.Text = Val(.Item("Pdis_rate")).ToString("#,##0.00")
+                dis_type.Text = .Item("Pdis_type").ToString
+                Tdis.Text = Val(.Item("Pdis")).ToString("#,##0.00")
+                Tdiscount_unit_net.Text = (Val(CommaCut(Pprice.Text)) - Val(.Item("Pdis"))).ToString("#,##0.00")
+                Cmyproduct.Checked = (.Item("Pmyproduct").ToString = "1")
+                Pcode_promo.Text = .Item("Pprocode").ToString
+                Pname_promo.Text = .Item("Pname1").ToString
+                ' One buying quantity serves both kinds of promotion.
+                If Rdiscount.Checked Then Tdiscount_buy_qty.Text = .Item("Pbuy_qty").ToString Else Tbuy_qty.Text = .Item("Pbuy_qty").ToString
+                Tpromo_qty.Text = .Item("Ppromo_qty").ToString
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the product's promotion row from the promotion fields, in its own transaction. The
+    ''' buying quantity comes from the box of the kind chosen.
+    ''' </summary>
+    Sub save_promotion()
+        Try
+            With Cmd
+                Tr = Conn.BeginTransaction
+                .CommandType = CommandType.Text
+                .CommandText = "insert into promotion(Pcode, PdateBegin, PdateEnd, Pdiscount, Pdis_rate, Pdis_type, Pdis, Pproduct, Pmyproduct, Pprocode, Pbuy_qty, Ppromo_qty) " &
+                               "Values(@Pcode, @PdateBegin, @PdateEnd, @Pdiscount, @Pdis_rate, @Pdis_type, @Pdis, @Pproduct, @Pmyproduct, @Pprocode, @Pbuy_qty, @Ppromo_qty)"
+                .Connection = Conn
+                add_promotion_parameters()
+                .Transaction = Tr
+                .ExecuteNonQuery()
+                Tr.Commit()
+            End With
+        Catch ex As Exception
+            Tr.Rollback()
+            MsgBox("บันทึกโปรโมชั่นสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Rewrites the product's promotion row; a product that has none gets one.
+    ''' </summary>
+    Sub edit_promotion()
+        Dim n_row As Integer
+        Try
+            With Cmd
+                Tr = Conn.BeginTransaction
+                .CommandType = CommandType.Text
+                .CommandText = "update promotion set PdateBegin=@PdateBegin, PdateEnd=@PdateEnd, Pdiscount=@Pdiscount, Pdis_rate=@Pdis_rate, Pdis_type=@Pdis_type, Pdis=@Pdis, " &
+                               "Pproduct=@Pproduct, Pmyproduct=@Pmyproduct, Pprocode=@Pprocode, Pbuy_qty=@Pbuy_qty, Ppromo_qty=@Ppromo_qty Where Pcode=@Pcode"
+                .Connection = Conn
+                add_promotion_parameters()
+                .Transaction = Tr
+                n_row = .ExecuteNonQuery()
+                Tr.Commit()
+            End With
+        Catch ex As Exception
+            Tr.Rollback()
+            MsgBox("แก้ไขโปรโมชั่นสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Exit Sub
+        End Try
+        If n_row = 0 Then save_promotion()
+    End Sub
+
+    Private Sub add_promotion_parameters()
+        With Cmd.Parameters
+            .Clear()
+            .AddWithValue("@Pcode", Pcode.Text.Trim)
+            .AddWithValue("@PdateBegin", dtpBegin.Value.Date.ToString("yyyy-MM-dd", dten))
+            .AddWithValue("@PdateEnd", dtpEnd.Value.Date.ToString("yyyy-MM-dd", dten))
+            .AddWithValue("@Pdiscount", If(Rdiscount.Checked, "1", "0"))
+            .AddWithValue("@Pdis_rate", Val(CommaCut(Tdis_rate.Text)))
+            .AddWithValue("@Pdis_type", dis_type.Text)
+            .AddWithValue("@Pdis", Val(CommaCut(Tdis.Text)))
+            .AddWithValue("@Pproduct", If(Rproduct.Checked, "1", "0"))
+            .AddWithValue("@Pmyproduct", If(Cmyproduct.Checked, "1", "0"))
+            .AddWithValue("@Pprocode", Pcode_promo.Text.Trim)
+            .AddWithValue("@Pbuy_qty", Val(CommaCut(If(Rdiscount.Checked, Tdiscount_buy_qty.Text, Tbuy_qty.Text))))
+            .AddWithValue("@Ppromo_qty", Val(CommaCut(Tpromo_qty.Text)))
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Opens the new product's stock in stocklog: lot 00001 with the quantity and cost entered,
+    ''' all of it still in stock.
+    ''' </summary>
+    Sub save_first_log()
+        Try
+            With Cmd
+                Tr = Conn.BeginTransaction
+                .CommandType = CommandType.Text
+                .CommandText = "insert into stocklog(Pcode,Plot_id,Pqty_in,Pcost,Pqty_balance,Paddby,Pdate,Ptime,Pstatus) " &
+                               "Values(@Pcode,'00001',@Pqty,@Pcost,@Pqty,@Paddby,@Pdate,@Ptime,'0')"
+                .Connection = Conn
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@Pcode", Pcode.Text.Trim)
+                .Parameters.AddWithValue("@Pqty", Val(CommaCut(Pqty.Text)))
+                .Parameters.AddWithValue("@Pcost", Val(CommaCut(Pcost.Text)))
+                .Parameters.AddWithValue("@Paddby", login_name)
+                .Parameters.AddWithValue("@Pdate", Now.Date.ToString("yyyy-MM-dd", dten))
+                .Parameters.AddWithValue("@Ptime", Now.ToShortTimeString)
+                .Transaction = Tr
+                .ExecuteNonQuery()
+                Tr.Commit()
+            End With
+        Catch ex As Exception
+            Tr.Rollback()
+            MsgBox("บันทึกสต๊อกสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
 End Class

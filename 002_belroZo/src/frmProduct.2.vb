@@ -22,7 +22,7 @@ Partial Public Class frmProduct
     Friend WithEvents TimerPmsgDelay As System.Windows.Forms.Timer
 
 #Region "DISPlAY SETTING"
-    Dim Conn As MySqlConnection
+    Dim Conn As New MySqlConnection
     Private msg_slide_close As Boolean
 
     ''' <summary>
@@ -209,6 +209,147 @@ Partial Public Class frmProduct
 #Region "-------------------------Search Product--------------------------"
     Private Sub Bsearch_Click(sender As System.Object, e As System.EventArgs) Handles Bsearch.Click
         Call showProduct()
+    End Sub
+    ''' <summary>
+    ''' Lists the products with their stock balance from stocklog. A show_* flag set by a menu item
+    ''' picks its own list over all products and is cleared here; otherwise the search mode decides:
+    ''' Rcode matches code or name, Rtype the type in type_id, Rqty compares the balance with Tqty.
+    ''' Products withdrawn from sale (Pnosale '1') appear only in their own list. The totals, the
+    ''' row count and the counts of the two warning levels cover the rows listed.
+    ''' </summary>
+    Sub showProduct()
+        Dim str_today As String = Now.Date.ToString("yyyy-MM-dd", dten)
+        ' Movement lists look back 30 days.
+        Dim str_since As String = Now.Date.AddDays(-30).ToString("yyyy-MM-dd", dten)
+        Dim str_where As String = "(p.Pnosale IS NULL OR p.Pnosale='0')"
+        Dim str_having As String = ""
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                If show_NoSale = 1 Then
+                    str_where = "p.Pnosale='1'"
+                ElseIf show_date = 1 Then
+                    str_where &= " AND p.Pdate=@today"
+                ElseIf show_promo_InDate = 1 Then
+                    str_where &= " AND p.Ppromotion='1' AND p.Pcode IN(SELECT Pcode FROM promotion WHERE PdateBegin<=@today AND PdateEnd>=@today)"
+                ElseIf show_promo_OutDate = 1 Then
+                    str_where &= " AND p.Ppromotion='1' AND p.Pcode IN(SELECT Pcode FROM promotion WHERE PdateEnd<@today)"
+                ElseIf show_NoActive = 1 Then
+                    str_where &= " AND p.Pcode NOT IN(SELECT Pcode FROM salelist WHERE Sdate>=@since AND Sid NOT IN(select Sid from salecancel))"
+                ElseIf show_TimeSale = 1 Then
+                    str_where &= " AND p.Pcode IN(SELECT Pcode FROM salelist WHERE Sdate>=@since AND Sid NOT IN(select Sid from salecancel))"
+                ElseIf show_warn1 = 1 Then
+                    str_having = " HAVING Sum(sl.Pqty_balance)<=p.Pwarn1 AND Sum(sl.Pqty_balance)>p.Pwarn2"
+                ElseIf show_warn2 = 1 Then
+                    str_having = " HAVING Sum(sl.Pqty_balance)<=p.Pwarn2"
+                ElseIf Rtype.Checked = True Then
+                    str_where &= " AND p.type_id=@type_id"
+                ElseIf Rqty.Checked = True Then
+                    ' Only the three signs of Ccomp reach the SQL text.
+                    Dim str_comp As String = "="
+                    If Ccomp.Text = ">" Or Ccomp.Text = "<" Then str_comp = Ccomp.Text
+                    str_having = " HAVING Sum(sl.Pqty_balance)" & str_comp & "@qty"
+                    what_search.Text = Rqty.Text & " " & str_comp & " " & Tqty.Text
+                Else
+                    str_where &= " AND (p.Pcode LIKE @keyword OR p.Pname1 LIKE @keyword)"
+                    what_search.Text = Rcode.Text & ": " & Pcode.Text.Trim
+                End If
+                .CommandText = "SELECT p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, Sum(sl.Pqty_balance) AS Pqty, p.Punit, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, sum(p.Pprice * sl.Pqty_balance) AS Pprice_sum, p.Pcost, sum(sl.Pcost * sl.Pqty_balance) AS Pcost_sum, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion, p.Pnosale " &
+                               "FROM (product p INNER JOIN stocklog sl ON p.Pcode = sl.Pcode) INNER JOIN producttype pt ON p.type_id = pt.type_id " &
+                               "WHERE " & str_where & " " &
+                               "GROUP BY p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, p.Punit, p.Pcost, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion, p.Pnosale" &
+                               str_having & " ORDER BY p.type_id, p.Pcode"
+                .Parameters.AddWithValue("@today", str_today)
+                .Parameters.AddWithValue("@since", str_since)
+                .Parameters.AddWithValue("@type_id", type_id.Text.Trim)
+                .Parameters.AddWithValue("@qty", Val(Tqty.Text))
+                .Parameters.AddWithValue("@keyword", "%" & Pcode.Text.Trim & "%")
+
+                ' The withdrawn list offers to resume selling; every other list offers to stop.
+                If show_NoSale = 1 Then CMS_nosale.Text = ProNoSaleOrSale(1) Else CMS_nosale.Text = ProNoSaleOrSale(0)
+                show_date = 0 : show_promo_InDate = 0 : show_promo_OutDate = 0 : show_warn1 = 0 : show_warn2 = 0
+                show_NoActive = 0 : show_TimeSale = 0 : show_NoSale = 0
+
+                qty.Text = str_processing
+                qty.Refresh()
+                Dr = .ExecuteReader
+                Dim dt As New DataTable
+                dt.Load(Dr)
+                Dr.Close()
+                With dgvData
+                    .Columns.Clear()
+                    .DataSource = dt
+                    .Columns("type_id").Visible = False
+                    .Columns("type_name").Visible = False
+                    .Columns("Pname2").Visible = False
+                    .Columns("Pwarn1").Visible = False
+                    .Columns("Pwarn2").Visible = False
+                    .Columns("Psn").Visible = False
+                    .Columns("Ppromotion").Visible = False
+                    .Columns("Pnosale").Visible = False
+                    ' The four price levels follow the toggle of CMS_PriceAll.
+                    .Columns("Pprice1").Visible = (CMS_PriceAll.Text = column_price_hind)
+                    .Columns("Pprice2").Visible = (CMS_PriceAll.Text = column_price_hind)
+                    .Columns("Pprice3").Visible = (CMS_PriceAll.Text = column_price_hind)
+                    .Columns("Pprice4").Visible = (CMS_PriceAll.Text = column_price_hind)
+                    ' Cost is shown only to users whose MCu18 is not "0".
+                    If MCu18 = "0" Then
+                        .Columns("Pcost").Visible = False
+                        .Columns("Pcost_sum").Visible = False
+                    End If
+                    .Columns("Pcode").Width = 120
+                    .Columns("Pname1").Width = 282
+                    For Each col As String In New String() {"Pqty", "Pprice", "Pprice1", "Pprice2", "Pprice3", "Pprice4", "Pprice_sum", "Pcost", "Pcost_sum"}
+                        .Columns(col).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                        .Columns(col).DefaultCellStyle.Format = "#,##0.00"
+                    Next
+                    .Columns("Punit").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    .Columns("Pcode").HeaderText = "รหัสสินค้า"
+                    .Columns("Pname1").HeaderText = "ชื่อสินค้า"
+                    .Columns("Pqty").HeaderText = "จำนวนคงเหลือ"
+                    .Columns("Punit").HeaderText = "หน่วยนับ"
+                    .Columns("Pprice_sum").HeaderText = "มูลค่าคงเหลือ"
+                    .Columns("Pcost").HeaderText = "ต้นทุน"
+                    .Columns("Pcost_sum").HeaderText = "ต้นทุนรวม"
+                    .Columns("Pprice").HeaderText = PriceLevel(0)
+                    .Columns("Pprice1").HeaderText = PriceLevel(1)
+                    .Columns("Pprice2").HeaderText = PriceLevel(2)
+                    .Columns("Pprice3").HeaderText = PriceLevel(3)
+                    .Columns("Pprice4").HeaderText = PriceLevel(4)
+                End With
+
+                ' A balance at or below Pwarn2 is the lowest level (red), one at or below Pwarn1
+                ' the low level (amber), matching the colours of Bwarn2 and Bwarn1.
+                Dim n_warn1 As Integer = 0, n_warn2 As Integer = 0
+                Dim sum_price As Double = 0, sum_cost As Double = 0
+                For rec As Integer = 0 To dgvData.RowCount - 1
+                    With dgvData.Rows(rec)
+                        Dim pqty As Double = If(IsDBNull(.Cells("Pqty").Value), 0, CDbl(.Cells("Pqty").Value))
+                        If pqty <= Val(.Cells("Pwarn2").Value.ToString) Then
+                            n_warn2 += 1
+                            .DefaultCellStyle.ForeColor = Color.FromArgb(208, 26, 26)
+                            .DefaultCellStyle.SelectionForeColor = Color.FromArgb(208, 26, 26)
+                        ElseIf pqty <= Val(.Cells("Pwarn1").Value.ToString) Then
+                            n_warn1 += 1
+                            .DefaultCellStyle.ForeColor = Color.FromArgb(234, 187, 0)
+                            .DefaultCellStyle.SelectionForeColor = Color.FromArgb(234, 187, 0)
+                        End If
+                        If Not IsDBNull(.Cells("Pprice_sum").Value) Then sum_price += CDbl(.Cells("Pprice_sum").Value)
+                        If Not IsDBNull(.Cells("Pcost_sum").Value) Then sum_cost += CDbl(.Cells("Pcost_sum").Value)
+                    End With
+                Next
+                Bwarn1.Text = n_warn1.ToString
+                Bwarn2.Text = n_warn2.ToString
+                Pprice.Text = sum_price.ToString("#,##0.00")
+                If MCu18 = "0" Then Pcost.Text = "" Else Pcost.Text = sum_cost.ToString("#,##0.00")
+                qty.Text = "[จำนวน : " & dgvData.RowCount.ToString & " รายการ]"
+            End With
+        Catch ex As Exception
+            qty.Text = ""
+            MsgBox("การค้นหาสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
     End Sub
 #End Region
 End Class

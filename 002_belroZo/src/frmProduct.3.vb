@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frmProduct
     Inherits System.Windows.Forms.Form
 
-    Dim Cmd As MySqlCommand
+    Dim Cmd As New MySqlCommand
     Dim Tr As MySqlTransaction
     Dim Dr As MySqlDataReader
     Dim show_date As Integer

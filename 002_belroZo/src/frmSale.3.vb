@@ -5,8 +5,8 @@ Imports System.Threading 'Thread
 Partial Public Class frmSale
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As MySqlConnection
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
     Dim Dr As MySqlDataReader
 
     Friend WithEvents Cqty As System.Windows.Forms.DataGridViewTextBoxColumn

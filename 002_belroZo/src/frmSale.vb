@@ -221,4 +221,172 @@ Partial Public Class frmSale
             MsgBox(ex.Message)
         End Try
     End Sub
+    Dim get_qty As Double
+    Dim serial_input As String = ""
+    Dim loop_count As Integer
+    Dim qty_org As Double
+    Dim price_org As Double
+
+    ''' <summary>
+    ''' The idle state between bills: only Bopen can start a new sale. The last bill stays on the
+    ''' screen, read-only, so it can still be printed.
+    ''' </summary>
+    Sub sale_standby()
+        Bopen.Enabled = True
+        Bsave.Enabled = False
+        Bclose.Enabled = False
+        BbillBreak.Enabled = False
+        BScus.Enabled = False
+        Tbarcode.Enabled = False
+        Bbrowse_pro.Enabled = False
+        BSerial_input.Enabled = False
+        BCodeUnit_input.Enabled = False
+        Tprice.Enabled = False
+        dtpdate.Enabled = False
+        Rcash.Enabled = False
+        Rcredit.Enabled = False
+        Rtransfer.Enabled = False
+        Rcheque.Enabled = False
+        dtpdue_date.Enabled = False
+        Tdis_rate.Enabled = False
+        dis_type.Enabled = False
+        RvatIn.Enabled = False
+        RvatOut.Enabled = False
+        Tvat_rate.Enabled = False
+        cbox_remark.Enabled = False
+        Tre1.Enabled = False
+        Tre2.Enabled = False
+        Tre3.Enabled = False
+        PmultiQty.Visible = False
+        PanelQtyWarning.Visible = False
+        Tvat_rate.Text = Val(MTvat_rate).ToString("#,##0.00")
+        serial_input = ""
+    End Sub
+
+    ''' <summary>
+    ''' True when the serial has been sold before: a salelist row of a bill that was not cancelled
+    ''' carries it.
+    ''' </summary>
+    Function check_sn_in_salelist(ByVal sn As String) As Boolean
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select Ssn From salelist where Ssn=@Ssn and Sid NOT IN(select Sid from salecancel)"
+                .Parameters.AddWithValue("@Ssn", sn)
+                Dr = .ExecuteReader
+                If Dr.HasRows Then
+                    Dr.Close()
+                    Return True
+                Else
+                    Dr.Close()
+                    Return False
+                End If
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Adds one unit of the product to the bill at the price level in Tprice. A product without
+    ''' serial numbers adds to its row already on the bill; a serial product takes a row of its own,
+    ''' with serial_input as its serial. The stock balance in stocklog must cover the units on the
+    ''' bill.
+    ''' </summary>
+    Public Sub product_to_sale(ByVal pro_code As String)
+        If Bsave.Enabled = False Then Exit Sub
+        If pro_code = "" Then Exit Sub
+        Try
+            Dim dt As New DataTable
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT p.Pcode, pt.type_name, p.Pname1, p.Punit, p.Pcost, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, p.Psn, p.Ppromotion, p.Pnosale, " &
+                               "IFNULL((SELECT SUM(sl.Pqty_balance) FROM stocklog sl WHERE sl.Pcode = p.Pcode), 0) AS Pqty_balance " &
+                               "FROM product p LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE p.Pcode=@Pcode"
+                .Parameters.AddWithValue("@Pcode", pro_code)
+                Dr = .ExecuteReader
+                If Dr.HasRows Then
+                    dt.Load(Dr)
+                    Dr.Close()
+                Else
+                    Dr.Close()
+                    MsgBox("ไม่มีรหัสสินค้า : " & pro_code & " อยู่ในระบบ", MsgBoxStyle.Exclamation, msgbox_warning)
+                    Tbarcode.Clear()
+                    Tbarcode.Focus()
+                    Exit Sub
+                End If
+            End With
+
+            With dt.Rows(0)
+                If .Item("Pnosale").ToString = "1" Then
+                    MsgBox("สินค้า : " & .Item("Pname1").ToString & " ยกเลิกการจำหน่ายแล้ว", MsgBoxStyle.Exclamation, msgbox_warning)
+                    Tbarcode.Clear()
+                    Tbarcode.Focus()
+                    Exit Sub
+                End If
+
+                ' Units of this product already on the bill count against the balance.
+                Dim qty_have As Double = CDbl(.Item("Pqty_balance"))
+                Dim qty_in_bill As Double = 0
+                Dim row_same As Integer = -1
+                For r As Integer = 0 To dgvSale.RowCount - 1
+                    If dgvSale.Rows(r).Cells("Ccode").Value.ToString = .Item("Pcode").ToString Then
+                        qty_in_bill += CDbl(dgvSale.Rows(r).Cells("Cqty").Value)
+                        If serial_input <> "" And dgvSale.Rows(r).Cells("Cserial").Value.ToString = serial_input Then
+                            MsgBox("Serial Number / IMEI : " & serial_input & " มีอยู่ในรายการขายแล้ว", MsgBoxStyle.Exclamation, msgbox_warning)
+                            Tbarcode.Clear()
+                            Tbarcode.Focus()
+                            Exit Sub
+                        End If
+                        If .Item("Psn").ToString <> "1" And dgvSale.Rows(r).Cells("Cserial").Value.ToString = "" Then row_same = r
+                    End If
+                Next
+                If qty_in_bill + 1 > qty_have Then
+                    show_msgbox(LiconQtyWarning.Image, .Item("Pname1").ToString & vbNewLine & "(จำนวนคงเหลือ = " & qty_have.ToString("#,##0.##") & ")" & vbNewLine & vbNewLine &
+                                "จำนวนไม่เพียงพอต่อการจำหน่าย")
+                    Tbarcode.Clear()
+                    Exit Sub
+                End If
+
+                ' PriceLevel(0) sells at Pprice, PriceLevel(1) to (4) at Pprice1 to Pprice4.
+                Dim level As Integer = Array.IndexOf(PriceLevel, Tprice.Text)
+                Dim price As Double
+                If level < 1 Then
+                    price = CDbl(.Item("Pprice"))
+                Else
+                    price = CDbl(.Item("Pprice" & level.ToString))
+                End If
+                Dim cost As Double = CDbl(.Item("Pcost"))
+
+                If row_same >= 0 Then
+                    With dgvSale.Rows(row_same)
+                        Dim qty As Double = CDbl(.Cells("Cqty").Value) + 1
+                        .Cells("Cqty").Value = qty
+                        .Cells("Cpricesum").Value = qty * (CDbl(.Cells("Cprice").Value) - CDbl(.Cells("Cdiscount").Value))
+                        .Cells("Ccostsum").Value = qty * CDbl(.Cells("Ccost").Value)
+                        .Cells("Chave").Value = qty_have
+                        price = CDbl(.Cells("Cprice").Value)
+                    End With
+                Else
+                    ' Values go in the designer's column order, as the held-bill copy reads them.
+                    dgvSale.Rows.Add(.Item("Pcode").ToString, .Item("type_name").ToString, .Item("Pname1").ToString, serial_input,
+                                     1, .Item("Punit").ToString, price, 0, price, qty_have, cost, cost, .Item("Psn").ToString,
+                                     .Item("Ppromotion").ToString, "0")
+                    row_same = dgvSale.RowCount - 1
+                End If
+                dgvSale.CurrentCell = dgvSale.Rows(row_same).Cells("Cname")
+                LproductName.Text = .Item("Pname1").ToString
+                LproductPrice.Text = price.ToString("#,##0.00")
+            End With
+            Tbarcode.Clear()
+            Tbarcode.Focus()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
 End Class

@@ -5,8 +5,8 @@ Imports System.Drawing.Drawing2D
 Partial Public Class frmStockIn
     Inherits System.Windows.Forms.Form
 
-    Dim Conn As MySqlConnection
-    Dim Cmd As MySqlCommand
+    Dim Conn As New MySqlConnection
+    Dim Cmd As New MySqlCommand
     Dim Dr As MySqlDataReader
     Dim show_warn_lot As Boolean
     '========= UC productbar

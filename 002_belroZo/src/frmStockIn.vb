@@ -188,6 +188,112 @@ Partial Public Class frmStockIn
             MsgBox(ex.Message)
         End Try
     End Sub
+    ''' <summary>
+    ''' Works the totals out from the lines: each line's Ccostsum is quantity times cost less its
+    ''' discount; the bill discount (Tdis_rate as a percent of the lines' sum when dis_type is "%",
+    ''' else as an amount) goes to Tdis, and what is left to Tsum_row. With VAT included the VAT is
+    ''' taken out of that amount through vat_div and the total stays; with VAT apart it is added at
+    ''' the rate in Tvat_rate.
+    ''' </summary>
+    Sub cal_price()
+        Try
+            Dim sum_all As Double = 0
+            For r As Integer = 0 To dgvData.RowCount - 1
+                With dgvData.Rows(r)
+                    Dim line_sum As Double = num_value(.Cells("Cqty").Value) * (num_value(.Cells("Ccost").Value) - num_value(.Cells("Cdiscount").Value))
+                    .Cells("Ccostsum").Value = line_sum
+                    sum_all += line_sum
+                End With
+            Next
+            Dim dis As Double = num_value(Tdis_rate.Text)
+            If dis_type.Text = "%" Then dis = sum_all * dis / 100
+            Dim after_dis As Double = sum_all - dis
+            Dim vat As Double
+            Dim total As Double
+            If RvatIn.Checked = True Then
+                vat = after_dis - (after_dis / vat_div) * 100
+                total = after_dis
+            Else
+                vat = after_dis * num_value(Tvat_rate.Text) / 100
+                total = after_dis + vat
+            End If
+            Tdis.Text = dis.ToString("#,##0.00")
+            Tsum_row.Text = after_dis.ToString("#,##0.00")
+            Tvat.Text = vat.ToString("#,##0.00")
+            Ttotal.Text = total.ToString("#,##0.00")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A cell or box as a number; empty or non-numeric text counts as 0.
+    ''' </summary>
+    Private Function num_value(ByVal value As Object) As Double
+        If IsNumeric(value) Then Return CDbl(value) Else Return 0
+    End Function
+
+    ''' <summary>
+    ''' Loads a saved receipt from orderrec: its header into the boxes and its lines, with their
+    ''' lots, into dgvData in place of what the grid held.
+    ''' </summary>
+    Public Sub showRecData(ByVal rec_id As String)
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT r.Rid, r.Rstock_date, r.Rsend_id, r.Rsend_date, r.RTI, r.cid, c.cname, r.Raddress, r.Rbranch_no, r.Pcode, p.Pname1, r.Rqty, r.Runit, r.Rcost, r.Rdiscount, r.Plot_id, r.Rdis_rate, r.Rdis_type, r.Rdis, r.Rvattype, r.Rvat, r.Raddby " &
+                               "FROM (orderrec r INNER JOIN product p ON r.Pcode = p.Pcode) LEFT JOIN company c ON r.cid = c.cid WHERE r.Rid=@rec_id"
+                .Parameters.AddWithValue("@rec_id", rec_id)
+                Dr = .ExecuteReader
+                If Dr.HasRows Then
+                    Dim dt As New DataTable
+                    dt.Load(Dr)
+                    Dr.Close()
+                    With dt.Rows(0)
+                        Tid.Text = .Item("Rid").ToString
+                        Tstock_date.Value = CDate(.Item("Rstock_date"))
+                        Tsend_id.Text = .Item("Rsend_id").ToString
+                        Tsend_date.Value = CDate(.Item("Rsend_date"))
+                        TTI.Text = .Item("RTI").ToString
+                        Tcom_id.Text = .Item("cid").ToString
+                        Tcom_name.Text = .Item("cname").ToString
+                        If .Item("Raddress").ToString = "1" Then
+                            Raddress_branch.Checked = True
+                            CBbranch.Text = .Item("Rbranch_no").ToString
+                        Else
+                            Raddress_head.Checked = True
+                            CBbranch.Text = ""
+                        End If
+                        Tdis_rate.Text = .Item("Rdis_rate").ToString
+                        dis_type.Text = .Item("Rdis_type").ToString
+                        If .Item("Rvattype").ToString = "0" Then RvatIn.Checked = True Else RvatOut.Checked = True
+                        Tvat_rate.Text = num_value(.Item("Rvat")).ToString("#,##0.00")
+                        Luser.Text = .Item("Raddby").ToString
+                    End With
+                    dgvData.Rows.Clear()
+                    For a As Integer = 0 To dt.Rows.Count - 1
+                        dgvData.Rows.Add()
+                        With dgvData.Rows(dgvData.RowCount - 1)
+                            .Cells("Ccode").Value = dt.Rows(a).Item("Pcode")
+                            .Cells("Cname").Value = dt.Rows(a).Item("Pname1")
+                            .Cells("Cqty").Value = dt.Rows(a).Item("Rqty")
+                            .Cells("Cunit").Value = dt.Rows(a).Item("Runit")
+                            .Cells("Ccost").Value = dt.Rows(a).Item("Rcost")
+                            .Cells("Cdiscount").Value = dt.Rows(a).Item("Rdiscount")
+                            .Cells("Clot_id").Value = dt.Rows(a).Item("Plot_id")
+                        End With
+                    Next
+                    cal_price()
+                Else
+                    Dr.Close()
+                    MsgBox("ไม่มีข้อมูลใบรับสินค้าเลขที่ " & rec_id, MsgBoxStyle.Information, msgbox_info)
+                End If
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
 
 
     Sub standby()
