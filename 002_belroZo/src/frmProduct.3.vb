@@ -553,10 +553,10 @@ Partial Public Class frmProduct
     Private Sub CMS_SplitUnit_Click(sender As Object, e As EventArgs) Handles CMS_SplitUnit.Click
         ' Closing first discards any open instance, so the next Show starts a fresh form for this
         ' product.
-        frmProductUnit2.Close()
-        frmProductUnit2.Show()
-        frmProductUnit2.Activate()
-        frmProductUnit2.ShowProductDetail(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
+        frmProductUnit.Close()
+        frmProductUnit.Show()
+        frmProductUnit.Activate()
+        frmProductUnit.ShowProductDetail(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
     End Sub
 
 

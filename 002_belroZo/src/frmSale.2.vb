@@ -264,9 +264,9 @@ Partial Public Class frmSale
                     DT.Clear()
                     DT.Load(Dr)
                     Dr.Close()
-                    frmProductUnit2.Show()
-                    frmProductUnit2.Activate()
-                    frmProductUnit2.ShowProductDetail(code_inp)
+                    frmProductUnit.Show()
+                    frmProductUnit.Activate()
+                    frmProductUnit.ShowProductDetail(code_inp)
                 Else
                     Dr.Close()
                     MsgBox("ไม่มีรหัสสินค้า : " & code_inp & " อยู่ในระบบ", MsgBoxStyle.Exclamation, msgbox_warning)
