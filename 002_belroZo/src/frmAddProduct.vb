@@ -37,7 +37,7 @@ Partial Public Class frmAddProduct
     Friend WithEvents lblTopicFrm As System.Windows.Forms.Label
 
     Private Sub frmAddProduct_Disposed(sender As System.Object, e As System.EventArgs)
-        frmBG.Dispose()
+        frmBackground.Dispose()
     End Sub
     Private Sub frmAddProduct_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
         ' Clearing the flag returns the form to add mode, and errors while closing the connection
@@ -51,7 +51,7 @@ Partial Public Class frmAddProduct
             End With
         Catch ex As Exception
         End Try
-        frmBG.Dispose()
+        frmBackground.Dispose()
     End Sub
     ''' <summary>
     ''' This always closes and reopens Conn, and any error is ignored silently, unlike Load, which
@@ -106,9 +106,9 @@ Partial Public Class frmAddProduct
         dis_type.Items.AddRange(DisType)
         dis_type.Text = DisType(0)
 
-        ' frmBG is shown behind this form and disposed when this form closes, and TopMost keeps
+        ' frmBackground is shown behind this form and disposed when this form closes, and TopMost keeps
         ' this form above it.
-        frmBG.Show()
+        frmBackground.Show()
         Me.TopMost = True
 
     End Sub
