@@ -9,7 +9,7 @@ START TRANSACTION;
 -- The shop; its data is entered in frmDatashop. VAT 7 percent.
 INSERT INTO datashop (sh_name, sh_owner, sh_address, sh_branch_no, sh_regis, sh_vat_no,
                       sh_address1, sh_address2, sh_tel, sh_fax, sh_website, sh_email, sh_vat_rate)
-VALUES ('', '', '0', '', '', '', '', '', '', '', '', '', 7);
+VALUES ('ร้านค้าตัวอย่าง', '', '0', '', '', '', '', '', '', '', '', '', 7);
 
 -- Document number prefixes: a number is prefix + yyMM- + six digits, e.g. SA2401-000001.
 INSERT INTO headbill (Bill_SALE, Bill_PO, Bill_RP, Bill_IV, Bill_TI, Bill_BI, Bill_QU)

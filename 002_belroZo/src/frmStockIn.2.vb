@@ -11,7 +11,7 @@ Partial Public Class frmStockIn
     Dim show_warn_lot As Boolean
     '========= UC productbar
 
-    Dim frmUCpro As frmUCproductBar
+    Dim frmUCpro As New frmUCproductBar
 
 
 #Region "ตรวจสอบจำนวนที่ Stock balance คงเหลือ ใน stocklog"
