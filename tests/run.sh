@@ -4,7 +4,7 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 passed=0; failed=0; rc=0
-for t in ManageDBbelroZo.Tests; do
+for t in ManageDBbelroZo.Tests belroZo.Tests; do
   dotnet build "tests/$t/$t.vbproj" -nologo -v q || { rc=1; continue; }
   out=$(cd "tests/$t/bin/Debug" && mono xunit.console.exe "$t.dll" 2>&1) || rc=1
   echo "$out"
