@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports ManageDBbelroZo
-
 ''' <summary>Each job of the database tool, through the form's own handlers.</summary>
 Public Class frmManageDBbelroZoTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Answers the modal windows that the program's own code raises while a test drives it: each
 ''' message box is closed with the given answer and its text kept; any other modal form is handed

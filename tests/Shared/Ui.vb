@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Drives a form the way its user does: raises a control's own events, or calls a form's handler.</summary>
 Public Class Ui
     Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance

@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The main window's jobs, through its own code on the MariaDB schema.</summary>
 Public Class frmMainTests
     Implements IDisposable
