@@ -74,8 +74,9 @@ Partial Public Class frmProductTransferRec
                 End If
             Next
             ' Product, stock and promotion are each inserted and committed in their own
-            ' transaction. A failure rolls back only that insert, and the following inserts still
-            ' run.
+            ' transaction. A failed product insert ends here; a failed stock or promotion insert
+            ' rolls back only that insert and leaves the panel open.
+            Dim save_ok As Boolean = True
             Try 'insert product
                 With Cmd
                     Tr = Conn.BeginTransaction
@@ -131,7 +132,15 @@ Partial Public Class frmProductTransferRec
             Catch ex As Exception
                 Tr.Rollback()
                 MsgBox("เพิ่มรายการสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+                Exit Sub
             End Try
+            ' A new automatic code replaces the sender's code in the lines, so they match the product.
+            For Each row As DataGridViewRow In dgvProductBranch.Rows
+                If ("" & row.Cells("p_code").Value).Trim = lbl_add_code.Text.Trim Then row.Cells("p_code").Value = strCode
+            Next
+            For Each row As DataGridViewRow In dgvSNbranch.Rows
+                If ("" & row.Cells("Ccode_branch").Value).Trim = lbl_add_code.Text.Trim Then row.Cells("Ccode_branch").Value = strCode
+            Next
             Try 'insert stock
                 With Cmd
                     Tr = Conn.BeginTransaction
@@ -163,6 +172,7 @@ Partial Public Class frmProductTransferRec
             Catch ex As Exception
                 Tr.Rollback()
                 MsgBox("เพิ่มสต๊อกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+                save_ok = False
             End Try
             Try 'insert promotion
                 With Cmd
@@ -196,10 +206,11 @@ Partial Public Class frmProductTransferRec
             Catch ex As Exception
                 Tr.Rollback()
                 MsgBox("เพิ่มโปรโมชั่นสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+                save_ok = False
             End Try
+            ' Only when all three inserts went through: success, the button off and the panel hidden.
+            If save_ok = False Then Exit Sub
             MsgBox("บันทึกข้อมูลสินค้าสำเร็จ", MsgBoxStyle.Information, msgbox_info)
-            ' The button is disabled and the panel hidden after all three inserts have been
-            ' attempted, even if one of them failed.
             BaddProduct.Enabled = False
             PaddProduct.Visible = False
         Catch ex As Exception
@@ -241,20 +252,20 @@ Partial Public Class frmProductTransferRec
             PaddProduct.Left = Windows.Forms.Cursor.Position.X - mousex
         End If
     End Sub
-    Private Sub lbl_panel_topic3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_panel_topic3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_panel_topic3.MouseDown
         drag = True
         mousex = Windows.Forms.Cursor.Position.X - Pqty_lot_branch.Left
         mousey = Windows.Forms.Cursor.Position.Y - Pqty_lot_branch.Top
     End Sub
 
-    Private Sub lbl_panel_topic3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_panel_topic3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_panel_topic3.MouseMove
         If drag Then
             Pqty_lot_branch.Top = Windows.Forms.Cursor.Position.Y - mousey
             Pqty_lot_branch.Left = Windows.Forms.Cursor.Position.X - mousex
         End If
     End Sub
 
-    Private Sub lbl_panel_topic2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_panel_topic1.MouseUp, lbl_panel_topic2.MouseUp
+    Private Sub lbl_panel_topic2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_panel_topic1.MouseUp, lbl_panel_topic2.MouseUp, lbl_panel_topic3.MouseUp
         drag = False
     End Sub
 #End Region
@@ -301,10 +312,12 @@ Partial Public Class frmProductTransferRec
                             lbl_add_name_exists.Text = "-"
                             lbl_warning_topic.Visible = False
                             BaddProduct.Enabled = True
+                            blink_name_exists(False)
                         Else
                             lbl_add_name_exists.Text = name_db.ToString
                             lbl_warning_topic.Visible = True
                             BaddProduct.Enabled = False
+                            blink_name_exists(True)
                         End If
                         ' A code of the automatic length gets a new automatic code in add_product.
                         lbl_warning_autocode.Visible = (code.Length = len_id_code)
@@ -322,12 +335,13 @@ Partial Public Class frmProductTransferRec
             Next
             If found = False Then
                 PaddProduct.Visible = False
+                blink_name_exists(False)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If PaddProduct.Visible = True Then
             ' line1's colour decides the phase, so all five controls switch together on each tick.
             ' Any starting colour other than Silver makes the first tick set Silver. Nothing
@@ -348,7 +362,7 @@ Partial Public Class frmProductTransferRec
         End If
     End Sub
 
-    Private Sub PtransferData_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PtransferData_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PtransferData.EnabledChanged, lbl_trans_status.TextChanged
         ' The colour changes only while the label is enabled. Text that matches none of the three
         ' transfer_status entries keeps its current ForeColor.
         If lbl_trans_status.Enabled = True Then
@@ -362,9 +376,216 @@ Partial Public Class frmProductTransferRec
         End If
     End Sub
 
-    Private Sub BclosePqty_lot_branch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BclosePqty_lot_branch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclosePqty_lot_branch.Click
         Pqty_lot_branch.Visible = False
     End Sub
+    Private Sub frmProductTransferRec_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then .Close()
+                .ConnectionString = strconn
+                .Open()
+            End With
+        Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The bracket from the code to the name already in the system blinks (Timer1) while that
+    ''' warning shows.
+    ''' </summary>
+    Private Sub blink_name_exists(ByVal show As Boolean)
+        Label1.Visible = show
+        Label2.Visible = show
+        line1.Visible = show
+        line2.Visible = show
+        line3.Visible = show
+        Timer1.Enabled = show
+    End Sub
+
+    Private Sub BclosePaddProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclosePaddProduct.Click
+        PaddProduct.Visible = False
+    End Sub
+
+    Private Sub BclosePaddType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BclosePaddType.Click
+        PaddType.Visible = False
+    End Sub
+
+    ''' <summary>The flat buttons turn grey while they are off.</summary>
+    Private Sub BsaveReceive_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BsaveReceive.EnabledChanged, BaddProduct.EnabledChanged
+        If CType(sender, Button).Enabled = True Then
+            CType(sender, Button).BackColor = Color.FromArgb(0, 90, 160)
+        Else
+            CType(sender, Button).BackColor = Color.Silver
+        End If
+    End Sub
+
+    ''' <summary>The green strips of the sender and serial panels turn grey while they are off.</summary>
+    Private Sub Label4_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.EnabledChanged, Label23.EnabledChanged, Label24.EnabledChanged
+        If CType(sender, Label).Enabled = True Then
+            CType(sender, Label).BackColor = Color.FromArgb(52, 139, 81)
+        Else
+            CType(sender, Label).BackColor = Color.FromArgb(140, 140, 140)
+        End If
+    End Sub
+
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
+    End Sub
+
+    Private Sub dgvProductBranch_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvProductBranch.CellContentClick
+        If e.RowIndex = -1 Then Exit Sub
+        ' Before the goods are received, the delete button takes the line and its serial numbers
+        ' off the transfer.
+        If e.ColumnIndex = dgvProductBranch.Columns("p_delete").Index And BsaveReceive.Enabled = True Then
+            Dim idx As String = "" & dgvProductBranch.Rows(e.RowIndex).Cells("p_idx").Value
+            For i As Integer = dgvSNbranch.RowCount - 1 To 0 Step -1
+                If "" & dgvSNbranch.Rows(i).Cells("Cidx_branch").Value = idx Then dgvSNbranch.Rows.RemoveAt(i)
+            Next
+            dgvProductBranch.Rows.RemoveAt(e.RowIndex)
+        End If
+    End Sub
+
+    Private Sub dgvProductBranch_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvProductBranch.CellDoubleClick
+        If e.RowIndex = -1 Then Exit Sub
+        ' Shows only the serial numbers of the line; Bclose_Psn_branch shows them all again.
+        Dim idx As String = "" & dgvProductBranch.Rows(e.RowIndex).Cells("p_idx").Value
+        dgvSNbranch.CurrentCell = Nothing
+        For Each row As DataGridViewRow In dgvSNbranch.Rows
+            row.Visible = ("" & row.Cells("Cidx_branch").Value = idx)
+        Next
+        Bclose_Psn_branch.Visible = True
+    End Sub
+
+    Private Sub Bclose_Psn_branch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bclose_Psn_branch.Click
+        For Each row As DataGridViewRow In dgvSNbranch.Rows
+            row.Visible = True
+        Next
+        Bclose_Psn_branch.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Marks p_compare_type_id "1" where the line's type is in producttype, otherwise "0", and
+    ''' lists the missing types in PaddType. True when every type is here.
+    ''' </summary>
+    Function compare_type_id() As Boolean
+        PaddTypeList.Controls.Clear()
+        For i As Integer = 0 To dgvProductBranch.RowCount - 1
+            Dim row As DataGridViewRow = dgvProductBranch.Rows(i)
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select COUNT(*) From producttype where type_id=@type_id"
+                .Parameters.AddWithValue("@type_id", ("" & row.Cells("p_type_id").Value).Trim)
+                row.Cells("p_compare_type_id").Value = IIf(CInt(.ExecuteScalar) > 0, "1", "0")
+            End With
+            If row.Cells("p_compare_type_id").Value = "0" Then
+                Dim lbl As New Label
+                lbl.AutoSize = True
+                lbl.Location = New Point(18, 8 + PaddTypeList.Controls.Count * 22)
+                lbl.Text = row.Cells("p_type_id").Value & " : " & row.Cells("p_type_name").Value
+                PaddTypeList.Controls.Add(lbl)
+            End If
+        Next
+        PaddType.Visible = (PaddTypeList.Controls.Count > 0)
+        Return PaddTypeList.Controls.Count = 0
+    End Function
+
+    ''' <summary>
+    ''' Takes the transferred lines into stock: each line becomes a new lot of its product in
+    ''' stocklog (quantity in and balance p_qty, cost p_cost) and its serial numbers (the dgvSNbranch
+    ''' rows of its p_idx) go into productsn. Refused while a line's type (PaddType) or product
+    ''' (PaddProduct) is not here, or while the sender's lot holds less than the line's quantity
+    ''' (p_lot: what is left in the sender's lot p_lotid; Pqty_lot_branch).
+    ''' </summary>
+    Private Sub BsaveReceive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BsaveReceive.Click
+        If dgvProductBranch.RowCount < 1 Then Exit Sub
+        Try
+            If compare_type_id() = False Then
+                MsgBox("มีประเภทสินค้าที่ยังไม่มีในระบบ กรุณาเพิ่มประเภทสินค้าก่อนรับสินค้า", MsgBoxStyle.Exclamation, msgbox_warning)
+                Exit Sub
+            End If
+            compare_product_name()
+            If PaddProduct.Visible = True Then
+                MsgBox("มีสินค้าที่ยังไม่มีในระบบ กรุณาบันทึกชื่อสินค้าก่อนรับสินค้า", MsgBoxStyle.Exclamation, msgbox_warning)
+                Exit Sub
+            End If
+            For Each row As DataGridViewRow In dgvProductBranch.Rows
+                If CDbl(CommaCut("" & row.Cells("p_qty").Value)) > CDbl(CommaCut("" & row.Cells("p_lot").Value)) Then
+                    dgvProductBranch.CurrentCell = row.Cells("p_code")
+                    Pqty_lot_branch.Visible = True
+                    Pqty_lot_branch.BringToFront()
+                    Exit Sub
+                End If
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Exit Sub
+        End Try
+        If MsgBox("ต้องการรับสินค้าเข้าสต๊อก " & dgvProductBranch.RowCount & " รายการ ใช่หรือไม่?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, msgbox_confirm) = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        Try
+            Tr = Conn.BeginTransaction
+            With Cmd
+                .CommandType = CommandType.Text
+                .Connection = Conn
+                .Transaction = Tr
+                For Each row As DataGridViewRow In dgvProductBranch.Rows
+                    Dim code As String = ("" & row.Cells("p_code").Value).Trim
+                    .Parameters.Clear()
+                    .CommandText = "SELECT MAX(Plot_id) FROM stocklog where Pcode=@Pcode"
+                    .Parameters.AddWithValue("@Pcode", code)
+                    Dim max_lot As Object = .ExecuteScalar
+                    Dim lot_no As Double = 1
+                    If Not IsDBNull(max_lot) AndAlso max_lot IsNot Nothing Then lot_no = CDbl(max_lot) + 1
+                    .CommandText = "insert into stocklog(Pcode,Plot_id,Pqty_in,Pcost,Pqty_balance,Paddby,Pdate,Ptime,Pstatus) " &
+                                   "Values(@Pcode,@Plot_id,@Pqty_in,@Pcost,@Pqty_balance,@Paddby,@Pdate,@Ptime,'0')"
+                    .Parameters.AddWithValue("@Plot_id", lot_no.ToString("00000"))
+                    .Parameters.AddWithValue("@Pqty_in", CommaCut("" & row.Cells("p_qty").Value))
+                    .Parameters.AddWithValue("@Pcost", CommaCut("" & row.Cells("p_cost").Value))
+                    .Parameters.AddWithValue("@Pqty_balance", CommaCut("" & row.Cells("p_qty").Value))
+                    .Parameters.AddWithValue("@Paddby", login_name)
+                    .Parameters.AddWithValue("@Pdate", Now.Date.ToString("yyyy-MM-dd", dten))
+                    .Parameters.AddWithValue("@Ptime", Now.ToShortTimeString)
+                    .ExecuteNonQuery()
+                    For Each sn As DataGridViewRow In dgvSNbranch.Rows
+                        If "" & sn.Cells("Cidx_branch").Value <> "" & row.Cells("p_idx").Value Then Continue For
+                        ' A serial that is already here under this code is marked, not added twice.
+                        .Parameters.Clear()
+                        .CommandText = "Select COUNT(*) From productsn where Pcode=@Pcode and Psn=@Psn"
+                        .Parameters.AddWithValue("@Pcode", code)
+                        .Parameters.AddWithValue("@Psn", ("" & sn.Cells("Csn_branch").Value).Trim)
+                        If CInt(.ExecuteScalar) > 0 Then
+                            sn.Cells("p_compare_code_sn").Value = "1"
+                            lbl_serial_already.Visible = True
+                        Else
+                            .CommandText = "insert into productsn(Pcode,Psn) Values(@Pcode,@Psn)"
+                            .ExecuteNonQuery()
+                        End If
+                    Next
+                Next
+                Tr.Commit()
+                .Transaction = Nothing
+            End With
+        Catch ex As Exception
+            Try
+                Tr.Rollback()
+            Catch ex2 As Exception
+            End Try
+            Cmd.Transaction = Nothing
+            MsgBox("รับสินค้าเข้าสต๊อกผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Exit Sub
+        End Try
+        lbl_trans_status.Text = transfer_status(1)
+        lbl_trans_user_receive.Text = login_name
+        lbl_trans_date_receive.Text = Now.ToString(format_dateDMY, dten)
+        BsaveReceive.Enabled = False
+        Breject.Enabled = False
+        MsgBox("รับสินค้าเข้าสต๊อกเสร็จสมบูรณ์", MsgBoxStyle.Information, msgbox_info)
+    End Sub
+
     Private Sub dgvSNbranch_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSNbranch.CellContentClick
     End Sub
 
