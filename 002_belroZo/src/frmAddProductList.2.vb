@@ -5,11 +5,12 @@ Partial Public Class frmAddProductList
 
     Dim Conn As New MySqlConnection
     Dim Cmd As New MySqlCommand
-    Dim AutoProCodeText As String
-    Dim code_dup As Color
-    Dim code_dup_select_back As Color
-    Dim name_dup As Color
-    Dim name_dup_select_back As Color
+    ''' <summary>What a code cell holds while Bsave is to give the row the next automatic code.</summary>
+    Dim AutoProCodeText As String = "รหัสอัตโนมัติ"
+    Dim code_dup As Color = Color.FromArgb(255, 200, 200)
+    Dim code_dup_select_back As Color = Color.FromArgb(240, 150, 150)
+    Dim name_dup As Color = Color.FromArgb(255, 230, 160)
+    Dim name_dup_select_back As Color = Color.FromArgb(240, 200, 110)
     ''' <summary>
     ''' Read through its Pcode and Pname1 columns to mark grid codes and names that already exist as
     ''' products.
@@ -47,7 +48,7 @@ Partial Public Class frmAddProductList
     Friend WithEvents Cwarn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Cdelete As System.Windows.Forms.DataGridViewButtonColumn
 
-    Private Sub dgvData_CellMouseMove(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub dgvData_CellMouseMove(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvData.CellMouseMove
         ' A row index of -1 means the column header row, which gets no hand cursor.
         If e.RowIndex = -1 Then Exit Sub
         Try
@@ -57,7 +58,7 @@ Partial Public Class frmAddProductList
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub dgvData_CellPainting(sender As Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs)
+    Private Sub dgvData_CellPainting(sender As Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgvData.CellPainting
         Try
             ' Row header cells come with ColumnIndex -1, and Columns(-1) throws. The empty Catch
             ' below swallows that exception.
@@ -80,7 +81,7 @@ Partial Public Class frmAddProductList
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub dgvData_CellValueChanged(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvData_CellValueChanged(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellValueChanged
         If dgvData.RowCount < 1 Then Exit Sub
         Try
             If e.ColumnIndex = dgvData.Columns("Cqty").Index Then

@@ -11,7 +11,7 @@ Partial Public Class frmAddProductList
     Friend WithEvents Tsearch_unit As System.Windows.Forms.TextBox
     Friend WithEvents LsaveInfo As System.Windows.Forms.Label
 
-    Private Sub Bsave_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Bsave_Click(sender As System.Object, e As System.EventArgs) Handles Bsave.Click
         ' With an empty grid, zero counts are shown and the checks below are not run.
         If dgvData.RowCount < 1 Then
             LsaveInfo.Text = "รายการทั้งหมด : 0      รายการที่พร้อม : 0"
@@ -253,12 +253,12 @@ Partial Public Class frmAddProductList
 
     End Sub
 
-    Private Sub dgvData_RowStateChanged(sender As Object, e As System.Windows.Forms.DataGridViewRowStateChangedEventArgs)
+    Private Sub dgvData_RowStateChanged(sender As Object, e As System.Windows.Forms.DataGridViewRowStateChangedEventArgs) Handles dgvData.RowStateChanged
         ' Any row state change hides the save summary so it never describes a changed grid.
         LsaveInfo.Visible = False
     End Sub
 
-    Private Sub dgvData_EditingControlShowing(sender As System.Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub dgvData_EditingControlShowing(sender As System.Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgvData.EditingControlShowing
         If dgvData.RowCount < 1 Then Return
         Try
             Dim columnIndex As Integer = dgvData.CurrentCell.ColumnIndex
@@ -310,7 +310,7 @@ Partial Public Class frmAddProductList
         e.Handled = False
     End Sub
 
-    Private Sub dgvData_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgvData_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgvData.KeyDown
         Try
             With dgvData
                 If .RowCount < 1 Then Return
@@ -380,7 +380,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub dgvData_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub dgvData_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgvData.SelectionChanged
         If dgvData.RowCount < 1 Then Return
         Try
             Lcurrentcell.Text = dgvData.CurrentCell.ToString
@@ -421,7 +421,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub dgvData_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgvData_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles dgvData.MouseClick
         Try
             ' A click on an empty area of the grid closes the unit panel.
             If dgvData.HitTest(e.X, e.Y).Type = System.Windows.Forms.DataGridViewHitTestType.None Then
@@ -432,7 +432,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub LinksetAutoCode_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinksetAutoCode_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinksetAutoCode.LinkClicked
         Try
             For i As Integer = 0 To dgvData.RowCount - 1
                 If dgvData.Rows(i).Cells("Ccode").Selected Then

@@ -4,7 +4,7 @@ Partial Public Class frmAddProductList
     Friend WithEvents dgvList_type As System.Windows.Forms.DataGridView
     Friend WithEvents dgvUnitView As System.Windows.Forms.DataGridView
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' Clearing first keeps repeated clicks from stacking copies; duplicate codes are still
         ' allowed because rows are not keyed.
@@ -21,7 +21,7 @@ Partial Public Class frmAddProductList
 
     End Sub
 
-    Private Sub dgvUnitView_CellMouseMove(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub dgvUnitView_CellMouseMove(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvUnitView.CellMouseMove
         Try
             If e.ColumnIndex = 0 Or e.ColumnIndex = 1 Or e.ColumnIndex = 2 Or e.ColumnIndex = 3 Or e.ColumnIndex = 4 Or e.ColumnIndex = 5 Then
 
@@ -39,7 +39,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub dgvUnitView_CellMouseLeave(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgvUnitView_CellMouseLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dgvUnitView.CellMouseLeave
         Try
             If e.ColumnIndex = 0 Or e.ColumnIndex = 1 Or e.ColumnIndex = 2 Or e.ColumnIndex = 3 Or e.ColumnIndex = 4 Or e.ColumnIndex = 5 Then
 
@@ -56,7 +56,7 @@ Partial Public Class frmAddProductList
 
     End Sub
 
-    Private Sub PanelUnitView_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub PanelUnitView_Paint(sender As Object, e As PaintEventArgs) Handles PanelUnitView.Paint
         '//BorderRadius panel
         BorderRadius(sender)
 
@@ -91,7 +91,7 @@ Partial Public Class frmAddProductList
 
     End Sub
 
-    Private Sub dgvList_type_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub dgvList_type_MouseMove(sender As Object, e As MouseEventArgs) Handles dgvList_type.MouseMove
         Try
             ' Cursor.Position is in screen coordinates and must be converted before the hit test.
             Dim cp As Point = dgvList_type.PointToClient(Cursor.Position)

@@ -6,7 +6,7 @@ Imports System.Text.RegularExpressions
 Partial Public Class frmAddProductList
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmAddProductList_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmAddProductList_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         With Me
             ' F1 without Ctrl adds a row.
             If e.Control = False And e.KeyCode = Keys.F1 Then
@@ -23,7 +23,7 @@ Partial Public Class frmAddProductList
         End With
     End Sub
 
-    Private Sub frmAddProductList_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmAddProductList_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             With Conn
                 ' ConnectionString cannot be changed while the connection is open, so it is closed
@@ -101,7 +101,7 @@ Partial Public Class frmAddProductList
         Next
     End Sub
 
-    Private Sub Tsearch_unit_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Tsearch_unit_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Tsearch_unit.KeyDown
         Try
             With Tsearch_unit
                 If e.KeyCode = Keys.Down Then
@@ -123,7 +123,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub Tsearch_unit_PreviewKeyDown(sender As Object, e As System.Windows.Forms.PreviewKeyDownEventArgs)
+    Private Sub Tsearch_unit_PreviewKeyDown(sender As Object, e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Tsearch_unit.PreviewKeyDown
         With Tsearch_unit
             If e.KeyCode = Keys.Tab Then
                 If Tsearch_unit.Text.Trim = "" Then
@@ -172,7 +172,7 @@ Partial Public Class frmAddProductList
             Return True
         End If
     End Function
-    Private Sub Tsearch_unit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tsearch_unit_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tsearch_unit.KeyPress
         ' Only code 39, the single quote, is swallowed. Every other key passes through.
         e.Handled = Check_lock_single_quote(Asc(e.KeyChar))
         '
@@ -186,11 +186,11 @@ Partial Public Class frmAddProductList
             End If
         End If
     End Sub
-    Private Sub Tsearch_unit_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub Tsearch_unit_TextChanged(sender As Object, e As System.EventArgs) Handles Tsearch_unit.TextChanged
         unit_view_to_dt(Tsearch_unit.Text.ToString)
     End Sub
 
-    Private Sub dgvUnitView_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvUnitView_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvUnitView.CellClick
         Try
             ' Cells past the last match stay Nothing, so clicks on them are ignored.
             If dgvUnitView.CurrentRow.Cells(e.ColumnIndex).Value Is Nothing Then Exit Sub
@@ -202,7 +202,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub dgvUnitView_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub dgvUnitView_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgvUnitView.KeyDown
         Try
             With dgvUnitView
                 If e.KeyCode = Keys.Up Then
@@ -301,7 +301,7 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub BpinType_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BpinType_Click(sender As System.Object, e As System.EventArgs) Handles BpinType.Click
         ' Unpinning also slides the panel. Pinning leaves the layout as it is.
         If PinPanelType = True Then
             PinPanelType = False
@@ -337,24 +337,24 @@ Partial Public Class frmAddProductList
         End If
     End Sub
 
-    Private Sub Tsearch_type_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub Tsearch_type_GotFocus(sender As Object, e As System.EventArgs) Handles Tsearch_type.GotFocus
         ' The grey prompt text stands in for an empty box and is cleared on focus.
         If Tsearch_type.Text.Trim = "ค้นหาประเภทสินค้า" Then
             Tsearch_type.Clear()
             Tsearch_type.ForeColor = Color.FromArgb(64, 64, 64)
         End If
     End Sub
-    Private Sub Tsearch_type_LostFocus(sender As Object, e As System.EventArgs)
+    Private Sub Tsearch_type_LostFocus(sender As Object, e As System.EventArgs) Handles Tsearch_type.LostFocus
         If Tsearch_type.Text.Trim = "" Then
             Tsearch_type.Text = "ค้นหาประเภทสินค้า"
             Tsearch_type.ForeColor = Color.DarkGray
         End If
     End Sub
-    Private Sub Tsearch_type_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Tsearch_type_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Tsearch_type.KeyUp
         ' Clearing the box refreshes the list right away. Any other search waits for Enter.
         If Tsearch_type.Text.Trim.Length = 0 Then show_type()
     End Sub
-    Private Sub Tsearch_type_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tsearch_type_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Tsearch_type.KeyPress
         If e.KeyChar = Chr(13) Then
             show_type()
         End If
@@ -415,7 +415,7 @@ Partial Public Class frmAddProductList
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
-    Private Sub dgvList_type_CellDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvList_type_CellDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvList_type.CellDoubleClick
         Try
             If dgvList_type.RowCount > 0 Then
                 For i = 0 To dgvData.RowCount - 1
@@ -435,7 +435,7 @@ Partial Public Class frmAddProductList
     ''' The 18 values fill columns by index, and the last one lands in Ctype_name because that
     ''' column was added in code after the designer columns.
     ''' </summary>
-    Private Sub Badd_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Badd_Click(sender As System.Object, e As System.EventArgs) Handles Badd.Click
         Try
             If add_copy = False Then ' add
                 dgvData.Rows.Add(False, False, "", "", "", "", "0", "", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00", "0", "0", "", "เลือก")
@@ -460,7 +460,7 @@ Partial Public Class frmAddProductList
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub dgvData_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvData_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellClick
         If e.RowIndex = -1 Then Exit Sub
         '
         Try
@@ -507,23 +507,23 @@ Partial Public Class frmAddProductList
         End Try
     End Sub
 
-    Private Sub Bclear_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Bclear_Click(sender As System.Object, e As System.EventArgs) Handles Bclear.Click
         dgvData.Rows.Clear()
     End Sub
 
-    Private Sub dgvData_RowsRemoved(sender As Object, e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs)
+    Private Sub dgvData_RowsRemoved(sender As Object, e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles dgvData.RowsRemoved
         ' Removing a row also closes the unit list, which could otherwise still point at the
         ' deleted row.
         dgvData.Cursor = Cursors.Default
         PanelUnitView.Visible = False
     End Sub
-    Private Sub dgvData_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvData_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellContentClick
         If e.RowIndex = -1 Then Exit Sub
         If e.ColumnIndex = dgvData.Columns("Ctype_name").Index Then
             play_panel_slide()
         End If
     End Sub
-    Private Sub dgvData_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvData_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellEndEdit
         Try
             If e.ColumnIndex = dgvData.Columns("Ccode").Index Then
                 If dgvData.CurrentRow.Cells("Ccode").Value Is Nothing Then dgvData.CurrentRow.Cells("Ccode").Value = ""
@@ -544,7 +544,7 @@ Partial Public Class frmAddProductList
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
-    Private Sub dgvData_CellMouseDown(sender As System.Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub dgvData_CellMouseDown(sender As System.Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvData.CellMouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
                 If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
@@ -554,7 +554,7 @@ Partial Public Class frmAddProductList
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub cmsAutoProCode_Opening(sender As System.Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub cmsAutoProCode_Opening(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles cmsAutoProCode.Opening
         ' The check mark shows whether the current row holds the automatic code placeholder.
         If dgvData.CurrentRow.Cells("Ccode").Value.ToString.Trim = AutoProCodeText Then
             cmsSetAutoProCode.Checked = True
@@ -562,7 +562,7 @@ Partial Public Class frmAddProductList
             cmsSetAutoProCode.Checked = False
         End If
     End Sub
-    Private Sub cmsSetAutoProCode_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmsSetAutoProCode_Click(sender As System.Object, e As System.EventArgs) Handles cmsSetAutoProCode.Click
         Try
             ' When checked, the code is cleared and opened for manual entry. Otherwise the row
             ' gets the automatic placeholder, made read-only and shown in italics.
@@ -580,7 +580,7 @@ Partial Public Class frmAddProductList
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
-    Private Sub dgvData_CellMouseLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvData_CellMouseLeave(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellMouseLeave
         Try
             If e.ColumnIndex = dgvData.Columns("Cdup").Index Or _
                 e.ColumnIndex = dgvData.Columns("Cdelete").Index Or _
