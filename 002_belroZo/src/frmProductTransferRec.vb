@@ -431,6 +431,7 @@ Partial Public Class frmProductTransferRec
     End Sub
 
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
+        ' The sender's label has nothing to do on a click, like the serial grid's handlers below.
     End Sub
 
     Private Sub dgvProductBranch_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvProductBranch.CellContentClick
