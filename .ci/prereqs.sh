@@ -4,5 +4,5 @@ set -euo pipefail
 export DEBIAN_FRONTEND=noninteractive
 apt-get update -qq
 apt-get install -y -qq mono-devel libmono-system-windows-forms4.0-cil libgdiplus \
-  libmono-system-windows-forms-datavisualization4.0a-cil xvfb xauth fonts-thai-tlwg \
+  xvfb xauth fonts-thai-tlwg \
   mariadb-server socat cups printer-driver-cups-pdf >/dev/null
