@@ -353,9 +353,12 @@ CREATE TABLE IF NOT EXISTS remarkqu (
 -- Quotation lines (frmQU), laid out like orderlist with the header repeated on each line.
 -- qid = Bill_QU + yyMM- + six digits; qid and qdate as DSSALE dtDataQU names them; the rest
 -- from frmQU's fields and DSSALE dtQu (Ccontact, Cterm, Cdateterm, Ccondition, ...).
--- Lines come back in the order they were inserted.
+-- qseq is the line's place on the quotation (frmQU Cseq: lines can be moved up and down); qname
+-- is the line's text as quoted: the product's name, or the free text of a detail line, which has
+-- an empty Pcode and no quantity or price.
 CREATE TABLE IF NOT EXISTS quotation (
   qid         VARCHAR(20)  NOT NULL,
+  qseq        INT          NOT NULL DEFAULT 0,
   qdate       DATE         NULL,
   cus_id      VARCHAR(20)  NOT NULL DEFAULT '',
   qcontact    VARCHAR(255) NOT NULL DEFAULT '',
@@ -365,6 +368,7 @@ CREATE TABLE IF NOT EXISTS quotation (
   qsale_name  VARCHAR(255) NOT NULL DEFAULT '',
   qstatus     VARCHAR(50)  NOT NULL DEFAULT '',
   Pcode       VARCHAR(50)  NOT NULL DEFAULT '',
+  qname       VARCHAR(255) NOT NULL DEFAULT '',
   qqty        DOUBLE       NOT NULL DEFAULT 0,
   qunit       VARCHAR(50)  NOT NULL DEFAULT '',
   qprice      DOUBLE       NOT NULL DEFAULT 0,

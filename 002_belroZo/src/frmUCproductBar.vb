@@ -97,6 +97,12 @@ Public Class frmUCproductBar
 
     Private Sub dgvData_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
+        If Pro_to_QU Then
+            Dim qu As frmQU = TryCast(Me.FindForm, frmQU)
+            If qu Is Nothing Then qu = frmQU
+            qu.product_to_QU(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
+            Exit Sub
+        End If
         If Pro_to_StockIn = False Then Exit Sub
         Dim host As frmStockIn = TryCast(Me.FindForm, frmStockIn)
         If host Is Nothing Then host = frmStockIn
