@@ -236,32 +236,47 @@ Partial Public Class frmQU
     Private Sub Bdel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bdel.Click
         If Tid.Text = "" Then Exit Sub
         If MsgBox("ต้องการลบใบเสนอราคาเลขที่ " & Tid.Text & " ใช่หรือไม่?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, msgbox_confirm) = MsgBoxResult.No Then Exit Sub
-        Try
-            Tr = Conn.BeginTransaction
-            With Cmd
-                .CommandType = CommandType.Text
-                .Connection = Conn
-                .Transaction = Tr
-                .Parameters.Clear()
-                .Parameters.AddWithValue("@qid", Tid.Text)
-                .CommandText = "DELETE FROM quotation WHERE qid=@qid"
-                .ExecuteNonQuery()
-                .CommandText = "DELETE FROM remarkqu WHERE qid=@qid"
-                .ExecuteNonQuery()
-            End With
-            Tr.Commit()
-            Cmd.Transaction = Nothing
+        If in_transaction(Sub() delete_rows(Tid.Text)) Then
             clear_form()
             standby()
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, msgbox_info)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs work on Cmd in one transaction: committed when it ends, rolled back (and the error
+    ''' shown) when it fails. True when committed.
+    ''' </summary>
+    Private Function in_transaction(ByVal work As Action) As Boolean
+        Try
+            Tr = Conn.BeginTransaction
+            Cmd.Connection = Conn
+            Cmd.Transaction = Tr
+            work()
+            Tr.Commit()
+            Return True
         Catch ex As Exception
             Try
                 Tr.Rollback()
             Catch ex2 As Exception
             End Try
-            Cmd.Transaction = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Return False
+        Finally
+            Cmd.Transaction = Nothing
         End Try
+    End Function
+
+    Private Sub delete_rows(ByVal qu_id As String)
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Parameters.AddWithValue("@qid", qu_id)
+            .CommandText = "DELETE FROM quotation WHERE qid=@qid"
+            .ExecuteNonQuery()
+            .CommandText = "DELETE FROM remarkqu WHERE qid=@qid"
+            .ExecuteNonQuery()
+        End With
     End Sub
 
     ''' <summary>
@@ -280,70 +295,54 @@ Partial Public Class frmQU
         dgvSale.EndEdit()
         run_item()
         cal_price()
-        Try
-            Tr = Conn.BeginTransaction
-            With Cmd
-                .CommandType = CommandType.Text
-                .Connection = Conn
-                .Transaction = Tr
-                If edit_mode Then
-                    .Parameters.Clear()
-                    .Parameters.AddWithValue("@qid", Tid.Text)
-                    .CommandText = "DELETE FROM quotation WHERE qid=@qid"
-                    .ExecuteNonQuery()
-                    .CommandText = "DELETE FROM remarkqu WHERE qid=@qid"
-                    .ExecuteNonQuery()
-                End If
-                .CommandText = "INSERT INTO quotation (qid, qseq, qdate, cus_id, qcontact, qterm, qdateterm, qcondition, qsale_name, qstatus, Pcode, qname, qqty, qunit, qprice, qdiscount, qdis_rate, qdis_type, qdis, qvattype, qvat) " &
-                               "VALUES (@qid, @qseq, @qdate, @cus_id, @qcontact, @qterm, @qdateterm, @qcondition, @qsale_name, @qstatus, @Pcode, @qname, @qqty, @qunit, @qprice, @qdiscount, @qdis_rate, @qdis_type, @qdis, @qvattype, @qvat)"
-                For r As Integer = 0 To dgvSale.RowCount - 1
-                    With dgvSale.Rows(r)
-                        Cmd.Parameters.Clear()
-                        Cmd.Parameters.AddWithValue("@qid", Tid.Text)
-                        Cmd.Parameters.AddWithValue("@qseq", r + 1)
-                        Cmd.Parameters.AddWithValue("@qdate", dtpdate.Value.Date)
-                        Cmd.Parameters.AddWithValue("@cus_id", Tcus_id.Text)
-                        Cmd.Parameters.AddWithValue("@qcontact", Tcus_contact.Text)
-                        Cmd.Parameters.AddWithValue("@qterm", CInt(Val(Tterm.Text)))
-                        Cmd.Parameters.AddWithValue("@qdateterm", dtpterm.Value.Date)
-                        Cmd.Parameters.AddWithValue("@qcondition", Tcondition.Text)
-                        Cmd.Parameters.AddWithValue("@qsale_name", Tsale_name.Text)
-                        Cmd.Parameters.AddWithValue("@qstatus", Tstatus.Text)
-                        Cmd.Parameters.AddWithValue("@Pcode", Convert.ToString(.Cells("Ccode").Value))
-                        Cmd.Parameters.AddWithValue("@qname", Convert.ToString(.Cells("Cname").Value))
-                        Cmd.Parameters.AddWithValue("@qqty", num_value(.Cells("Cqty").Value))
-                        Cmd.Parameters.AddWithValue("@qunit", Convert.ToString(.Cells("Cunit").Value))
-                        Cmd.Parameters.AddWithValue("@qprice", num_value(.Cells("Cprice").Value))
-                        Cmd.Parameters.AddWithValue("@qdiscount", num_value(.Cells("Cdiscount").Value))
-                        Cmd.Parameters.AddWithValue("@qdis_rate", num_value(CommaCut(Tdis_rate.Text)))
-                        Cmd.Parameters.AddWithValue("@qdis_type", dis_type.Text)
-                        Cmd.Parameters.AddWithValue("@qdis", num_value(CommaCut(Tdis.Text)))
-                        Cmd.Parameters.AddWithValue("@qvattype", If(RvatIn.Checked, 0, 1))
-                        Cmd.Parameters.AddWithValue("@qvat", num_value(CommaCut(Tvat_rate.Text)))
-                        Cmd.ExecuteNonQuery()
-                    End With
-                Next
-                .Parameters.Clear()
-                .CommandText = "INSERT INTO remarkqu (qid, re_row1, re_row2, re_row3) VALUES (@qid, @re_row1, @re_row2, @re_row3)"
-                .Parameters.AddWithValue("@qid", Tid.Text)
-                .Parameters.AddWithValue("@re_row1", Tre1.Text)
-                .Parameters.AddWithValue("@re_row2", Tre2.Text)
-                .Parameters.AddWithValue("@re_row3", Tre3.Text)
-                .ExecuteNonQuery()
-            End With
-            Tr.Commit()
-            Cmd.Transaction = Nothing
+        If in_transaction(AddressOf save_rows) Then
             edit_mode = False
             standby()
             MsgBox("บันทึกใบเสนอราคาเลขที่ " & Tid.Text & " เรียบร้อยแล้ว", MsgBoxStyle.Information, msgbox_info)
-        Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
-            Cmd.Transaction = Nothing
-            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
-        End Try
+        End If
+    End Sub
+
+    Private Sub save_rows()
+        If edit_mode Then delete_rows(Tid.Text)
+        With Cmd
+            .CommandType = CommandType.Text
+            .CommandText = "INSERT INTO quotation (qid, qseq, qdate, cus_id, qcontact, qterm, qdateterm, qcondition, qsale_name, qstatus, Pcode, qname, qqty, qunit, qprice, qdiscount, qdis_rate, qdis_type, qdis, qvattype, qvat) " &
+                           "VALUES (@qid, @qseq, @qdate, @cus_id, @qcontact, @qterm, @qdateterm, @qcondition, @qsale_name, @qstatus, @Pcode, @qname, @qqty, @qunit, @qprice, @qdiscount, @qdis_rate, @qdis_type, @qdis, @qvattype, @qvat)"
+            For r As Integer = 0 To dgvSale.RowCount - 1
+                With dgvSale.Rows(r)
+                    Cmd.Parameters.Clear()
+                    Cmd.Parameters.AddWithValue("@qid", Tid.Text)
+                    Cmd.Parameters.AddWithValue("@qseq", r + 1)
+                    Cmd.Parameters.AddWithValue("@qdate", dtpdate.Value.Date)
+                    Cmd.Parameters.AddWithValue("@cus_id", Tcus_id.Text)
+                    Cmd.Parameters.AddWithValue("@qcontact", Tcus_contact.Text)
+                    Cmd.Parameters.AddWithValue("@qterm", CInt(Val(Tterm.Text)))
+                    Cmd.Parameters.AddWithValue("@qdateterm", dtpterm.Value.Date)
+                    Cmd.Parameters.AddWithValue("@qcondition", Tcondition.Text)
+                    Cmd.Parameters.AddWithValue("@qsale_name", Tsale_name.Text)
+                    Cmd.Parameters.AddWithValue("@qstatus", Tstatus.Text)
+                    Cmd.Parameters.AddWithValue("@Pcode", Convert.ToString(.Cells("Ccode").Value))
+                    Cmd.Parameters.AddWithValue("@qname", Convert.ToString(.Cells("Cname").Value))
+                    Cmd.Parameters.AddWithValue("@qqty", num_value(.Cells("Cqty").Value))
+                    Cmd.Parameters.AddWithValue("@qunit", Convert.ToString(.Cells("Cunit").Value))
+                    Cmd.Parameters.AddWithValue("@qprice", num_value(.Cells("Cprice").Value))
+                    Cmd.Parameters.AddWithValue("@qdiscount", num_value(.Cells("Cdiscount").Value))
+                    Cmd.Parameters.AddWithValue("@qdis_rate", num_value(CommaCut(Tdis_rate.Text)))
+                    Cmd.Parameters.AddWithValue("@qdis_type", dis_type.Text)
+                    Cmd.Parameters.AddWithValue("@qdis", num_value(CommaCut(Tdis.Text)))
+                    Cmd.Parameters.AddWithValue("@qvattype", If(RvatIn.Checked, 0, 1))
+                    Cmd.Parameters.AddWithValue("@qvat", num_value(CommaCut(Tvat_rate.Text)))
+                    Cmd.ExecuteNonQuery()
+                End With
+            Next
+            .Parameters.Clear()
+            .CommandText = "INSERT INTO remarkqu (qid, re_row1, re_row2, re_row3) VALUES (@qid, @re_row1, @re_row2, @re_row3)"
+            .Parameters.AddWithValue("@qid", Tid.Text)
+            .Parameters.AddWithValue("@re_row1", Tre1.Text)
+            .Parameters.AddWithValue("@re_row2", Tre2.Text)
+            .Parameters.AddWithValue("@re_row3", Tre3.Text)
+            .ExecuteNonQuery()
+        End With
     End Sub
 
     ''' <summary>
