@@ -211,6 +211,7 @@ CREATE TABLE IF NOT EXISTS productunit (
 CREATE TABLE IF NOT EXISTS salelist (
   Sid           VARCHAR(20)  NOT NULL,
   SIV           VARCHAR(20)  NOT NULL DEFAULT '',
+  STI           VARCHAR(20)  NOT NULL DEFAULT '',   -- tax invoice number: Bill_TI + yyMM- + six digits (frmSale TTI)
   Sdate         DATE         NULL,
   Stime         VARCHAR(20)  NOT NULL DEFAULT '',   -- (by analogy: stocklog.Ptime, frmSale Ttime)
   Sdue_date     DATE         NULL,

@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 Partial Public Class frmSale
     Inherits System.Windows.Forms.Form
 
-    Private Sub BSerial_input_Click(sender As Object, e As EventArgs)
+    Private Sub BSerial_input_Click(sender As Object, e As EventArgs) Handles BSerial_input.Click
         serial_input = InputBox("Serial Number / IMEI:", "กรุณาใส่ Serial Number ของสินค้า", "")
         serial_input = serial_input.Trim
         ' A cancelled InputBox returns "", so cancel and blank input both stop here.
@@ -69,7 +69,7 @@ Partial Public Class frmSale
     ''' Holds the current bill in the first free of five slots, then resets the screen to a cash
     ''' sale.
     ''' </summary>
-    Private Sub BbillBreak_Click(sender As Object, e As EventArgs)
+    Private Sub BbillBreak_Click(sender As Object, e As EventArgs) Handles BbillBreak.Click
         If dgvSale.RowCount < 1 Then
             MsgBox("ไม่มีรายการสินค้าสำหรับการพักบิล", MsgBoxStyle.Exclamation, msgbox_warning)
             Exit Sub
@@ -193,7 +193,7 @@ Partial Public Class frmSale
         End If
     End Sub
 
-    Private Sub BbillBreakList_Click(sender As Object, e As EventArgs)
+    Private Sub BbillBreakList_Click(sender As Object, e As EventArgs) Handles BbillBreakList.Click
         If Flag_BillBreak(0) = "0" And Flag_BillBreak(1) = "0" And Flag_BillBreak(2) = "0" And
             Flag_BillBreak(3) = "0" And Flag_BillBreak(4) = "0" Then
             MsgBox("ไม่มีรายการพักบิล", MsgBoxStyle.Exclamation, msgbox_warning)
@@ -340,7 +340,7 @@ Partial Public Class frmSale
         End Try
     End Sub
 
-    Private Sub LproductPrice_TextChanged(sender As Object, e As EventArgs)
+    Private Sub LproductPrice_TextChanged(sender As Object, e As EventArgs) Handles LproductPrice.TextChanged
         TimerCusDisplay.Enabled = False
         Try
             If SerialPortCusDisplay.IsOpen = False Then Exit Sub

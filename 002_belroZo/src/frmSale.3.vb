@@ -327,4 +327,273 @@ Partial Public Class frmSale
     End Sub
 #End Region
 
+#Region "Print"
+    ''' <summary>
+    ''' The document PrnDoc draws: 0 receipt, 1 delivery note, 2 tax invoice (also the slot of its
+    ''' printer settings), and the next line it draws.
+    ''' </summary>
+    Dim print_kind As Integer
+    Dim print_row As Integer
+
+    Function print_title(ByVal kind As Integer) As String
+        If kind = 1 Then Return "ใบส่งของ"
+        If kind = 2 Then Return Ctopic_bill_vat.Text
+        Return HeadBillReceipt
+    End Function
+
+    Function print_no(ByVal kind As Integer) As String
+        If kind = 1 Then Return TIV.Text
+        If kind = 2 Then Return TTI.Text
+        Return Tid.Text
+    End Function
+
+    ''' <summary>
+    ''' Writes a document number of the saved bill into salelist (col SIV or STI).
+    ''' </summary>
+    Function save_bill_no(ByVal col As String, ByVal bill_no As String) As Boolean
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "UPDATE salelist SET " & col & "=@bill_no WHERE Sid=@Sid"
+                .Parameters.AddWithValue("@bill_no", bill_no)
+                .Parameters.AddWithValue("@Sid", Tid.Text)
+                .ExecuteNonQuery()
+            End With
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Prints a document of the saved bill on the shop's printer settings of its kind (Printer_name,
+    ''' Paper_size, Copy_type, Print_preview): a slip (paper 4 = 58 mm, 5 = 80 mm) through the slip
+    ''' report, any other paper through PrnDoc. The delivery note takes its number (Bill_IV) the first
+    ''' time it is printed; the tax invoice needs its number from Lsave_vat.
+    ''' </summary>
+    Sub print_bill(ByVal kind As Integer)
+        If Bsave.Enabled Or Tid.Text = "" Or dgvSale.RowCount < 1 Then
+            MsgBox("ไม่มีบิลขายที่บันทึกแล้วสำหรับการพิมพ์", MsgBoxStyle.Exclamation, msgbox_warning)
+            Exit Sub
+        End If
+        If kind = 2 And TTI.Text = "" Then
+            MsgBox("กรุณาออกใบกำกับภาษีก่อนพิมพ์", MsgBoxStyle.Exclamation, msgbox_warning)
+            Exit Sub
+        End If
+        If kind = 1 And TIV.Text = "" Then
+            Dim iv_no As String = next_bill_no(Bill_IV, "SIV")
+            If iv_no = "" OrElse save_bill_no("SIV", iv_no) = False Then Exit Sub
+            TIV.Text = iv_no
+        End If
+        print_kind = kind
+        stringTOTAL = "(" & ThaiBaht(cell_num(Ttotal.Text)) & ")"
+        Dim copies As Integer = 1
+        If Copy_type(kind) = "1" Then copies = 2
+        Try
+            If Paper_size(kind) = "4" Or Paper_size(kind) = "5" Then
+                Dim crdreport As DSSALE = New DSSALE()
+                Dim qty_all As Double = 0
+                For r As Integer = 0 To dgvSale.RowCount - 1
+                    qty_all += cell_num(dgvSale.Rows(r).Cells("Cqty").Value)
+                Next
+                For r As Integer = 0 To dgvSale.RowCount - 1
+                    crdreport.dtSlip58.Rows.Add(MTname, MTaddress1, MTaddress2, "โทรศัพท์  " & MTtel, "เลขประจำตัวผู้เสียภาษี  " & MTvat_no, print_title(kind), Tcus_name.Text, print_no(kind),
+                                                dtpdate.Value.ToString("dd/MM/yyyy", dten) & "  " & Ttime.Text, dgvSale.Rows(r).Cells("Cname").Value.ToString,
+                                                cell_num(dgvSale.Rows(r).Cells("Cqty").Value).ToString("#,##0.##"), cell_num(dgvSale.Rows(r).Cells("Cpricesum").Value),
+                                                cell_num(Tsum_row.Text), cell_num(Tdis.Text), cell_num(Tvat.Text), cell_num(Ttotal.Text), cell_num(Ttotal.Text), 0,
+                                                stringTOTAL, dgvSale.RowCount.ToString, qty_all.ToString("#,##0.##"), Tuser.Text)
+                Next
+                Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument
+                If Paper_size(kind) = "4" Then
+                    report = New rptSlip58A4()
+                Else
+                    report = New rptSlip80A4()
+                End If
+                report.PrintOptions.PaperOrientation = CrystalDecisions.Shared.PaperOrientation.Portrait
+                report.SetDataSource(crdreport)
+                report.PrintOptions.PrinterName = Printer_name(kind)
+                report.SetParameterValue("ThankYou", Text_footer)
+                If Print_preview(kind) = "1" Then
+                    Dim crv As New rptfrmPreview
+                    crv.crvPreview.ReportSource = report
+                    crv.Show()
+                Else
+                    report.PrintToPrinter(copies, False, 0, 0)
+                End If
+            Else
+                With PrnDoc
+                    .DocumentName = print_title(kind) & " " & print_no(kind)
+                    If Printer_name(kind) <> "" Then .PrinterSettings.PrinterName = Printer_name(kind)
+                    .PrinterSettings.Copies = CShort(copies)
+                    ' 2 is paper 9 x 5.5 inches, 3 is 9 x 11; any other is A4 (hundredths of an inch).
+                    If Paper_size(kind) = "2" Then
+                        .DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("9 x 5.5", 900, 550)
+                    ElseIf Paper_size(kind) = "3" Then
+                        .DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("9 x 11", 900, 1100)
+                    Else
+                        .DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("A4", 827, 1169)
+                    End If
+                End With
+                print_row = 0
+                If Print_preview(kind) = "1" Then
+                    PrnPreDlg.Document = PrnDoc
+                    PrnPreDlg.ShowDialog()
+                Else
+                    PrnDoc.Print()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(str_print_error & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Draws the document print_kind of the bill on the screen: shop, title and number, customer,
+    ''' the lines (as many pages as they take), the totals, the amount in words, remarks and seller.
+    ''' </summary>
+    Private Sub PrnDoc_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
+        Dim g As Graphics = e.Graphics
+        Dim x As Single = e.MarginBounds.Left
+        Dim x_end As Single = e.MarginBounds.Right
+        Dim y As Single = e.MarginBounds.Top
+        Dim h As Single = font9.GetHeight(g) + 3
+        Dim right_align As New StringFormat With {.Alignment = StringAlignment.Far}
+        g.DrawString(MTname, font8B, Brushes.Black, x, y)
+        g.DrawString(print_title(print_kind), font8B, Brushes.Black, x_end, y, right_align)
+        y += h
+        g.DrawString(MTaddress1 & " " & MTaddress2, font8, Brushes.Black, x, y)
+        g.DrawString("เลขที่: " & print_no(print_kind), font8, Brushes.Black, x_end, y, right_align)
+        y += h
+        g.DrawString("โทรศัพท์ " & MTtel & "   เลขประจำตัวผู้เสียภาษี " & MTvat_no, font8, Brushes.Black, x, y)
+        g.DrawString("วันที่: " & dtpdate.Value.ToString(format_dateDMY, dten), font8, Brushes.Black, x_end, y, right_align)
+        y += h * 1.5F
+        g.DrawString("ลูกค้า: " & Tcus_name.Text & "   " & Tcus_address1.Text & " " & Tcus_address2.Text & "   " & Tcus_tel.Text, font8, Brushes.Black, x, y)
+        y += h
+        If print_kind = 2 Then
+            g.DrawString("เลขประจำตัวผู้เสียภาษี: " & Tcus_tax_id.Text & "   อ้างอิงบิลขาย: " & Tid.Text, font8, Brushes.Black, x, y)
+            y += h
+        End If
+        ' Columns: code, name, then quantity, unit, price, discount and amount ending at these x.
+        Dim w As Single = x_end - x
+        Dim col_end() As Single = {x + w * 0.6F, x + w * 0.68F, x + w * 0.8F, x + w * 0.9F, x_end}
+        g.DrawLine(Pens.Black, x, y, x_end, y)
+        g.DrawString("รหัสสินค้า", font8B, Brushes.Black, x, y)
+        g.DrawString("รายการ", font8B, Brushes.Black, x + w * 0.15F, y)
+        Dim heads() As String = {"จำนวน", "หน่วย", "ราคา/หน่วย", "ส่วนลด", "จำนวนเงิน"}
+        For c As Integer = 0 To 4
+            g.DrawString(heads(c), font8B, Brushes.Black, col_end(c), y, right_align)
+        Next
+        y += h
+        g.DrawLine(Pens.Black, x, y, x_end, y)
+        Do While print_row < dgvSale.RowCount
+            ' The totals need about nine lines under the last line of items.
+            If y + h * 10 > e.MarginBounds.Bottom And print_row > 0 Then
+                e.HasMorePages = True
+                Exit Sub
+            End If
+            With dgvSale.Rows(print_row)
+                g.DrawString(.Cells("Ccode").Value.ToString, font8, Brushes.Black, x, y)
+                g.DrawString(.Cells("Cname").Value.ToString & If(Convert.ToString(.Cells("Cserial").Value) <> "", " (S/N " & .Cells("Cserial").Value.ToString & ")", ""), font8, Brushes.Black, x + w * 0.15F, y)
+                Dim vals() As String = {cell_num(.Cells("Cqty").Value).ToString("#,##0.##"), Convert.ToString(.Cells("Cunit").Value), cell_num(.Cells("Cprice").Value).ToString("#,##0.00"),
+                                        cell_num(.Cells("Cdiscount").Value).ToString("#,##0.00"), cell_num(.Cells("Cpricesum").Value).ToString("#,##0.00")}
+                For c As Integer = 0 To 4
+                    g.DrawString(vals(c), font8, Brushes.Black, col_end(c), y, right_align)
+                Next
+            End With
+            y += h
+            print_row += 1
+        Loop
+        g.DrawLine(Pens.Black, x, y, x_end, y)
+        Dim dis_text As String = "ส่วนลด"
+        If dis_type.Text = DisType(0) Then dis_text &= " " & Tdis_rate.Text & "%"
+        Dim vat_text As String = "ภาษีมูลค่าเพิ่ม " & Tvat_rate.Text & "%"
+        If RvatIn.Checked Then vat_text &= " (รวมในราคาสินค้า)"
+        Dim totals(,) As String = {{"รวมเงิน", sum_all_list.ToString("#,##0.00")}, {dis_text, Tdis.Text}, {"ยอดหลังหักส่วนลด", Tsum_row.Text},
+                                   {vat_text, Tvat.Text}, {"รวมเงินทั้งสิ้น", Ttotal.Text}}
+        For t As Integer = 0 To 4
+            g.DrawString(totals(t, 0), font8, Brushes.Black, col_end(3), y, right_align)
+            g.DrawString(totals(t, 1), If(t = 4, font8B, font8), Brushes.Black, x_end, y, right_align)
+            If t = 4 Then g.DrawString(stringTOTAL, font8B, Brushes.Black, x, y)
+            y += h
+        Next
+        y += h / 2
+        For Each re As String In New String() {Tre1.Text, Tre2.Text, Tre3.Text}
+            If re <> "" Then
+                g.DrawString(re, font8, Brushes.Black, x, y)
+                y += h
+            End If
+        Next
+        g.DrawString("พนักงานขาย: " & Tuser.Text, font8, Brushes.Black, x, y)
+        e.HasMorePages = False
+        print_row = 0
+    End Sub
+
+    Private Sub bttnprintReceipt_Click(sender As Object, e As EventArgs) Handles bttnprintReceipt.Click
+        print_bill(0)
+    End Sub
+
+    Private Sub bttnprintSend_Click(sender As Object, e As EventArgs) Handles bttnprintSend.Click
+        print_bill(1)
+    End Sub
+
+    Private Sub BprintTax_Click(sender As Object, e As EventArgs) Handles BprintTax.Click
+        print_bill(2)
+    End Sub
+
+    ''' <summary>
+    ''' Issues the tax invoice of the saved bill: its number (Bill_TI, in the program's numbering)
+    ''' goes into salelist.STI once; then the tax invoice panel opens.
+    ''' </summary>
+    Private Sub Lsave_vat_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Lsave_vat.LinkClicked
+        If Bsave.Enabled Or Tid.Text = "" Or dgvSale.RowCount < 1 Then
+            MsgBox("ไม่มีบิลขายที่บันทึกแล้วสำหรับการออกใบกำกับภาษี", MsgBoxStyle.Exclamation, msgbox_warning)
+            Exit Sub
+        End If
+        If TTI.Text = "" Then
+            If MsgBox("ต้องการออกใบกำกับภาษีสำหรับบิลขายเลขที่ " & Tid.Text & " ใช่หรือไม่?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, msgbox_confirm) = MsgBoxResult.No Then Exit Sub
+            Dim ti_no As String = next_bill_no(Bill_TI, "STI")
+            If ti_no = "" OrElse save_bill_no("STI", ti_no) = False Then Exit Sub
+            TTI.Text = ti_no
+        End If
+        Bopen_Panel2.PerformClick()
+    End Sub
+
+    Private Sub Bopen_Panel2_Click(sender As Object, e As EventArgs) Handles Bopen_Panel2.Click
+        Pprint2.Visible = True
+        Pprint2.BringToFront()
+    End Sub
+
+    Private Sub Bclose_panel2_Click(sender As Object, e As EventArgs) Handles Bclose_panel2.Click
+        Pprint2.Visible = False
+        Pprint1.BringToFront()
+    End Sub
+#End Region
+
+#Region "CashDrawer"
+    ''' <summary>
+    ''' Kicks the cash drawer on the port the settings name (CashPortName, a COM or USB serial port):
+    ''' ESC p 0 with pulse times 25 and 250.
+    ''' </summary>
+    Sub open_cashdrawer()
+        Try
+            Using port As New System.IO.Ports.SerialPort(CashPortName)
+                port.Open()
+                Dim kick() As Byte = {27, 112, 0, 25, 250}
+                port.Write(kick, 0, kick.Length)
+                port.Close()
+            End Using
+        Catch ex As Exception
+            MsgBox("ไม่สามารถเปิดลิ้นชักเก็บเงินได้ " & ex.Message, MsgBoxStyle.Exclamation, msgbox_warning)
+        End Try
+    End Sub
+
+    Private Sub BopenCashD_Click(sender As Object, e As EventArgs) Handles BopenCashD.Click
+        Call open_cashdrawer()
+        Tbarcode.Focus()
+    End Sub
+#End Region
+
 End Class
