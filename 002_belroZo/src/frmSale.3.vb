@@ -578,13 +578,20 @@ Partial Public Class frmSale
     ''' ESC p 0 with pulse times 25 and 250.
     ''' </summary>
     Sub open_cashdrawer()
+        Dim kick() As Byte = {27, 112, 0, 25, 250}
         Try
-            Using port As New System.IO.Ports.SerialPort(CashPortName)
-                port.Open()
-                Dim kick() As Byte = {27, 112, 0, 25, 250}
-                port.Write(kick, 0, kick.Length)
-                port.Close()
-            End Using
+            Try
+                Using port As New System.IO.Ports.SerialPort(CashPortName)
+                    port.Open()
+                    port.Write(kick, 0, kick.Length)
+                    port.Close()
+                End Using
+            Catch ex As System.IO.IOException When CashPortName.StartsWith("/dev/")
+                ' Mono cannot set the modem lines of a pseudo-terminal: its device file takes the bytes.
+                Using dev As New System.IO.FileStream(CashPortName, System.IO.FileMode.Open, System.IO.FileAccess.Write)
+                    dev.Write(kick, 0, kick.Length)
+                End Using
+            End Try
         Catch ex As Exception
             MsgBox("ไม่สามารถเปิดลิ้นชักเก็บเงินได้ " & ex.Message, MsgBoxStyle.Exclamation, msgbox_warning)
         End Try
