@@ -97,6 +97,12 @@ Public Class frmUCproductBar
 
     Private Sub dgvData_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvData.CellDoubleClick
         If e.RowIndex < 0 Then Exit Sub
+        If Pro_to_PO Then
+            Dim po As frmPO = TryCast(Me.FindForm, frmPO)
+            If po Is Nothing Then po = frmPO
+            po.product_to_PO(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
+            Exit Sub
+        End If
         If Pro_to_StockIn = False Then Exit Sub
         Dim host As frmStockIn = TryCast(Me.FindForm, frmStockIn)
         If host Is Nothing Then host = frmStockIn
