@@ -427,6 +427,8 @@ Partial Public Class frmPO
             Tre2.Clear()
             Tre3.Clear()
             With Cmd
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@Oid", order_id)
                 .CommandText = "SELECT re_row1, re_row2, re_row3 FROM remarkpo WHERE Oid=@Oid"
                 Dr = .ExecuteReader
                 If Dr.Read Then
