@@ -29,11 +29,18 @@ Public Class frmPOTests
 
     ''' <summary>A new PO with P1 at quantity 2 and P2 with a discount of 10 a unit: lines 200 and 40.</summary>
     Private Sub New_PO_with_two_lines()
-        frm.Badd.PerformClick()
-        frm.product_to_PO("P1")
-        frm.product_to_PO("P2")
-        Edit_cell(0, "Cqty", "2")
-        Edit_cell(1, "Cdiscount", "10")
+        Quiet(Sub()
+                  frm.Badd.PerformClick()
+                  frm.product_to_PO("P1")
+                  frm.product_to_PO("P2")
+              End Sub)
+        Assert.Empty(Edit_cell(0, "Cqty", "2"))
+        Assert.Empty(Edit_cell(1, "Cdiscount", "10"))
+    End Sub
+
+    ''' <summary>Runs a step that must raise no message box (an unexpected one fails the test instead of waiting).</summary>
+    Private Sub Quiet(ByVal action As Action)
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, action))
     End Sub
 
     ''' <summary>Types a value into a line's cell the way the grid's editing does.</summary>
@@ -102,7 +109,7 @@ Public Class frmPOTests
 
         frm.Badd.PerformClick()
         frm.Bcancel.PerformClick()
-        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() frm.Tid.Text = id))
+        Quiet(Sub() frm.Tid.Text = id)
         Assert.Equal(2, frm.dgvSale.RowCount)
         Assert.Equal({"บริษัท ก", "ถนนหนึ่ง", "คุณเอ", "30 วัน", "ส่งก่อนเที่ยง", "239.68"}, {frm.Tcom_name.Text, frm.Tcom_address1.Text, frm.Tcontact.Text, frm.Tcredit_day.Text, frm.Tre1.Text, frm.Ttotal.Text})
         Assert.True(frm.RvatOut.Checked)
@@ -126,8 +133,8 @@ Public Class frmPOTests
         Save()
         Dim id As String = frm.Tid.Text
 
-        frm.Bedit.PerformClick()
-        Edit_cell(0, "Cqty", "3")
+        Quiet(Sub() frm.Bedit.PerformClick())
+        Assert.Empty(Edit_cell(0, "Cqty", "3"))
         frm.dgvSale.CurrentCell = frm.dgvSale.Rows(1).Cells("Cname")
         frm.CMS_del.PerformClick()
         Save()
@@ -144,7 +151,7 @@ Public Class frmPOTests
         Save()
         Dim id As String = frm.Tid.Text
 
-        frm.Bcopy.PerformClick()
+        Quiet(Sub() frm.Bcopy.PerformClick())
         Save()
 
         Dim copy_id As String = frm.Tid.Text
@@ -204,7 +211,7 @@ Public Class frmPOTests
         Dim picker As frmCompany = MyProject.Forms.frmCompany
         picker.dgvData.CurrentCell = picker.dgvData.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("cid").Value.ToString = "C01").Cells("cname")
 
-        picker.Bselect.PerformClick()
+        Quiet(Sub() picker.Bselect.PerformClick())
 
         Assert.Equal({"C01", "บริษัท ก", "สำนักงานใหญ่ ถนนหนึ่ง", "02-111"}, {frm.Tcom_id.Text, frm.Tcom_name.Text, frm.Tcom_address1.Text, frm.Tcom_tel.Text})
         frm.Raddress_branch.Checked = True
@@ -225,7 +232,7 @@ Public Class frmPOTests
         bar.showProductPside("P2")
         bar.dgvData.CurrentCell = bar.dgvData.Rows(0).Cells("Pname1")
 
-        Ui.Raise(bar.dgvData, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+        Quiet(Sub() Ui.Raise(bar.dgvData, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0)))
 
         Assert.Equal("P2", frm.dgvSale.Rows(0).Cells("Ccode").Value)
         Assert.Equal("50.00", frm.Ttotal.Text)
@@ -240,7 +247,7 @@ Public Class frmPOTests
         New_PO_with_two_lines()
         Save()
 
-        frm.Bprint.PerformClick()
+        Quiet(Sub() frm.Bprint.PerformClick())
 
         Dim preview As rptfrmPreview = Application.OpenForms.OfType(Of rptfrmPreview)().Single()
         Dim report As rptPO = Assert.IsType(Of rptPO)(preview.crvPreview.ReportSource)
@@ -264,7 +271,7 @@ Public Class frmPOTests
         stockin.Show()
         stockin.db_conn_now()
 
-        stockin.showOrderData(id)
+        Quiet(Sub() stockin.showOrderData(id))
 
         Assert.Equal(id, PO_ID)
         Assert.Equal("C01", stockin.Tcom_id.Text)
