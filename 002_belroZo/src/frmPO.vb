@@ -60,6 +60,30 @@ Partial Public Class frmPO
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The rows of a query on the form's connection; the arguments after the SQL are pairs of a
+    ''' parameter name and its value.
+    ''' </summary>
+    Function get_table(ByVal sql As String, ByVal ParamArray name_value() As Object) As DataTable
+        Dim dt As New DataTable
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = Conn
+            .CommandText = sql
+            For i As Integer = 0 To name_value.Length - 2 Step 2
+                .Parameters.AddWithValue(name_value(i), name_value(i + 1))
+            Next
+            Dr = .ExecuteReader
+            Try
+                dt.Load(Dr)
+            Finally
+                Dr.Close()
+            End Try
+        End With
+        Return dt
+    End Function
+
     Sub input_enabled(ByVal on_edit As Boolean)
         BScom.Enabled = on_edit
         Badd_Row.Enabled = on_edit
@@ -139,17 +163,7 @@ Partial Public Class frmPO
         If Bsave.Enabled = False Then Exit Sub
         If code = "" Then Exit Sub
         Try
-            Dim dt As New DataTable
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "SELECT p.Pcode, pt.type_name, p.Pname1, p.Punit, p.Pcost FROM product p LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE p.Pcode=@Pcode"
-                .Parameters.AddWithValue("@Pcode", code)
-                Dr = .ExecuteReader
-                dt.Load(Dr)
-                Dr.Close()
-            End With
+            Dim dt As DataTable = get_table("SELECT p.Pcode, pt.type_name, p.Pname1, p.Punit, p.Pcost FROM product p LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE p.Pcode=@Pcode", "@Pcode", code)
             If dt.Rows.Count = 0 Then
                 MsgBox("ไม่มีรหัสสินค้า : " & code & " อยู่ในระบบ", MsgBoxStyle.Exclamation, msgbox_warning)
                 Exit Sub
@@ -170,40 +184,26 @@ Partial Public Class frmPO
         ' The designer sets Tcom_id before the form has its connection.
         If Conn.State <> ConnectionState.Open Then Exit Sub
         Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "SELECT cname, caddress1, caddress2, ctel, cfax FROM company WHERE cid=@cid"
-                .Parameters.AddWithValue("@cid", Tcom_id.Text)
-                Dr = .ExecuteReader
-                Dim dt As New DataTable
-                dt.Load(Dr)
-                Dr.Close()
-                If dt.Rows.Count > 0 Then
-                    Tcom_name.Text = dt.Rows(0).Item("cname").ToString
-                    Tcom_address1.Text = dt.Rows(0).Item("caddress1").ToString
-                    Tcom_address2.Text = dt.Rows(0).Item("caddress2").ToString
-                    Tcom_tel.Text = dt.Rows(0).Item("ctel").ToString
-                    Tcom_fax.Text = dt.Rows(0).Item("cfax").ToString
-                Else
-                    Tcom_name.Clear()
-                    Tcom_address1.Clear()
-                    Tcom_address2.Clear()
-                    Tcom_tel.Clear()
-                    Tcom_fax.Clear()
-                End If
-                .CommandText = "SELECT cbranch_no FROM companybranch WHERE cid=@cid ORDER BY cbranch_no"
-                Dr = .ExecuteReader
-                CBbranch.Items.Clear()
-                Tbranch_name.Clear()
-                While Dr.Read
-                    CBbranch.Items.Add(Dr("cbranch_no").ToString)
-                End While
-                Dr.Close()
-            End With
+            Dim dt As DataTable = get_table("SELECT cname, caddress1, caddress2, ctel, cfax FROM company WHERE cid=@cid", "@cid", Tcom_id.Text)
+            If dt.Rows.Count > 0 Then
+                Tcom_name.Text = dt.Rows(0).Item("cname").ToString
+                Tcom_address1.Text = dt.Rows(0).Item("caddress1").ToString
+                Tcom_address2.Text = dt.Rows(0).Item("caddress2").ToString
+                Tcom_tel.Text = dt.Rows(0).Item("ctel").ToString
+                Tcom_fax.Text = dt.Rows(0).Item("cfax").ToString
+            Else
+                Tcom_name.Clear()
+                Tcom_address1.Clear()
+                Tcom_address2.Clear()
+                Tcom_tel.Clear()
+                Tcom_fax.Clear()
+            End If
+            CBbranch.Items.Clear()
+            Tbranch_name.Clear()
+            For Each row As DataRow In get_table("SELECT cbranch_no FROM companybranch WHERE cid=@cid ORDER BY cbranch_no", "@cid", Tcom_id.Text).Rows
+                CBbranch.Items.Add(row("cbranch_no").ToString)
+            Next
         Catch ex As Exception
-            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
@@ -239,23 +239,12 @@ Partial Public Class frmPO
     Private Sub CBbranch_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CBbranch.SelectedIndexChanged
         If CBbranch.SelectedIndex < 0 Or Raddress_branch.Checked = False Then Exit Sub
         Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "SELECT cbranch_name, caddress1, caddress2 FROM companybranch WHERE cid=@cid AND cbranch_no=@cbranch_no"
-                .Parameters.AddWithValue("@cid", Tcom_id.Text)
-                .Parameters.AddWithValue("@cbranch_no", CBbranch.Text)
-                Dr = .ExecuteReader
-                Dim dt As New DataTable
-                dt.Load(Dr)
-                Dr.Close()
-                If dt.Rows.Count > 0 Then
-                    Tbranch_name.Text = dt.Rows(0).Item("cbranch_name").ToString
-                    Tcom_address1.Text = dt.Rows(0).Item("caddress1").ToString
-                    Tcom_address2.Text = dt.Rows(0).Item("caddress2").ToString
-                End If
-            End With
+            Dim dt As DataTable = get_table("SELECT cbranch_name, caddress1, caddress2 FROM companybranch WHERE cid=@cid AND cbranch_no=@cbranch_no", "@cid", Tcom_id.Text, "@cbranch_no", CBbranch.Text)
+            If dt.Rows.Count > 0 Then
+                Tbranch_name.Text = dt.Rows(0).Item("cbranch_name").ToString
+                Tcom_address1.Text = dt.Rows(0).Item("caddress1").ToString
+                Tcom_address2.Text = dt.Rows(0).Item("caddress2").ToString
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
@@ -386,17 +375,7 @@ Partial Public Class frmPO
     ''' </summary>
     Sub showPOData(ByVal order_id As String)
         Try
-            Dim dt As New DataTable
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "SELECT o.*, p.Pname1, pt.type_name FROM (orderlist o LEFT JOIN product p ON o.Pcode = p.Pcode) LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE o.Oid=@Oid"
-                .Parameters.AddWithValue("@Oid", order_id)
-                Dr = .ExecuteReader
-                dt.Load(Dr)
-                Dr.Close()
-            End With
+            Dim dt As DataTable = get_table("SELECT o.*, p.Pname1, pt.type_name FROM (orderlist o LEFT JOIN product p ON o.Pcode = p.Pcode) LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE o.Oid=@Oid", "@Oid", order_id)
             If dt.Rows.Count = 0 Then
                 MsgBox("ไม่มีข้อมูลใบสั่งซื้อเลขที่ " & order_id, MsgBoxStyle.Information, msgbox_info)
                 Exit Sub
@@ -423,24 +402,12 @@ Partial Public Class frmPO
             For Each row As DataRow In dt.Rows
                 dgvSale.Rows.Add(row("Pcode").ToString, row("type_name").ToString, row("Pname1").ToString, row("Oqty"), row("Ounit").ToString, row("Ocost"), row("Odiscount"), 0)
             Next
-            Tre1.Clear()
-            Tre2.Clear()
-            Tre3.Clear()
-            With Cmd
-                .Parameters.Clear()
-                .Parameters.AddWithValue("@Oid", order_id)
-                .CommandText = "SELECT re_row1, re_row2, re_row3 FROM remarkpo WHERE Oid=@Oid"
-                Dr = .ExecuteReader
-                If Dr.Read Then
-                    Tre1.Text = Dr("re_row1").ToString
-                    Tre2.Text = Dr("re_row2").ToString
-                    Tre3.Text = Dr("re_row3").ToString
-                End If
-                Dr.Close()
-            End With
+            Dim re As DataTable = get_table("SELECT re_row1, re_row2, re_row3 FROM remarkpo WHERE Oid=@Oid", "@Oid", order_id)
+            Tre1.Text = If(re.Rows.Count > 0, re.Rows(0)("re_row1").ToString, "")
+            Tre2.Text = If(re.Rows.Count > 0, re.Rows(0)("re_row2").ToString, "")
+            Tre3.Text = If(re.Rows.Count > 0, re.Rows(0)("re_row3").ToString, "")
             cal_price()
         Catch ex As Exception
-            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
@@ -462,8 +429,10 @@ Partial Public Class frmPO
         frmPOData.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub Badd_Row_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Badd_Row.Click
-        PanelUCproduct.Visible = False
+    ''' <summary>
+    ''' The product list and the side bar send their products to this PO alone.
+    ''' </summary>
+    Sub set_Pro_to_PO()
         Pro_to_sale = False
         Pro_to_PO = True
         Pro_to_StockIn = False
@@ -471,6 +440,11 @@ Partial Public Class frmPO
         Pro_to_Barcode = False
         Pro_to_Barcode2 = False
         Pro_to_Barcode_Label = False
+    End Sub
+
+    Private Sub Badd_Row_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Badd_Row.Click
+        PanelUCproduct.Visible = False
+        set_Pro_to_PO()
         row_dgv = dgvSale.RowCount - 1
         frmProduct.Show()
         frmProduct.Activate()
@@ -484,13 +458,7 @@ Partial Public Class frmPO
         frmUCpro.Dock = DockStyle.Fill
         BshowPproduct.SendToBack()
         frmUCpro.Pcode_name.Focus()
-        Pro_to_sale = False
-        Pro_to_PO = True
-        Pro_to_StockIn = False
-        Pro_to_QU = False
-        Pro_to_Barcode = False
-        Pro_to_Barcode2 = False
-        Pro_to_Barcode_Label = False
+        set_Pro_to_PO()
     End Sub
 
     Private Sub cbox_remark_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbox_remark.CheckedChanged
