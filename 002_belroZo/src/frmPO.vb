@@ -44,17 +44,8 @@ Partial Public Class frmPO
 
     Sub run_id()
         Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                ' As in stock-in: the running number goes on over every month's numbers.
-                .CommandText = "SELECT MAX(RIGHT(Oid,6)) FROM orderlist"
-                Dim last As Object = .ExecuteScalar
-                Dim run_no As Double = 1
-                If Not IsDBNull(last) Then run_no = CDbl(last) + 1
-                Tid.Text = Bill_PO & Now.Date.ToString("yyMM-", dten) & run_no.ToString("000000")
-            End With
+            Cmd.Connection = Conn
+            Tid.Text = run_doc_id(Cmd, "SELECT MAX(RIGHT(Oid,6)) FROM orderlist", Bill_PO)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
@@ -146,11 +137,7 @@ Partial Public Class frmPO
 
     Sub cal_price()
         Try
-            Dim t() As Double = order_totals(dgvSale, Tdis_rate.Text, dis_type.Text, RvatIn.Checked, Tvat_rate.Text)
-            Tdis.Text = t(0).ToString("#,##0.00")
-            Tsum_row.Text = t(1).ToString("#,##0.00")
-            Tvat.Text = t(2).ToString("#,##0.00")
-            Ttotal.Text = t(3).ToString("#,##0.00")
+            cal_doc(dgvSale, "Ccost", "Ccostsum", Tdis_rate, dis_type, RvatIn, Tvat_rate, Tdis, Tsum_row, Tvat, Ttotal)
         Catch ex As Exception
         End Try
     End Sub
@@ -451,13 +438,7 @@ Partial Public Class frmPO
     End Sub
 
     Private Sub BshowPproduct_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BshowPproduct.Click
-        PanelUCproduct.Visible = True
-        PanelUCproduct.Width = Me.Width - 1018
-        PanelUCproduct.Controls.Add(frmUCpro)
-        frmUCpro.Width = PanelUCproduct.Width
-        frmUCpro.Dock = DockStyle.Fill
-        BshowPproduct.SendToBack()
-        frmUCpro.Pcode_name.Focus()
+        show_product_bar(Me, PanelUCproduct, BshowPproduct, frmUCpro)
         set_Pro_to_PO()
     End Sub
 
@@ -527,7 +508,7 @@ Partial Public Class frmPO
         Try
             If Bsave.Enabled = False Or e.RowIndex < 0 Then Exit Sub
             If e.ColumnIndex = dgvSale.Columns("Cdiscount").Index Then
-                discount_percent_input(dgvSale)
+                discount_percent_input(dgvSale, "Ccost")
             Else
                 Badd_Row_Click(Badd_Row, EventArgs.Empty)
             End If
@@ -541,7 +522,7 @@ Partial Public Class frmPO
     End Sub
 
     Private Sub dgvSale_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgvSale.CellFormatting
-        discount_tooltip(dgvSale, e)
+        discount_tooltip(dgvSale, e, "Ccost")
     End Sub
 
     Private Sub dgvSale_CellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles dgvSale.CellMouseDown
@@ -573,10 +554,7 @@ Partial Public Class frmPO
         If dgvSale.RowCount = 0 Then Exit Sub
         Try
             Dim comSet As New DSSALE
-            Dim sum_all As Double = 0
-            For r As Integer = 0 To dgvSale.RowCount - 1
-                sum_all += num_value(dgvSale.Rows(r).Cells("Ccostsum").Value)
-            Next
+            Dim sum_all As Double = cal_doc(dgvSale, "Ccost", "Ccostsum", Tdis_rate, dis_type, RvatIn, Tvat_rate, Tdis, Tsum_row, Tvat, Ttotal)
             For r As Integer = 0 To dgvSale.RowCount - 1
                 With dgvSale.Rows(r)
                     comSet.dtPO.AdddtPORow(MTname, MTaddress1, MTaddress2, MTtel, MTvat_no, Tcom_name.Text, Tcom_address1.Text, Tcom_address2.Text, Tcom_tel.Text, Tcom_fax.Text,

@@ -20,6 +20,7 @@ Public Class frmPOTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
             f.Dispose()
         Next
         MyProject.Forms.frmPO = Nothing
