@@ -103,6 +103,12 @@ Public Class frmUCproductBar
             qu.product_to_QU(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
             Exit Sub
         End If
+        If Pro_to_PO Then
+            Dim po As frmPO = TryCast(Me.FindForm, frmPO)
+            If po Is Nothing Then po = frmPO
+            po.product_to_PO(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
+            Exit Sub
+        End If
         If Pro_to_StockIn = False Then Exit Sub
         Dim host As frmStockIn = TryCast(Me.FindForm, frmStockIn)
         If host Is Nothing Then host = frmStockIn
