@@ -36,10 +36,10 @@ Partial Public Class frmAddProduct
     Friend WithEvents Tdiscount_unit_net As System.Windows.Forms.TextBox
     Friend WithEvents lblTopicFrm As System.Windows.Forms.Label
 
-    Private Sub frmAddProduct_Disposed(sender As System.Object, e As System.EventArgs)
+    Private Sub frmAddProduct_Disposed(sender As System.Object, e As System.EventArgs) Handles Me.Disposed
         frmBackground.Dispose()
     End Sub
-    Private Sub frmAddProduct_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmAddProduct_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Clearing the flag returns the form to add mode, and errors while closing the connection
         ' are ignored.
         Flag_Product = False
@@ -70,14 +70,14 @@ Partial Public Class frmAddProduct
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub frmAddProduct_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmAddProduct_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Pcode.Focus() = True Then
             Pname1.Focus()
         End If
 
     End Sub
 
-    Private Sub frmAddProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAddProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             With Conn
                 If .State = ConnectionState.Open Then
@@ -133,7 +133,7 @@ Partial Public Class frmAddProduct
         If Me.Pcode.Text.Trim.Length = 0 Then
             MsgBox("กรุณาใส่รหัสสินค้า", MsgBoxStyle.Exclamation, msgbox_warning)
             Exit Sub
-        ElseIf Cauto_code.Checked = False Then
+        ElseIf Cauto_code.Checked = False And Flag_Product = False Then
             If Me.Pcode.Text.Trim.Length = len_id_code Then
                 Lcodelen.Visible = True
                 Lcodelen.Text = "รหัสสินค้าที่กำหนดเองต้องมีความยาวไม่เท่ากับ 7 ตัวอักษร"
@@ -287,6 +287,7 @@ Partial Public Class frmAddProduct
                 End If
 
                 MsgBox("บันทึกข้อมูลสินค้าเสร็จสมบูรณ์", MsgBoxStyle.Information, msgbox_info)
+                If frmProduct.Visible Then frmProduct.Bsearch.PerformClick()
                 ' Clearing Flag_Product means the next time the form opens, it opens in add mode.
                 Flag_Product = False
                 disable_txt()
@@ -334,7 +335,7 @@ Partial Public Class frmAddProduct
     ''' Cpromotion and the kind of promotion allow.
     ''' </summary>
     Sub enable_txt()
-        Pcode.Enabled = Not Flag_Product
+        Pcode.Enabled = Not Flag_Product And Not Cauto_code.Checked
         Cauto_code.Enabled = Not Flag_Product
         Pname1.Enabled = True
         Pname2.Enabled = True
@@ -364,7 +365,7 @@ Partial Public Class frmAddProduct
         Cmyproduct.Enabled = Cpromotion.Checked And Rproduct.Checked
         Pcode_promo.Enabled = Cpromotion.Checked And Rproduct.Checked
         Pname_promo.Enabled = Cpromotion.Checked And Rproduct.Checked
-        BSpro_promo.Enabled = Cpromotion.Checked And Rproduct.Checked
+        BSpro_promo.Enabled = Cpromotion.Checked And Rproduct.Checked And Not Cmyproduct.Checked
         Tbuy_qty.Enabled = Cpromotion.Checked And Rproduct.Checked
         Tpromo_qty.Enabled = Cpromotion.Checked And Rproduct.Checked
     End Sub
@@ -595,5 +596,324 @@ Partial Public Class frmAddProduct
             Tr.Rollback()
             MsgBox("บันทึกสต๊อกสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
+    End Sub
+    ''' <summary>
+    ''' Opens the product of the code for editing (Flag_Product True): its fields filled and open,
+    ''' the cost open too; the quantity stays the stock of its lots. Badd and Bcopy still start a
+    ''' new product from here.
+    ''' </summary>
+    Friend Sub edit_product(ByVal code As String)
+        Pcode.Text = code
+        show_Select_Pro()
+        enable_txt()
+        Pcost.ReadOnly = False
+        Pcost.BackColor = Color.White
+        Bsave.Enabled = True
+        Badd.Enabled = True
+        Bcopy.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The next automatic code: the two-digit year and the running number after the highest code of
+    ''' len_id_code characters, e.g. "2600043" after "2500042" (the number does not restart with
+    ''' the year).
+    ''' </summary>
+    Function auto_code() As String
+        Dim n As Integer = 1
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT MAX(RIGHT(Pcode,5)) FROM product where LENGTH(Pcode) = @len_id_code"
+                .Parameters.AddWithValue("@len_id_code", len_id_code)
+                Dim max_code As Object = .ExecuteScalar
+                If Not IsDBNull(max_code) AndAlso IsNumeric(max_code) Then n = CInt(max_code) + 1
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+        Return Now.Date.ToString("yy", dten) & n.ToString("00000")
+    End Function
+
+    ''' <summary>
+    ''' Starts a new product from the fields as they stand (Flag_Product False): all open, cost and
+    ''' quantity too; the code is the next automatic one or typed by the user.
+    ''' </summary>
+    Sub new_product()
+        Flag_Product = False
+        enable_txt()
+        Pcost.ReadOnly = False
+        Pqty.ReadOnly = False
+        Pcost.BackColor = Color.White
+        Pqty.BackColor = Color.White
+        Bsave.Enabled = True
+        Badd.Enabled = False
+        Bcopy.Enabled = False
+        If Cauto_code.Checked Then
+            Pcode.Text = auto_code()
+        Else
+            Pcode.Clear()
+            Pcode.Focus()
+        End If
+    End Sub
+
+    Private Sub Badd_Click(sender As Object, e As EventArgs) Handles Badd.Click
+        For Each t As TextBox In New TextBox() {type_id, type_name, Pname1, Pname2, Pcode_promo, Pname_promo}
+            t.Clear()
+        Next
+        Punit.Text = ""
+        For Each t As TextBox In New TextBox() {Pcost, Pprice, Pprice1, Pprice2, Pprice3, Pprice4, Tdis_rate, Tdis, Tdiscount_unit_net}
+            t.Text = "0.00"
+        Next
+        For Each t As TextBox In New TextBox() {Pqty, Pwarn1, Pwarn2, Tdiscount_buy_qty, Tbuy_qty, Tpromo_qty}
+            t.Text = "0"
+        Next
+        Psn.Checked = False
+        Cpromotion.Checked = False
+        Rdiscount.Checked = False
+        Rproduct.Checked = False
+        Cmyproduct.Checked = False
+        dtpBegin.Value = Now.Date
+        dtpEnd.Value = Now.Date
+        new_product()
+    End Sub
+
+    ''' <summary>
+    ''' A new product with the fields of the one shown, under a new code and with no stock yet.
+    ''' </summary>
+    Private Sub Bcopy_Click(sender As Object, e As EventArgs) Handles Bcopy.Click
+        Pqty.Text = "0"
+        new_product()
+    End Sub
+
+    Private Sub Cauto_code_CheckedChanged(sender As Object, e As EventArgs) Handles Cauto_code.CheckedChanged
+        If Cauto_code.Enabled = False Then Exit Sub
+        Pcode.Enabled = Not Cauto_code.Checked
+        If Cauto_code.Checked Then
+            Pcode.Text = auto_code()
+        Else
+            Pcode.Clear()
+            Pcode.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The promotion fields open as the promotion and its kind are chosen; a new promotion is a
+    ''' discount until the user picks a free product.
+    ''' </summary>
+    Private Sub Cpromotion_CheckedChanged(sender As Object, e As EventArgs) Handles Cpromotion.CheckedChanged, Rdiscount.CheckedChanged, Rproduct.CheckedChanged
+        If Cpromotion.Enabled = False Then Exit Sub
+        If Cpromotion.Checked And Not Rdiscount.Checked And Not Rproduct.Checked Then Rdiscount.Checked = True
+        enable_txt()
+    End Sub
+
+    ''' <summary>
+    ''' The free product is the product itself.
+    ''' </summary>
+    Private Sub Cmyproduct_CheckedChanged(sender As Object, e As EventArgs) Handles Cmyproduct.CheckedChanged
+        If Cmyproduct.Enabled = False Then Exit Sub
+        If Cmyproduct.Checked Then
+            Pcode_promo.Text = Pcode.Text.Trim
+            Pname_promo.Text = Pname1.Text.Trim
+        Else
+            Pcode_promo.Clear()
+            Pname_promo.Clear()
+        End If
+        enable_txt()
+    End Sub
+
+    ''' <summary>
+    ''' The free product is another product, found by its code.
+    ''' </summary>
+    Private Sub BSpro_promo_Click(sender As Object, e As EventArgs) Handles BSpro_promo.Click
+        Dim code As String = InputBox("ใส่รหัสสินค้าสมนาคุณ", msgbox_info).Trim
+        If code = "" Then Exit Sub
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select Pname1 From product where Pcode=@Pcode"
+                .Parameters.AddWithValue("@Pcode", code)
+                Dim name As Object = .ExecuteScalar
+                If name Is Nothing Then
+                    MsgBox("ไม่มีรหัสสินค้า : " & code & " อยู่ในระบบ", MsgBoxStyle.Exclamation, msgbox_warning)
+                    Exit Sub
+                End If
+                Pcode_promo.Text = code
+                Pname_promo.Text = name.ToString
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The discount of one unit: a percent of the normal price or an amount in baht, as dis_type
+    ''' says; the net price is what is left of the normal price.
+    ''' </summary>
+    Sub cal_discount()
+        Dim price As Double = Val(CommaCut(Pprice.Text))
+        Dim rate As Double = Val(CommaCut(Tdis_rate.Text))
+        Dim dis As Double = rate
+        If dis_type.Text = DisType(0) Then dis = price * rate / 100
+        Tdis.Text = dis.ToString("#,##0.00")
+        Tdiscount_unit_net.Text = (price - dis).ToString("#,##0.00")
+    End Sub
+
+    Private Sub dis_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles dis_type.SelectedIndexChanged
+        cal_discount()
+    End Sub
+
+    ''' <summary>
+    ''' Money boxes are typed without thousands commas and shown with them; an empty value is
+    ''' cleared on focus and comes back as 0.00.
+    ''' </summary>
+    Private Sub money_GotFocus(sender As Object, e As EventArgs) Handles Pcost.GotFocus, Pprice.GotFocus, Pprice1.GotFocus, Pprice2.GotFocus, Pprice3.GotFocus, Pprice4.GotFocus, Tdis_rate.GotFocus, TcostPacket.GotFocus
+        Dim t As TextBox = CType(sender, TextBox)
+        If t.ReadOnly Then Exit Sub
+        t.Text = CommaCut(t.Text)
+        If Val(t.Text) = 0 Then t.Clear()
+        t.SelectAll()
+    End Sub
+
+    Private Sub money_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Pcost.KeyPress, Pprice.KeyPress, Pprice1.KeyPress, Pprice2.KeyPress, Pprice3.KeyPress, Pprice4.KeyPress, Tdis_rate.KeyPress, TcostPacket.KeyPress, Pqty.KeyPress, Pwarn1.KeyPress, Pwarn2.KeyPress, Tbuy_qty.KeyPress, Tdiscount_buy_qty.KeyPress, Tpromo_qty.KeyPress, TqtySplit.KeyPress
+        e.Handled = CheckDigitOnly(Asc(e.KeyChar))
+    End Sub
+
+    Private Sub money_LostFocus(sender As Object, e As EventArgs) Handles Pcost.LostFocus, Pprice.LostFocus, Pprice1.LostFocus, Pprice2.LostFocus, Pprice3.LostFocus, Pprice4.LostFocus, Tdis_rate.LostFocus, TcostPacket.LostFocus
+        Dim t As TextBox = CType(sender, TextBox)
+        If t.ReadOnly Then Exit Sub
+        t.Text = Val(CommaCut(t.Text)).ToString("#,##0.00")
+        cal_discount()
+    End Sub
+
+    ''' <summary>
+    ''' Quantities are plain numbers (the save passes them as typed); an empty one comes back as 0.
+    ''' </summary>
+    Private Sub qty_GotFocus(sender As Object, e As EventArgs) Handles Pqty.GotFocus, Pwarn1.GotFocus, Pwarn2.GotFocus, Tbuy_qty.GotFocus, Tdiscount_buy_qty.GotFocus, Tpromo_qty.GotFocus, TqtySplit.GotFocus
+        Dim t As TextBox = CType(sender, TextBox)
+        If t.ReadOnly Then Exit Sub
+        If Val(t.Text) = 0 Then t.Clear()
+    End Sub
+
+    Private Sub qty_LostFocus(sender As Object, e As EventArgs) Handles Pqty.LostFocus, Pwarn1.LostFocus, Pwarn2.LostFocus, Tbuy_qty.LostFocus, Tdiscount_buy_qty.LostFocus, Tpromo_qty.LostFocus, TqtySplit.LostFocus
+        Dim t As TextBox = CType(sender, TextBox)
+        If t.ReadOnly Then Exit Sub
+        t.Text = Val(CommaCut(t.Text)).ToString
+    End Sub
+
+    ''' <summary>
+    ''' The split-unit calculator: the cost of one small unit is the pack's cost over its pieces;
+    ''' Bok puts it into the cost.
+    ''' </summary>
+    Private Sub split_TextChanged(sender As Object, e As EventArgs) Handles TcostPacket.TextChanged, TqtySplit.TextChanged
+        Dim n As Double = Val(CommaCut(TqtySplit.Text))
+        If n > 0 Then TcostSplit.Text = (Val(CommaCut(TcostPacket.Text)) / n).ToString("#,##0.00") Else TcostSplit.Text = "0.00"
+    End Sub
+
+    Private Sub BsplitUnit_Click(sender As Object, e As EventArgs) Handles BsplitUnit.Click
+        PsplitUnit.Visible = True
+        PsplitUnit.BringToFront()
+        TcostPacket.Focus()
+    End Sub
+
+    Private Sub BClosePsplitUnit_Click(sender As Object, e As EventArgs) Handles BClosePsplitUnit.Click
+        PsplitUnit.Visible = False
+    End Sub
+
+    Private Sub Bok_Click(sender As Object, e As EventArgs) Handles Bok.Click
+        Pcost.Text = TcostSplit.Text
+        PsplitUnit.Visible = False
+    End Sub
+
+    Private Sub Lprice_copy_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Lprice_copy.LinkClicked
+        If Pprice.Enabled = False Then Exit Sub
+        Pprice1.Text = Pprice.Text
+        Pprice2.Text = Pprice.Text
+        Pprice3.Text = Pprice.Text
+        Pprice4.Text = Pprice.Text
+    End Sub
+
+    ''' <summary>
+    ''' The price level whose percent helper is open: Tdis_cal1 takes a percent off the normal
+    ''' price for it.
+    ''' </summary>
+    Dim dis_cal_price As TextBox
+
+    Private Sub Ldis_cal_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles Ldis_cal1.LinkClicked, Ldis_cal2.LinkClicked, Ldis_cal3.LinkClicked, Ldis_cal4.LinkClicked
+        If Tdis_cal1.Enabled = False Then Exit Sub
+        dis_cal_price = New TextBox() {Pprice1, Pprice2, Pprice3, Pprice4}(Array.IndexOf(New LinkLabel() {Ldis_cal1, Ldis_cal2, Ldis_cal3, Ldis_cal4}, sender))
+        Tdis_cal1.Clear()
+        Tdis_cal1.Location = New Point(Tdis_cal1.Left, dis_cal_price.Top)
+        Tdis_cal1.Visible = True
+        Tdis_cal1.Focus()
+    End Sub
+
+    Private Sub Tdis_cal1_TextChanged(sender As Object, e As EventArgs) Handles Tdis_cal1.TextChanged
+        If dis_cal_price Is Nothing Or Tdis_cal1.Visible = False Then Exit Sub
+        Dim price As Double = Val(CommaCut(Pprice.Text))
+        dis_cal_price.Text = (price - price * Val(Tdis_cal1.Text) / 100).ToString("#,##0.00")
+    End Sub
+
+    ''' <summary>
+    ''' Enter closes the percent helper and goes back to the price it set.
+    ''' </summary>
+    Private Sub Tdis_cal1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Tdis_cal1.KeyPress
+        e.Handled = CheckDigitOnly(Asc(e.KeyChar))
+        If e.KeyChar = Chr(13) Then
+            Tdis_cal1.Visible = False
+            dis_cal_price.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Codes are typed in English letters and digits, as the sale screen's barcode box takes them.
+    ''' </summary>
+    Private Sub Pcode_GotFocus(sender As Object, e As EventArgs) Handles Pcode.GotFocus
+        Try
+            InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(dten)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Pcode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Pcode.KeyPress
+        e.Handled = CheckNum_UpperChar(Asc(e.KeyChar))
+        If e.KeyChar = Chr(13) Then Pname1.Focus()
+    End Sub
+
+    Private Sub Pcode_LostFocus(sender As Object, e As EventArgs) Handles Pcode.LostFocus
+        Pcode.Text = Pcode.Text.Trim
+    End Sub
+
+    ''' <summary>
+    ''' A typed code of len_id_code characters is the form of the automatic codes, so Lcodelen warns
+    ''' while it stands; the product's own free gift follows the code.
+    ''' </summary>
+    Private Sub Pcode_TextChanged(sender As Object, e As EventArgs) Handles Pcode.TextChanged
+        Lcodelen.Visible = (Cauto_code.Checked = False And Flag_Product = False And Pcode.Text.Trim.Length = len_id_code)
+        If Cmyproduct.Checked Then Pcode_promo.Text = Pcode.Text.Trim
+    End Sub
+
+    ''' <summary>
+    ''' The title bar moves the screen.
+    ''' </summary>
+    Dim drag_from As Point
+    Dim dragging As Boolean
+
+    Private Sub lblTopicFrm_MouseDown(sender As Object, e As MouseEventArgs) Handles lblTopicFrm.MouseDown
+        If e.Button = MouseButtons.Left Then
+            dragging = True
+            drag_from = e.Location
+        End If
+    End Sub
+
+    Private Sub lblTopicFrm_MouseMove(sender As Object, e As MouseEventArgs) Handles lblTopicFrm.MouseMove
+        If dragging Then Me.Location = New Point(Me.Left + e.X - drag_from.X, Me.Top + e.Y - drag_from.Y)
+    End Sub
+
+    Private Sub lblTopicFrm_MouseUp(sender As Object, e As MouseEventArgs) Handles lblTopicFrm.MouseUp
+        dragging = False
     End Sub
 End Class

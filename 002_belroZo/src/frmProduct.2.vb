@@ -29,7 +29,7 @@ Partial Public Class frmProduct
     ''' Clearing every Pro_to_* flag stops the next opening of this form from sending items to a
     ''' screen it was not opened for.
     ''' </summary>
-    Private Sub frmProduct_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmProduct_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Pro_to_sale = False
         Pro_to_PO = False
         Pro_to_StockIn = False
@@ -48,7 +48,7 @@ Partial Public Class frmProduct
         End Try
     End Sub
 
-    Private Sub frmProduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmProduct_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Any error here, such as an empty cell value, is swallowed and the key press does
         ' nothing.
         Try
@@ -94,6 +94,8 @@ Partial Public Class frmProduct
                         End If
                     End If
                 End If
+            ElseIf (Pro_to_PO Or Pro_to_QU Or Pro_to_StockIn Or Pro_to_Barcode2) And dgvData.RowCount > 0 And e.KeyCode = Keys.Return And e.Control Then
+                product_to_target()
             End If
         Catch ex As Exception
         End Try
@@ -174,7 +176,7 @@ Partial Public Class frmProduct
         End Try
     End Sub
 
-    Private Sub frmProduct_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmProduct_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             With Conn
                 If .State = ConnectionState.Open Then
@@ -246,6 +248,7 @@ Partial Public Class frmProduct
                     str_having = " HAVING Sum(sl.Pqty_balance)<=p.Pwarn2"
                 ElseIf Rtype.Checked = True Then
                     str_where &= " AND p.type_id=@type_id"
+                    what_search.Text = Rtype.Text & ": " & type_name.Text
                 ElseIf Rqty.Checked = True Then
                     ' Only the three signs of Ccomp reach the SQL text.
                     Dim str_comp As String = "="
@@ -281,6 +284,9 @@ Partial Public Class frmProduct
                 With dgvData
                     .Columns.Clear()
                     .DataSource = dt
+                    ' The row's own buttons: view/edit and adjust stock (dgvData_CellContentClick).
+                    .Columns.Add(New DataGridViewButtonColumn With {.Name = "Pedit", .HeaderText = "แก้ไข", .Text = "แก้ไข", .UseColumnTextForButtonValue = True, .Width = 60})
+                    .Columns.Add(New DataGridViewButtonColumn With {.Name = "Paddstock", .HeaderText = "ปรับสต๊อก", .Text = "ปรับสต๊อก", .UseColumnTextForButtonValue = True, .Width = 80})
                     .Columns("type_id").Visible = False
                     .Columns("type_name").Visible = False
                     .Columns("Pname2").Visible = False

@@ -294,11 +294,14 @@ Partial Public Class frmProduct
     Private Sub MENUBAR_print_Click(sender As Object, e As EventArgs) Handles MENUBAR_print.Click
         Try
             If dgvData.RowCount < 1 Then Exit Sub
+            ' The list of one type prints by type, on the Crystal report.
+            If Rtype.Checked Then Print_Product_Type() : Exit Sub
             Dim comReport As New rptDataProductAR
             comReport.Document.Printer.PrinterName = ""
             comReport.Run()
 
-            Dim Rform As New rptfrmPreviewAR
+            ' The default instance, whose document MyButton_Click prints.
+            Dim Rform As rptfrmPreviewAR = rptfrmPreviewAR
             Rform.Viewer1.Document = comReport.Document
             Rform.Show()
             ' The viewer's own toolbar item at index 2 is hidden, and the custom Print button is
@@ -463,7 +466,7 @@ Partial Public Class frmProduct
         End Try
     End Sub
 
-    Private Sub MENUBAR_addstock_Click(sender As Object, e As EventArgs) Handles MENUBAR_addstock.Click
+    Private Sub MENUBAR_addstock_Click(sender As Object, e As EventArgs) Handles MENUBAR_addstock.Click, CMS_addstock.Click
         ' Adding stock lots needs the same MCu2 permission as serial entry.
         If MCu2 = "0" Then
             MsgBox("ผู้ใช้งาน " & login_name & " ไม่มีสิทธิในการ" & frmemployee.Cu2.Text, MsgBoxStyle.Exclamation, msgbox_warning)
@@ -570,6 +573,166 @@ Partial Public Class frmProduct
 
     Private Sub type_name_TextChanged(sender As Object, e As EventArgs) Handles type_name.TextChanged
 
+    End Sub
+
+    ''' <summary>
+    ''' MCu2 ("0" = refused) guards the jobs that change product data.
+    ''' </summary>
+    Private Function product_right() As Boolean
+        If MCu2 = "0" Then
+            MsgBox("ผู้ใช้งาน " & login_name & " ไม่มีสิทธิในการ" & frmemployee.Cu2.Text, MsgBoxStyle.Exclamation, msgbox_warning)
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Opens the add-product screen empty (Flag_Product False); its Badd starts a new product. F1
+    ''' comes here through Timer1, which stops until Timer2 starts it again, so a held key opens it
+    ''' once. A product screen already open is brought to the front as it is.
+    ''' </summary>
+    Private Sub MENUBAR_addproduct_Click(sender As Object, e As EventArgs) Handles MENUBAR_addproduct.Click
+        Timer1.Enabled = False
+        Timer2.Enabled = True
+        If product_right() = False Then Exit Sub
+        If Application.OpenForms("frmAddProduct") IsNot Nothing Then frmAddProduct.Activate() : Exit Sub
+        Flag_Product = False
+        frmAddProduct.Show()
+        frmAddProduct.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the current product in the add-product screen to view and edit (Flag_Product True).
+    ''' </summary>
+    Private Sub CMS_edit_Click(sender As Object, e As EventArgs) Handles CMS_edit.Click
+        If dgvData.CurrentRow Is Nothing Then Exit Sub
+        If product_right() = False Then Exit Sub
+        If Application.OpenForms("frmAddProduct") IsNot Nothing Then frmAddProduct.Activate() : Exit Sub
+        Flag_Product = True
+        frmAddProduct.Show()
+        frmAddProduct.Activate()
+        frmAddProduct.edit_product(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the current product with its stock lots, promotion, serial numbers and unit groups,
+    ''' after the user confirms.
+    ''' </summary>
+    Private Sub CMS_del_Click(sender As Object, e As EventArgs) Handles CMS_del.Click
+        If dgvData.CurrentRow Is Nothing Then Exit Sub
+        If product_right() = False Then Exit Sub
+        If MsgBox("ต้องการลบสินค้า : " & dgvData.CurrentRow.Cells("Pname1").Value.ToString & " ใช่หรือไม่?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, msgbox_confirm) <> vbYes Then Exit Sub
+        Try
+            With Cmd
+                Tr = Conn.BeginTransaction
+                .CommandType = CommandType.Text
+                .Connection = Conn
+                .Transaction = Tr
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@Pcode", dgvData.CurrentRow.Cells("Pcode").Value.ToString)
+                For Each table As String In New String() {"product", "stocklog", "promotion", "productsn", "productunit"}
+                    .CommandText = "delete from " & table & " where Pcode=@Pcode"
+                    .ExecuteNonQuery()
+                Next
+                Tr.Commit()
+                .Transaction = Nothing
+            End With
+            MsgBox("ลบสินค้าเสร็จสมบูรณ์", MsgBoxStyle.Information, msgbox_info)
+            Bsearch.PerformClick()
+        Catch ex As Exception
+            Tr.Rollback()
+            MsgBox("การทำรายการผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The menu names the product of the row and offers to stop or to resume selling it, as its
+    ''' Pnosale stands; an empty list opens no menu.
+    ''' </summary>
+    Private Sub CMS_product_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles CMS_product.Opening
+        If dgvData.CurrentRow Is Nothing Then
+            e.Cancel = True
+            Exit Sub
+        End If
+        CMS_product_data.Text = dgvData.CurrentRow.Cells("Pname1").Value.ToString
+        If dgvData.CurrentRow.Cells("Pnosale").Value.ToString = "1" Then CMS_nosale.Text = ProNoSaleOrSale(1) Else CMS_nosale.Text = ProNoSaleOrSale(0)
+    End Sub
+
+    ''' <summary>
+    ''' The type list only lists the types: no Type_to_* flag is left set for it.
+    ''' </summary>
+    Private Sub MENUBAR_protype_Click(sender As Object, e As EventArgs) Handles MENUBAR_protype.Click
+        Type_to_AddProduct = False
+        Type_to_Product = False
+        Type_to_ProductPromo = False
+        frmProductType.Show()
+        frmProductType.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' frmProductType writes the type chosen into type_id and type_name and lists its products.
+    ''' </summary>
+    Private Sub BStype_Click(sender As Object, e As EventArgs) Handles BStype.Click
+        Type_to_Product = True
+        Type_to_AddProduct = False
+        Type_to_ProductPromo = False
+        frmProductType.Show()
+        frmProductType.Activate()
+    End Sub
+
+    Private Sub Rqty_CheckedChanged(sender As Object, e As EventArgs) Handles Rqty.CheckedChanged
+        Tqty.Enabled = Rqty.Checked
+        Ccomp.Enabled = Rqty.Checked
+        If Rqty.Checked And Ccomp.SelectedIndex < 0 Then Ccomp.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Searching by type fills the type list; its first type is listed at once.
+    ''' </summary>
+    Private Sub Rtype_CheckedChanged(sender As Object, e As EventArgs) Handles Rtype.CheckedChanged
+        BStype.Enabled = Rtype.Checked
+        BStype.Visible = Rtype.Checked
+        If Rtype.Checked Then show_type()
+    End Sub
+
+    Private Sub dgvData_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellContentClick
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        If dgvData.Columns(e.ColumnIndex).Name = "Pedit" Then
+            CMS_edit_Click(sender, e)
+        ElseIf dgvData.Columns(e.ColumnIndex).Name = "Paddstock" Then
+            MENUBAR_addstock_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opened by another screen (a Pro_to_* flag), a double-click sends the product there as
+    ''' Ctrl+Enter does; opened from the menu, it opens the product to view and edit.
+    ''' </summary>
+    Private Sub dgvData_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        If Pro_to_sale Or Pro_to_PO Or Pro_to_QU Or Pro_to_StockIn Or Pro_to_Barcode2 Then
+            frmProduct_KeyDown(Me, New KeyEventArgs(Keys.Return Or Keys.Control))
+        Else
+            CMS_edit_Click(sender, e)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sends the current product to the purchase order, quotation, stock-in or barcode screen that
+    ''' opened the list (the sale has its own path in frmProduct_KeyDown).
+    ''' </summary>
+    Sub product_to_target()
+        Dim code As String = dgvData.CurrentRow.Cells("Pcode").Value.ToString
+        If Pro_to_PO Then
+            frmPO.product_to_PO(code)
+        ElseIf Pro_to_QU Then
+            frmQU.product_to_QU(code)
+        ElseIf Pro_to_StockIn Then
+            frmStockIn.product_to_stockin(code)
+        ElseIf Pro_to_Barcode2 Then
+            frmBarcode2.target_barcode(code, dgvData.CurrentRow.Cells("Pname1").Value.ToString, CDbl(dgvData.CurrentRow.Cells("Pprice").Value).ToString("#,##0.00"))
+        End If
+        play_panel_slide()
     End Sub
 
 End Class

@@ -82,6 +82,7 @@ Public Class frmProductType
         ElseIf Type_to_Product Then
             frmProduct.type_id.Text = id
             frmProduct.type_name.Text = name
+            frmProduct.showProduct()
             Type_to_Product = False
             Me.Close()
         End If
