@@ -650,6 +650,13 @@ Partial Public Class frmAddProduct
         Bsave.Enabled = True
         Badd.Enabled = False
         Bcopy.Enabled = False
+        set_code()
+    End Sub
+
+    ''' <summary>
+    ''' The next automatic code, or an empty code box for the user to type in.
+    ''' </summary>
+    Sub set_code()
         If Cauto_code.Checked Then
             Pcode.Text = auto_code()
         Else
@@ -690,12 +697,7 @@ Partial Public Class frmAddProduct
     Private Sub Cauto_code_CheckedChanged(sender As Object, e As EventArgs) Handles Cauto_code.CheckedChanged
         If Cauto_code.Enabled = False Then Exit Sub
         Pcode.Enabled = Not Cauto_code.Checked
-        If Cauto_code.Checked Then
-            Pcode.Text = auto_code()
-        Else
-            Pcode.Clear()
-            Pcode.Focus()
-        End If
+        set_code()
     End Sub
 
     ''' <summary>

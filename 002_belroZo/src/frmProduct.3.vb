@@ -659,21 +659,11 @@ Partial Public Class frmProduct
     End Sub
 
     ''' <summary>
-    ''' The type list only lists the types: no Type_to_* flag is left set for it.
+    ''' From BStype, frmProductType writes the type chosen into type_id and type_name and lists its
+    ''' products; from the toolbar it only lists the types.
     ''' </summary>
-    Private Sub MENUBAR_protype_Click(sender As Object, e As EventArgs) Handles MENUBAR_protype.Click
-        Type_to_AddProduct = False
-        Type_to_Product = False
-        Type_to_ProductPromo = False
-        frmProductType.Show()
-        frmProductType.Activate()
-    End Sub
-
-    ''' <summary>
-    ''' frmProductType writes the type chosen into type_id and type_name and lists its products.
-    ''' </summary>
-    Private Sub BStype_Click(sender As Object, e As EventArgs) Handles BStype.Click
-        Type_to_Product = True
+    Private Sub BStype_Click(sender As Object, e As EventArgs) Handles BStype.Click, MENUBAR_protype.Click
+        Type_to_Product = (sender Is BStype)
         Type_to_AddProduct = False
         Type_to_ProductPromo = False
         frmProductType.Show()
