@@ -36,8 +36,8 @@ INSERT INTO printerdevice (printer_name, paper_size, copy_type, print_preview, t
   ('', '1', '0', '1', '', '0', '', '');
 
 -- Label layouts in millimetres: left, right, top, bottom margins, label width and height,
--- column and row gap. Bid 3, 4, 5: sticker sheets of 3, 4 and 5 labels across; Bid 7, 9, 10:
--- A4 sheets of 4 x 10, 3 x 10 and 3 x 8 labels.
+-- column and row gap. Bid 3, 4, 5: A4 paper (frmBarcode2 Rtype1), 3, 4 and 5 labels across;
+-- Bid 7, 9, 10: the other label paper (Rtype2), A7 (4 x 10), A9 (3 x 10) and A10 (3 x 8 labels).
 INSERT INTO barcode (Bid, Bleft, Bright, Btop, Bbottom, Bboxwidth, Bboxheight, Bspacecol, Bspacerow) VALUES
   (3,  2, 2,  2,  2, 32, 25, 2, 2),
   (4,  2, 2,  2,  2, 24, 20, 2, 2),

@@ -8,7 +8,7 @@ Partial Public Class frmBarcode2
     Friend WithEvents CshowPrice As System.Windows.Forms.CheckBox
 
 #Region "Function"
-    Private Sub Bprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bprint.Click
         Try
             Dim dsR As New DSSALE
             ' An empty grid makes no report and shows no message.
@@ -42,8 +42,8 @@ Partial Public Class frmBarcode2
             Dim Sunit4 As String
             Dim Sunit5 As String
 
-            ' Slots 4 and 5 are filled only when RcolumnType2 is checked. Presetting them keeps
-            ' them assigned in three-column mode, where they are never read.
+            ' Slots 4 and 5 are filled only when RcolumnType3 is checked. Presetting them keeps
+            ' them assigned in the other layouts, where they are never read.
             Scode4 = Empty_Value
             Scode5 = Empty_Value
 
@@ -73,7 +73,7 @@ Partial Public Class frmBarcode2
                 Else
                     Scode3 = "*" & rData.Cells("A3").Value & "*"
                 End If
-                If RcolumnType2.Checked = True Then
+                If RcolumnType3.Checked = True Then
                     If rData.Cells("A4").Value = "" Then
                         Scode4 = ""
                     Else
@@ -103,7 +103,7 @@ Partial Public Class frmBarcode2
                 Else
                     Sprice3 = "ราคา"
                 End If
-                If RcolumnType2.Checked = True Then
+                If RcolumnType3.Checked = True Then
                     If rData.Cells("A4").Value = "" Then
                         Sprice4 = ""
                     Else
@@ -132,7 +132,7 @@ Partial Public Class frmBarcode2
                 Else
                     Sunit3 = Money_unit
                 End If
-                If RcolumnType2.Checked = True Then
+                If RcolumnType3.Checked = True Then
                     If rData.Cells("A4").Value = "" Then
                         Sunit4 = ""
                     Else
@@ -357,7 +357,7 @@ Partial Public Class frmBarcode2
     ''' The grid's columns are rebuilt for the type chosen in Rtype1, so the A, B and C cell names
     ''' read at print time come from AddCellType1 or AddCellType2.
     ''' </summary>
-    Private Sub Bclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bclear.Click
         dgvData.Rows.Clear()
         dgvData.Columns.Clear()
         If Rtype1.Checked = True Then

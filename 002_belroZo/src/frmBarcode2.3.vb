@@ -30,7 +30,7 @@ Partial Public Class frmBarcode2
     ''' row spacing. BarCodeTypeName is indexed 0 to 5 in the same order as the six layouts. If
     ''' neither Rtype is checked, the boxes keep their old values.
     ''' </summary>
-    Private Sub RcolumnType1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcolumnType1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcolumnType1.CheckedChanged, RcolumnType2.CheckedChanged, RcolumnType3.CheckedChanged, Rtype1.CheckedChanged
         If Rtype1.Checked = True Then
             If RcolumnType1.Checked = True Then
 
@@ -141,12 +141,12 @@ Partial Public Class frmBarcode2
     ''' The grid is cleared before the layout changes, because its cells follow the old layout's
     ''' column count.
     ''' </summary>
-    Private Sub RcolumnType1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RcolumnType1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RcolumnType1.Click, RcolumnType2.Click, RcolumnType3.Click
         Bclear.PerformClick()
     End Sub
 #End Region
 #Region "data-selector-keypress"
-    Private Sub Tbox_width_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tbox_width_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ttop.GotFocus, Tleft.GotFocus, Tright.GotFocus, Tbottom.GotFocus, Tspace_row.GotFocus, Tspace_col.GotFocus, Tbox_width.GotFocus, Tbox_height.GotFocus
         ' highlight selectText box
         If Ttop.Focused = True Then
             Ttop.BackColor = Color.Yellow
@@ -182,14 +182,14 @@ Partial Public Class frmBarcode2
         End If
 
     End Sub
-    Private Sub Ttop_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Ttop_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Ttop.KeyPress, Tleft.KeyPress, Tright.KeyPress, Tbottom.KeyPress, Tspace_row.KeyPress, Tspace_col.KeyPress, Tbox_width.KeyPress, Tbox_height.KeyPress
         ' CheckDigitOnly returning True marks the key as handled, which drops the character from
         ' the box.
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))
     End Sub
 #End Region
 #Region "CMS-Manage-Data"
-    Private Sub CMS_del_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CMS_del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_del.Click
         Try
             ' Clearing only happens for Rtype1. For Rtype2 this handler changes nothing.
             If Rtype1.Checked = True Then
@@ -229,7 +229,7 @@ Partial Public Class frmBarcode2
     ''' <summary>
     ''' Any exception here is swallowed, and the menu keeps whatever enabled state it had before.
     ''' </summary>
-    Private Sub CMS_manager_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub CMS_manager_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CMS_manager.Opening
         Try
             If dgvData.RowCount > 0 Then
                 ' This reads row_idx and col_idx, not the current cell, so those two fields must
@@ -252,12 +252,12 @@ Partial Public Class frmBarcode2
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Rtype1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Rtype1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rtype1.CheckedChanged
         If Rtype1.Checked = True Then
-            ' The grid is cleared in both branches. Choosing Rtype1 also resets the layout to
-            ' RcolumnType1 and hides the preview options.
-            Bclear.PerformClick()
+            ' The grid is cleared in both branches. Choosing Rtype1 first resets the layout to
+            ' RcolumnType1, so the grid is built for it, and hides the preview options.
             RcolumnType1.Checked = True
+            Bclear.PerformClick()
             PprnpreviewOption.Visible = False
         Else
             Bclear.PerformClick()
@@ -266,9 +266,9 @@ Partial Public Class frmBarcode2
     End Sub
 #End Region
 #Region "lostfocus"
-    Private Sub Tbox_width_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tbox_width_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tbox_width.LostFocus
     End Sub
-    Private Sub Tbox_height_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tbox_height_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tbox_height.LostFocus
     End Sub
 #End Region
 #Region "saving-value"
@@ -277,7 +277,7 @@ Partial Public Class frmBarcode2
     ''' boxes fall back to "0" when left empty; the box width and height boxes have no such
     ''' fallback, so they are the ones that usually trigger this warning.
     ''' </summary>
-    Private Sub Lsave_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lsave_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lsave.LinkClicked
         If Tleft.Text.Trim.Length > 0 And Tright.Text.Trim.Length > 0 And Ttop.Text.Trim.Length > 0 And Tbottom.Text.Trim.Length > 0 And _
             Tbox_width.Text.Trim.Length > 0 And Tbox_height.Text.Trim.Length > 0 And Tspace_col.Text.Trim.Length > 0 And Tspace_row.Text.Trim.Length > 0 Then
         Else
@@ -350,28 +350,28 @@ Partial Public Class frmBarcode2
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
-    Private Sub Tleft_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tleft_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tleft.LostFocus
         ' An empty box is turned into "0" so the save check accepts it.
         If Tleft.Text.Trim = "" Then Tleft.Text = "0"
     End Sub
-    Private Sub Tright_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tright_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tright.LostFocus
         If Tright.Text.Trim = "" Then Tright.Text = "0"
     End Sub
-    Private Sub Ttop_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ttop_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ttop.LostFocus
         If Ttop.Text.Trim = "" Then Ttop.Text = "0"
     End Sub
-    Private Sub Tbottom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tbottom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tbottom.LostFocus
         If Tbottom.Text.Trim = "" Then Tbottom.Text = "0"
     End Sub
-    Private Sub Tspace_col_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tspace_col_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tspace_col.LostFocus
         If Tspace_col.Text.Trim = "" Then Tspace_col.Text = "0"
     End Sub
-    Private Sub Tspace_row_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tspace_row_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tspace_row.LostFocus
         If Tspace_row.Text.Trim = "" Then Tspace_row.Text = "0"
     End Sub
 #End Region
 #Region "print-preview"
-    Private Sub PrnPreDlg_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PrnPreDlg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrnPreDlg.Load
         ' The new dialog is replaced at once by PrnPreDlg, so these settings apply to the form's
         ' own preview dialog.
         Dim Prn As New PrintPreviewDialog
@@ -383,7 +383,7 @@ Partial Public Class frmBarcode2
             .PrintPreviewControl.Zoom = CDbl(CBzoom.Text) / 100 ' zoom %
         End With
     End Sub
-    Private Sub Bprint2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Bprint2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bprint2.Click
 
 
         ' Page sizes are in millimetres as {width, height}, one per column layout.

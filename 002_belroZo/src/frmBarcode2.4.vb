@@ -18,7 +18,7 @@ Partial Public Class frmBarcode2
     ''' otherwise three. A blank, non-numeric or out-of-range margin or size box throws here, and
     ''' the Catch below reports it.
     ''' </summary>
-    Private Sub PrnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
         Try
             Dim array_str As String
             array_str = ""
@@ -271,6 +271,17 @@ Partial Public Class frmBarcode2
                         arr_data.SetValue(m2, 16)
                         arr_data.SetValue(m3, 17)
                     End If
+                    ' A price text typed over a label (CMS_input_text) prints in place of its price.
+                    ' The local arr_data above hides the global one, which is therefore named in full.
+                    For idx As Integer = 0 To my_type Step + 1
+                        If Module1.arr_data(idx, i) <> "" Then
+                            If RcolumnType1.Checked = True Then
+                                arr_data2.SetValue(Module1.arr_data(idx, i), idx + 12)
+                            Else
+                                arr_data.SetValue(Module1.arr_data(idx, i), idx + 9)
+                            End If
+                        End If
+                    Next
 
 
                     ' ปริ๊น ทุกๆแถว แถวละ 1 ประโยค
@@ -434,7 +445,7 @@ Partial Public Class frmBarcode2
     ''' Preview only runs when Rtype1 is checked. Each column layout has its own report class, and
     ''' every click builds a new report and opens a new, non-modal preview window.
     ''' </summary>
-    Private Sub Bprint3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bprint3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bprint3.Click
         ' The printer name is refreshed before the Try, so a failure here is not caught by this
         ' handler.
         lblPrinterName.Text = DefaultPrinterName()
@@ -471,7 +482,7 @@ Partial Public Class frmBarcode2
     ''' Opens the override panel for the cell last clicked in the grid, which row_idx and col_idx
     ''' hold. Any existing override text is prefilled.
     ''' </summary>
-    Private Sub CMS_input_text_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CMS_input_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_input_text.Click
         Try
             If arr_data(col_idx, row_idx) <> "" Then
                 TinputBox.Text = arr_data(col_idx, row_idx)
@@ -497,7 +508,7 @@ Partial Public Class frmBarcode2
         End Try
     End Sub
 
-    Private Sub BinputBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BinputBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BinputBox.Click
         ' Trimming means whitespace-only input clears the override instead of storing blanks.
         set_arr_data(TinputBox.Text.Trim())
     End Sub
@@ -524,9 +535,9 @@ Partial Public Class frmBarcode2
         PinputBox.Visible = False
     End Sub
 
-    Private Sub dgvData_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub dgvData_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvData.CellMouseDown
         Try
-            If e.Button = Windows.Forms.MouseButtons.Right Or Windows.Forms.MouseButtons.Left Then
+            If e.Button = Windows.Forms.MouseButtons.Right Or e.Button = Windows.Forms.MouseButtons.Left Then
                 ' Header clicks report index −1. They leave row_idx and col_idx on the previous
                 ' cell.
                 If e.RowIndex < 0 Or e.ColumnIndex < 0 Then
@@ -545,13 +556,13 @@ Partial Public Class frmBarcode2
     ''' Stores where the cursor grabbed the panel, relative to its top-left corner, so the panel
     ''' moves without jumping under the pointer.
     ''' </summary>
-    Private Sub PinputBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PinputBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PinputBox.MouseDown, LinputTopic.MouseDown
         drag = True
         mousex = Windows.Forms.Cursor.Position.X - PinputBox.Left
         mousey = Windows.Forms.Cursor.Position.Y - PinputBox.Top
     End Sub
 
-    Private Sub PinputBox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PinputBox_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PinputBox.MouseMove, LinputTopic.MouseMove
         If drag Then
             PinputBox.Top = Windows.Forms.Cursor.Position.Y - mousey
             PinputBox.Left = Windows.Forms.Cursor.Position.X - mousex
@@ -575,11 +586,11 @@ Partial Public Class frmBarcode2
         End If
     End Sub
 
-    Private Sub PinputBox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PinputBox_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PinputBox.MouseUp, LinputTopic.MouseUp
         drag = False
     End Sub
 
-    Private Sub TinputBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TinputBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TinputBox.KeyPress
         ' Enter submits the override text the same way as the button.
         If e.KeyChar = ChrW(13) Then
             BinputBox.PerformClick()

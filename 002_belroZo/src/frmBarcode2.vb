@@ -20,6 +20,32 @@ Partial Public Class frmBarcode2
     Friend WithEvents RcolumnType3 As System.Windows.Forms.RadioButton
 
     Dim row_height As Integer
+
+    ''' <summary>
+    ''' Opens the form's connection (Lsave), loads the saved measures (show_barcode) and builds the
+    ''' grid and the measure boxes for the sheet family and layout that are checked.
+    ''' </summary>
+    Private Sub frmBarcode2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            With Conn
+                If .State = ConnectionState.Open Then .Close()
+                .ConnectionString = strconn
+                .Open()
+            End With
+        Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
+        End Try
+        Me.Text = program_name
+        lblPrinterName.Text = DefaultPrinterName()
+        ' CBzoom gives the zoom of Bprint2's preview in percent (PrnPreDlg_Load).
+        If CBzoom.Items.Count = 0 Then CBzoom.Items.AddRange(New String() {"50", "75", "100", "150", "200"})
+        CBzoom.Text = "100"
+        row_height = 26
+        show_barcode()
+        Bclear_Click(Bclear, EventArgs.Empty)
+        RcolumnType1_CheckedChanged(RcolumnType1, EventArgs.Empty)
+        PprnpreviewOption.Visible = Rtype2.Checked
+    End Sub
     ''' <summary>
     ''' Builds one visible group A and two hidden groups B and C, each with one column per label
     ''' across. It assumes the grid has no columns or rows yet, since rows are indexed from 0 and
@@ -207,14 +233,14 @@ Partial Public Class frmBarcode2
             Tspace_row.Text = margin_barcode5(7).ToString
         End If
     End Sub
-    Private Sub dgvData_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgvData_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellClick
 
     End Sub
     Private Sub SelectorClick(sender As Object, e As EventArgs)
         MsgBox("Command...")
     End Sub
 
-    Private Sub dgvData_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dgvData_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvData.CellDoubleClick
         ' Only Pro_to_Barcode2 is left True before the product list opens. All the other targets
         ' are cleared first so that only this form is marked.
         Pro_to_sale = False
@@ -239,6 +265,17 @@ Partial Public Class frmBarcode2
     ''' Sub stops after one placement per call.
     ''' </summary>
     Sub target_barcode(ByVal barcode As String, ByVal barcodeName As String, ByVal barcodePrice As String)
+        ' With CautoTarget unchecked, the product goes into the cell double-clicked last
+        ' (cell_select_barcode); its name and price go one and two groups of columns to the right.
+        If CautoTarget.Checked = False Then
+            Dim group As Integer = dgvData.ColumnCount \ 3
+            With dgvData.Rows(cell_select_barcode(0))
+                .Cells(cell_select_barcode(1)).Value = barcode
+                .Cells(cell_select_barcode(1) + group).Value = barcodeName
+                .Cells(cell_select_barcode(1) + group * 2).Value = barcodePrice
+            End With
+            Exit Sub
+        End If
         If Rtype1.Checked = True Then
             If RcolumnType1.Checked = True Then
                 For i As Integer = 0 To 9
