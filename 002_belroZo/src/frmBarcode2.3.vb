@@ -191,7 +191,7 @@ Partial Public Class frmBarcode2
 #Region "CMS-Manage-Data"
     Private Sub CMS_del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMS_del.Click
         Try
-            ' Clearing only happens for Rtype1. For Rtype2 this handler changes nothing.
+            ' Rtype1's layouts are cleared branch by branch, Rtype2's below by its group width.
             If Rtype1.Checked = True Then
                 If RcolumnType1.Checked = True Then
                     With dgvData
@@ -220,6 +220,12 @@ Partial Public Class frmBarcode2
                 ' This runs once for every layout in Rtype1 after the cells are cleared.
                 set_arr_data("")
             Else
+                With dgvData
+                    .CurrentRow.Cells(.CurrentCell.ColumnIndex).Value = ""
+                    .CurrentRow.Cells(.CurrentCell.ColumnIndex + .ColumnCount \ 3).Value = Empty_Value
+                    .CurrentRow.Cells(.CurrentCell.ColumnIndex + (.ColumnCount \ 3) * 2).Value = Empty_Value
+                End With
+                set_arr_data("")
             End If
 
         Catch ex As Exception

@@ -491,17 +491,17 @@ Partial Public Class frmBarcode2
             End If
             PinputBox.Visible = True
             TinputBox.Focus()
-            ' The name shown in the panel is read from a column offset that depends on the layout:
-            ' 3, 4 or 5 columns right of the clicked column.
+            ' The name shown in the panel is read one group of columns right of the clicked column:
+            ' as many columns as the layout has labels across (3, 4 or 5).
             If RcolumnType1.Checked = True Then
                 LinputCode.Text = (dgvData.Rows(row_idx).Cells(col_idx).Value).ToString
-                LinputName.Text = (dgvData.Rows(row_idx).Cells(col_idx + 3).Value).ToString
+                LinputName.Text = (dgvData.Rows(row_idx).Cells(col_idx + dgvData.ColumnCount \ 3).Value).ToString
             ElseIf RcolumnType2.Checked = True Then
                 LinputCode.Text = (dgvData.Rows(row_idx).Cells(col_idx).Value).ToString
-                LinputName.Text = (dgvData.Rows(row_idx).Cells(col_idx + 4).Value).ToString
+                LinputName.Text = (dgvData.Rows(row_idx).Cells(col_idx + dgvData.ColumnCount \ 3).Value).ToString
             ElseIf RcolumnType3.Checked = True Then
                 LinputCode.Text = (dgvData.Rows(row_idx).Cells(col_idx).Value).ToString
-                LinputName.Text = (dgvData.Rows(row_idx).Cells(col_idx + 5).Value).ToString
+                LinputName.Text = (dgvData.Rows(row_idx).Cells(col_idx + dgvData.ColumnCount \ 3).Value).ToString
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
