@@ -69,7 +69,7 @@ Public Class frmBarcode2Tests
         Dim shape = Function() New Integer() {frm.dgvData.ColumnCount, frm.dgvData.Columns.Cast(Of DataGridViewColumn)().Count(Function(c) c.Visible), frm.dgvData.RowCount}
 
         Assert.Equal({9, 3, 10}, shape())
-        Assert.True(frm.dgvData.Rows(0).Height > 2)
+        Assert.True(frm.dgvData.Rows(0).Height > frm.dgvData.Rows(0).MinimumHeight)
         Assert.Equal({"2", "2", "2", "2", "32", "25", "2", "2"}, {frm.Tleft.Text, frm.Tright.Text, frm.Ttop.Text, frm.Tbottom.Text, frm.Tbox_width.Text, frm.Tbox_height.Text, frm.Tspace_col.Text, frm.Tspace_row.Text})
         Ui.Raise(frm.RcolumnType2, "OnClick", EventArgs.Empty)
         Assert.Equal({12, 4, 15}, shape())
@@ -136,6 +136,15 @@ Public Class frmBarcode2Tests
         Ui.Raise(frm.Bclear, "OnClick", EventArgs.Empty)
         Assert.Null(Cell(0, "A1"))
         Assert.Null(arr_data(0, 0))
+
+        ' The other paper's labels are cleared the same way (A9: 3 across).
+        frm.Rtype2.Checked = True
+        Ui.Raise(frm.RcolumnType2, "OnClick", EventArgs.Empty)
+        frm.target_barcode("8850001", "น้ำดื่ม", "7")
+        MouseDown(0, 0)
+        Assert.True(MenuOpens())
+        Ui.Raise(frm.CMS_del, "OnClick", EventArgs.Empty)
+        Assert.Equal({"", Nothing, Nothing}, {Cell(0, "A1"), Cell(0, "B1"), Cell(0, "C1")})
     End Sub
 
     <Fact>
@@ -259,7 +268,7 @@ Public Class frmBarcode2Tests
 
         MouseDown(0, 0)
         Assert.True(MenuOpens())
-        Ui.Raise(frm.CMS_input_text, "OnClick", EventArgs.Empty)
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.CMS_input_text, "OnClick", EventArgs.Empty)))
         Assert.True(frm.PinputBox.Visible)
         Assert.Equal({"8850001", "น้ำดื่ม"}, {frm.LinputCode.Text, frm.LinputName.Text})
         frm.TinputBox.Text = "2 ขวด 12"
