@@ -7,30 +7,30 @@ Imports System.Drawing.Printing
 Partial Public Class frmDatashop
     Inherits System.Windows.Forms.Form
 
-    Private Sub TBill_QU_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBill_QU_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_QU.TextChanged
         ' This previews the first document number: the typed prefix, then the year and month as
         ' yyMM formatted with dten, a dash and the first running number. For example, the prefix
         ' "IV" gives IVyyMM-000001.
         LBill_QU.Text = TBill_QU.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
-    Private Sub TBill_BI_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBill_BI_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_BI.TextChanged
         LBill_BI.Text = TBill_BI.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
-    Private Sub TBill_RP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBill_RP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_RP.TextChanged
         LBill_RP.Text = TBill_RP.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
-    Private Sub TBill_SALE_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBill_SALE_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_SALE.TextChanged
         LBill_SALE.Text = TBill_SALE.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
-    Private Sub TBill_IV_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBill_IV_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_IV.TextChanged
         LBill_IV.Text = TBill_IV.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
-    Private Sub TBill_TI_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBill_TI_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_TI.TextChanged
         LBill_TI.Text = TBill_TI.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class frmDatashop
         End Try
     End Sub
 
-    Private Sub LRemoveLogo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LRemoveLogo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LRemoveLogo.LinkClicked
         If MsgBox("ต้องการลบรูปภาพโลโก้ใช่หรือไม่?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, msgbox_confirm) = MsgBoxResult.Yes Then
             If IO.File.Exists(Logo_Path) Then
                 Try
@@ -441,7 +441,7 @@ Partial Public Class frmDatashop
     End Sub
 
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Tab indexes count from 0, so the buttons are hidden on the third and fourth tabs.
         ' Reordering the tabs changes which ones hide them.
         If TabControl1.SelectedIndex = 2 Or TabControl1.SelectedIndex = 3 Then
@@ -640,6 +640,164 @@ Partial Public Class frmDatashop
     Private Sub Lsave_Printing3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lsave_Printing3.LinkClicked
         write_SetClient()
     End Sub
-    Private Sub Lsave_CashDrawer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub Lsave_CashDrawer_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Lsave_CashDrawer.LinkClicked
+    End Sub
+
+    Private Sub frmDatashop_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        db_conn_now()
+        show_datashop()
+        show_remark()
+        show_logo()
+        show_SetClient()
+        disable_txt()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the first row of datashop and of headbill, as frmMain reads them at start. sh_address
+    ''' "1" is a branch, anything else the head office.
+    ''' </summary>
+    Sub show_datashop()
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "Select * From datashop"
+                Dim dt As New DataTable
+                dt.Load(.ExecuteReader)
+                If dt.Rows.Count > 0 Then
+                    Tname.Text = dt.Rows(0).Item("sh_name").ToString
+                    Towner.Text = dt.Rows(0).Item("sh_owner").ToString
+                    Raddress_branch.Checked = (dt.Rows(0).Item("sh_address").ToString = "1")
+                    Raddress_head.Checked = Not Raddress_branch.Checked
+                    Tbranch.Text = dt.Rows(0).Item("sh_branch_no").ToString
+                    Tregis.Text = dt.Rows(0).Item("sh_regis").ToString
+                    Tvat_no.Text = dt.Rows(0).Item("sh_vat_no").ToString
+                    Taddress1.Text = dt.Rows(0).Item("sh_address1").ToString
+                    Taddress2.Text = dt.Rows(0).Item("sh_address2").ToString
+                    Ttel.Text = dt.Rows(0).Item("sh_tel").ToString
+                    Tfax.Text = dt.Rows(0).Item("sh_fax").ToString
+                    Twebsite.Text = dt.Rows(0).Item("sh_website").ToString
+                    Temail.Text = dt.Rows(0).Item("sh_email").ToString
+                    Tvat_rate.Text = dt.Rows(0).Item("sh_vat_rate").ToString
+                End If
+                .CommandText = "Select * From headbill"
+                Dim dtBill As New DataTable
+                dtBill.Load(.ExecuteReader)
+                If dtBill.Rows.Count > 0 Then
+                    TBill_SALE.Text = dtBill.Rows(0).Item("Bill_SALE").ToString
+                    TBill_PO.Text = dtBill.Rows(0).Item("Bill_PO").ToString
+                    TBill_RP.Text = dtBill.Rows(0).Item("Bill_RP").ToString
+                    TBill_IV.Text = dtBill.Rows(0).Item("Bill_IV").ToString
+                    TBill_TI.Text = dtBill.Rows(0).Item("Bill_TI").ToString
+                    TBill_BI.Text = dtBill.Rows(0).Item("Bill_BI").ToString
+                    TBill_QU.Text = dtBill.Rows(0).Item("Bill_QU").ToString
+                End If
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    Sub enable_txt()
+        For Each ctl As Control In New Control() {Tname, Towner, Raddress_head, Raddress_branch, Tregis, Tvat_no, Taddress1, Taddress2, Ttel, Tfax, Twebsite, Temail, Tvat_rate, TBill_SALE, TBill_PO, TBill_RP, TBill_IV, TBill_TI, TBill_BI, TBill_QU}
+            ctl.Enabled = True
+        Next
+        Tbranch.Enabled = Raddress_branch.Checked
+        Bedit.Enabled = False
+        Bsave.Enabled = True
+        Bcancel.Enabled = True
+    End Sub
+
+    Sub disable_txt()
+        For Each ctl As Control In New Control() {Tname, Towner, Raddress_head, Raddress_branch, Tbranch, Tregis, Tvat_no, Taddress1, Taddress2, Ttel, Tfax, Twebsite, Temail, Tvat_rate, TBill_SALE, TBill_PO, TBill_RP, TBill_IV, TBill_TI, TBill_BI, TBill_QU}
+            ctl.Enabled = False
+        Next
+        Bedit.Enabled = True
+        Bsave.Enabled = False
+        Bcancel.Enabled = False
+    End Sub
+
+    Private Sub Raddress_branch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Raddress_branch.CheckedChanged
+        Tbranch.Enabled = Raddress_branch.Checked And Raddress_branch.Enabled
+    End Sub
+
+    Private Sub Bedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bedit.Click
+        enable_txt()
+        Tname.Focus()
+    End Sub
+
+    Private Sub Bcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bcancel.Click
+        db_conn_now()
+        show_datashop()
+        disable_txt()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the shop data and the bill prefixes in one transaction. The main window reads them
+    ''' at its next start.
+    ''' </summary>
+    Private Sub Bsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bsave.Click
+        If Tname.Text.Trim = "" Then
+            MsgBox("กรุณาระบุชื่อกิจการ", MsgBoxStyle.Exclamation, msgbox_warning)
+            Tname.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(Tvat_rate.Text) Then
+            MsgBox("กรุณาระบุอัตราภาษีมูลค่าเพิ่มเป็นตัวเลข", MsgBoxStyle.Exclamation, msgbox_warning)
+            Tvat_rate.Focus()
+            Exit Sub
+        End If
+        db_conn_now()
+        Try
+            Tr = Conn.BeginTransaction
+            With Cmd
+                .CommandType = CommandType.Text
+                .Connection = Conn
+                .Transaction = Tr
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@sh_name", Tname.Text.Trim)
+                .Parameters.AddWithValue("@sh_owner", Towner.Text.Trim)
+                .Parameters.AddWithValue("@sh_address", IIf(Raddress_branch.Checked, "1", "0"))
+                .Parameters.AddWithValue("@sh_branch_no", Tbranch.Text.Trim)
+                .Parameters.AddWithValue("@sh_regis", Tregis.Text.Trim)
+                .Parameters.AddWithValue("@sh_vat_no", Tvat_no.Text.Trim)
+                .Parameters.AddWithValue("@sh_address1", Taddress1.Text.Trim)
+                .Parameters.AddWithValue("@sh_address2", Taddress2.Text.Trim)
+                .Parameters.AddWithValue("@sh_tel", Ttel.Text.Trim)
+                .Parameters.AddWithValue("@sh_fax", Tfax.Text.Trim)
+                .Parameters.AddWithValue("@sh_website", Twebsite.Text.Trim)
+                .Parameters.AddWithValue("@sh_email", Temail.Text.Trim)
+                .Parameters.AddWithValue("@sh_vat_rate", CDbl(Tvat_rate.Text))
+                .CommandText = "update datashop set sh_name=@sh_name,sh_owner=@sh_owner,sh_address=@sh_address,sh_branch_no=@sh_branch_no,sh_regis=@sh_regis,sh_vat_no=@sh_vat_no," &
+                               "sh_address1=@sh_address1,sh_address2=@sh_address2,sh_tel=@sh_tel,sh_fax=@sh_fax,sh_website=@sh_website,sh_email=@sh_email,sh_vat_rate=@sh_vat_rate"
+                ' An empty table gets its first row.
+                If .ExecuteNonQuery() = 0 Then
+                    .CommandText = "insert into datashop (sh_name,sh_owner,sh_address,sh_branch_no,sh_regis,sh_vat_no,sh_address1,sh_address2,sh_tel,sh_fax,sh_website,sh_email,sh_vat_rate) " &
+                                   "values (@sh_name,@sh_owner,@sh_address,@sh_branch_no,@sh_regis,@sh_vat_no,@sh_address1,@sh_address2,@sh_tel,@sh_fax,@sh_website,@sh_email,@sh_vat_rate)"
+                    .ExecuteNonQuery()
+                End If
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@Bill_SALE", TBill_SALE.Text.Trim)
+                .Parameters.AddWithValue("@Bill_PO", TBill_PO.Text.Trim)
+                .Parameters.AddWithValue("@Bill_RP", TBill_RP.Text.Trim)
+                .Parameters.AddWithValue("@Bill_IV", TBill_IV.Text.Trim)
+                .Parameters.AddWithValue("@Bill_TI", TBill_TI.Text.Trim)
+                .Parameters.AddWithValue("@Bill_BI", TBill_BI.Text.Trim)
+                .Parameters.AddWithValue("@Bill_QU", TBill_QU.Text.Trim)
+                .CommandText = "update headbill set Bill_SALE=@Bill_SALE,Bill_PO=@Bill_PO,Bill_RP=@Bill_RP,Bill_IV=@Bill_IV,Bill_TI=@Bill_TI,Bill_BI=@Bill_BI,Bill_QU=@Bill_QU"
+                If .ExecuteNonQuery() = 0 Then
+                    .CommandText = "insert into headbill (Bill_SALE,Bill_PO,Bill_RP,Bill_IV,Bill_TI,Bill_BI,Bill_QU) values (@Bill_SALE,@Bill_PO,@Bill_RP,@Bill_IV,@Bill_TI,@Bill_BI,@Bill_QU)"
+                    .ExecuteNonQuery()
+                End If
+                Tr.Commit()
+                .Transaction = Nothing
+            End With
+            MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, msgbox_info)
+            disable_txt()
+        Catch ex As Exception
+            Tr.Rollback()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
     End Sub
 End Class

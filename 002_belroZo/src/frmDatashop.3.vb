@@ -38,7 +38,7 @@ Partial Public Class frmDatashop
 
     End Sub
 
-    Private Sub Rpaper2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Rpaper2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rslip58.CheckedChanged, Rslip80.CheckedChanged, Rpaper3.CheckedChanged, Rpaper2.CheckedChanged
 
         If Rpaper2.Checked = True Or Rpaper3.Checked = True Or Rslip58.Checked = True Or Rslip80.Checked = True Then
             ' Choosing any of these paper options clears and locks the copy-type box, so a locked
@@ -55,6 +55,10 @@ Partial Public Class frmDatashop
         Else
             PprintSlip.Visible = False
         End If
+        ' The test prints of the slips show with the slip settings.
+        LPrintTest58.Visible = Rslip58.Checked Or Rslip80.Checked
+        LPrintTest80.Visible = Rslip58.Checked Or Rslip80.Checked
+        PtestPrintSlip.Visible = Rslip58.Checked Or Rslip80.Checked
 
     End Sub
 
@@ -109,7 +113,7 @@ Partial Public Class frmDatashop
         End If
     End Sub
 
-    Private Sub LPrintTest58_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LPrintTest58_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LPrintTest58.LinkClicked
 
         ' Cancel ends the test before any report is built.
         If MsgBox("ทดสอบการพิมพ์ของเครื่องพิมพ์ชื่อ : " & Printer_name(0) & vbNewLine & "หากไม่ใช่เครื่องพิมพ์ที่ใช้ในการพิมพ์สลิป กรุณาเลือกเครื่องพิมพ์" & vbNewLine & "และบันทึกการตั้งค่าใบเสร็จรับเงินให้เรียบร้อยก่อน", MsgBoxStyle.Information + MsgBoxStyle.OkCancel, msgbox_info) = MsgBoxResult.Ok Then
@@ -128,7 +132,7 @@ Partial Public Class frmDatashop
         End If
     End Sub
 
-    Private Sub LPrintTest80_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LPrintTest80_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LPrintTest80.LinkClicked
 
         If MsgBox("ทดสอบการพิมพ์ของเครื่องพิมพ์ชื่อ : " & Printer_name(0) & vbNewLine & "หากไม่ใช่เครื่องพิมพ์ที่ใช้ในการพิมพ์สลิป กรุณาเลือกเครื่องพิมพ์" & vbNewLine & "และบันทึกการตั้งค่าใบเสร็จรับเงินให้เรียบร้อยก่อน", MsgBoxStyle.Information + MsgBoxStyle.OkCancel, msgbox_info) = MsgBoxResult.Ok Then
 
@@ -241,7 +245,7 @@ Partial Public Class frmDatashop
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         Try
             If Cprint_preview.Checked = True Then
@@ -264,7 +268,7 @@ Partial Public Class frmDatashop
 
     End Sub
 
-    Private Sub PrnPreDlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrnPreDlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreDlg.Load
         Dim PrPreDlg As New PrintPreviewDialog()
         ' The new dialog is dropped at once; the settings below are applied to PrnPreDlg itself. A
         ' Zoom of 1 shows the page at full size.
@@ -273,7 +277,7 @@ Partial Public Class frmDatashop
         PrPreDlg.PrintPreviewControl.Zoom = 1
     End Sub
 
-    Private Sub PrnDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrnDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
 
         Try
             ' Static keeps the row counter across PrintPage calls, so a receipt spread over
@@ -492,13 +496,13 @@ Partial Public Class frmDatashop
 
     End Sub
 
-    Private Sub TrightMargin_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TrightMargin_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TrightMargin.KeyPress
         ' Setting Handled to True drops the key, so a character reaches the box only when
         ' CheckDigitOnly returns False.
         e.Handled = CheckDigitOnly(Asc(e.KeyChar))
     End Sub
 
-    Private Sub TrightMargin_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrightMargin_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrightMargin.LostFocus
         ' A blank or single-space entry becomes "0". The A4 margin step then subtracts nothing
         ' instead of failing to convert.
         If TrightMargin.Text = "" Or TrightMargin.Text = " " Then
@@ -506,39 +510,39 @@ Partial Public Class frmDatashop
         End If
     End Sub
 
-    Private Sub TrightMargin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrightMargin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrightMargin.TextChanged
 
     End Sub
 
-    Private Sub Tfooter_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Tfooter_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Tfooter.KeyPress
         ' Footer text is drawn as typed, and keys that CheckNoComma flags are dropped before they
         ' reach the box.
         e.Handled = CheckNoComma(Asc(e.KeyChar))
     End Sub
 
-    Private Sub Tfooter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Tfooter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tfooter.TextChanged
     End Sub
 
     Private Sub Rpaper1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
 
-    Private Sub THeadBillReceipt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub THeadBillReceipt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles THeadBillReceipt.KeyPress
         e.Handled = CheckNoComma(Asc(e.KeyChar))
     End Sub
-    Private Sub THeadBillReceipt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub THeadBillReceipt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles THeadBillReceipt.TextChanged
     End Sub
 
 
-    Private Sub TrackBarLeft_Scroll(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TrackBarLeft_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBarLeft.Scroll
         lblValueLeft.Text = TrackBarLeft.Value.ToString()
     End Sub
-    Private Sub TrackBarRight_Scroll(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TrackBarRight_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles TrackBarRight.Scroll
         lblValueRight.Text = TrackBarRight.Value.ToString()
     End Sub
 
 
-    Private Sub RCusDisplay_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RCusDisplay_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RCusDisplay.CheckedChanged
         If RCusDisplay.Checked = True Then
             ' This uses the same default-to-COM rule as the cash drawer, applied to the customer
             ' display.
@@ -548,7 +552,7 @@ Partial Public Class frmDatashop
         End If
     End Sub
 
-    Private Sub RnoCusDisplay_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RnoCusDisplay_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RnoCusDisplay.CheckedChanged
         ' With no customer display, its port choices and test link are locked.
         If RnoCusDisplay.Checked = True Then
             RcomPortCusDisplay.Enabled = False
@@ -565,7 +569,7 @@ Partial Public Class frmDatashop
         End If
     End Sub
 
-    Private Sub LtestCusDisplay_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LtestCusDisplay_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LtestCusDisplay.LinkClicked
         ' An empty port name is caught here, before PortName is assigned.
         If CcomPortNameCusDisplay.Text = "" Then
             MsgBox("กรุณาเลือก COM Port", MsgBoxStyle.Exclamation, msgbox_warning)
@@ -594,6 +598,99 @@ Partial Public Class frmDatashop
 
             Catch ex As Exception
                 MsgBox("Test Customer Display Error." & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the printer, slip, cash-drawer and customer-display settings that frmMain.read_SetClient
+    ''' read from Setclient.txt. The lists hold this machine's printers and serial ports; a saved name
+    ''' that is not among them is added, so saving again keeps it.
+    ''' </summary>
+    Sub show_SetClient()
+        Try
+            For Each cbo As ComboBox In New ComboBox() {Cprinter_list, Cprinter_list2, Cprinter_list3}
+                cbo.Items.Clear()
+                For Each sPrinter As String In PrinterSettings.InstalledPrinters
+                    cbo.Items.Add(sPrinter)
+                Next
+            Next
+            For Each cbo As ComboBox In New ComboBox() {CcomPortName, CusbPortName, CcomPortNameCusDisplay, CusbPortNameCusDisplay}
+                cbo.Items.Clear()
+                cbo.Items.AddRange(SerialPort.GetPortNames())
+            Next
+            ' A printer not yet chosen is the machine's default printer.
+            select_item(Cprinter_list, IIf(Printer_name(0) = "", DefaultPrinterName(), Printer_name(0)))
+            select_item(Cprinter_list2, IIf(Printer_name(1) = "", DefaultPrinterName(), Printer_name(1)))
+            select_item(Cprinter_list3, IIf(Printer_name(2) = "", DefaultPrinterName(), Printer_name(2)))
+            check_paper(Paper_size(0), Rpaper1, Rpaper2, Rpaper3, Rslip58, Rslip80)
+            check_paper(Paper_size(1), Rpaper1_2, Rpaper2_2, Rpaper3_2, Rslip58_2, Rslip80_2)
+            check_paper(Paper_size(2), Rpaper1_3, Rpaper2_3, Rpaper3_3, Rslip58_3, Rslip80_3)
+            Ccopy_type.Checked = (Copy_type(0) = "1")
+            Ccopy_type2.Checked = (Copy_type(1) = "1")
+            Ccopy_type3.Checked = (Copy_type(2) = "1")
+            Cprint_preview.Checked = (Print_preview(0) = "1")
+            Cprint_preview2.Checked = (Print_preview(1) = "1")
+            Cprint_preview3.Checked = (Print_preview(2) = "1")
+            Tfooter.Text = Text_footer
+            TrightMargin.Text = IIf(RightMargin = "", "0", RightMargin)
+            THeadBillReceipt.Text = HeadBillReceipt
+            TrackBarLeft.Value = Math.Max(TrackBarLeft.Minimum, Math.Min(TrackBarLeft.Maximum, CInt(Val(Slip_Margin_Left))))
+            TrackBarRight.Value = Math.Max(TrackBarRight.Minimum, Math.Min(TrackBarRight.Maximum, CInt(Val(Slip_Margin_Right))))
+            lblValueLeft.Text = TrackBarLeft.Value.ToString()
+            lblValueRight.Text = TrackBarRight.Value.ToString()
+
+            Rcash.Checked = (CashDrawer = "1")
+            Rnocash.Checked = Not Rcash.Checked
+            RcomPort.Checked = (CashPortType = "1")
+            Rusbport.Checked = (CashPortType = "2")
+            select_item(IIf(Rusbport.Checked, CusbPortName, CcomPortName), CashPortName)
+            Rnocash_CheckedChanged(Rnocash, EventArgs.Empty)
+
+            RCusDisplay.Checked = (CusDisplay = "1")
+            RnoCusDisplay.Checked = Not RCusDisplay.Checked
+            RcomPortCusDisplay.Checked = (CusDisplayPortType = "1")
+            RusbPortCusDisplay.Checked = (CusDisplayPortType = "2")
+            select_item(IIf(RusbPortCusDisplay.Checked, CusbPortNameCusDisplay, CcomPortNameCusDisplay), CusDisplayPortName)
+            RnoCusDisplay_CheckedChanged(RnoCusDisplay, EventArgs.Empty)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    Sub select_item(ByVal cbo As ComboBox, ByVal sName As String)
+        If sName = "" Then Exit Sub
+        If Not cbo.Items.Contains(sName) Then cbo.Items.Add(sName)
+        cbo.SelectedItem = sName
+    End Sub
+
+    ''' <summary>
+    ''' Paper codes 1 to 5 check the option of the same place: A4, 9" x 5.5", 9" x 11", slip 58, slip 80.
+    ''' </summary>
+    Sub check_paper(ByVal sSize As String, ByVal ParamArray Rpaper() As RadioButton)
+        Dim i As Integer = CInt(Val(sSize)) - 1
+        If i >= 0 And i < Rpaper.Length Then Rpaper(i).Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' Opens the cash drawer on the port chosen on screen (COM, or the USB printer's port) with the
+    ''' drawer kick ESC p 0 25 250, as LtestCusDisplay does for the display.
+    ''' </summary>
+    Private Sub LtestOpenCDW_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LtestOpenCDW.LinkClicked
+        Dim sPortName As String = CcomPortName.Text
+        If Rusbport.Checked = True Then sPortName = CusbPortName.Text
+        If sPortName = "" Then
+            MsgBox("กรุณาเลือก Port ของลิ้นชักเก็บเงิน", MsgBoxStyle.Exclamation, msgbox_warning)
+        Else
+            Try
+                Dim kick() As Byte = {27, 112, 0, 25, 250}
+                SerialPort1.PortName = sPortName
+                If SerialPort1.IsOpen Then SerialPort1.Close()
+                SerialPort1.Open()
+                SerialPort1.Write(kick, 0, kick.Length)
+                SerialPort1.Close()
+            Catch ex As Exception
+                MsgBox("Test Cash Drawer Error." & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             End Try
         End If
     End Sub
