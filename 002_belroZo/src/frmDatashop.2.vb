@@ -18,6 +18,10 @@ Partial Public Class frmDatashop
         LBill_BI.Text = TBill_BI.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
 
+    Private Sub TBill_PO_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_PO.TextChanged
+        LBill_PO.Text = TBill_PO.Text & Now.Date.ToString("yyMM-", dten) & "000001"
+    End Sub
+
     Private Sub TBill_RP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBill_RP.TextChanged
         LBill_RP.Text = TBill_RP.Text & Now.Date.ToString("yyMM-", dten) & "000001"
     End Sub
