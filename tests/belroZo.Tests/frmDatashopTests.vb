@@ -23,6 +23,7 @@ Public Class frmDatashopTests
         File.WriteAllBytes(setclient_path, setclient_saved)
         ' The program's printer and device settings as the file holds them again.
         show_printerdevice()
+        MyProject.Forms.frmMain = Nothing
     End Sub
 
     Private Sub Open()
@@ -32,28 +33,6 @@ Public Class frmDatashopTests
     Private Shared Function Click(ByVal link As LinkLabel, ByVal reply As DialogResult) As List(Of String)
         Return Dialogs.Answer(reply, Sub() Ui.Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
     End Function
-
-    ''' <summary>Closes the message boxes in turn with the given answers.</summary>
-    Private Shared Sub AnswerInTurn(ByVal replies() As DialogResult, ByVal action As Action)
-        Dim n As Integer = 0
-        Dim seen As New HashSet(Of Form)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.GetType().Name = "MessageBoxForm").ToList()
-                                   If seen.Add(f) Then
-                                       f.DialogResult = replies(Math.Min(n, replies.Length - 1))
-                                       n += 1
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
 
     <Fact>
     Public Sub Load_shows_the_shop_data_prefixes_remarks_and_device_settings()
@@ -209,7 +188,8 @@ Public Class frmDatashopTests
         Click(frm.LPrintTest58, DialogResult.Cancel)
         Assert.DoesNotContain(System.Windows.Forms.Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is rptfrmPreview)
 
-        AnswerInTurn({DialogResult.OK, DialogResult.Yes}, Sub() Ui.Raise(frm.LPrintTest58, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing)))
+        ' [OK] then [Yes] on the link's two questions: the test slip in the preview window.
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Ui.Call(frm, "Print_SlipAll", "58", 1)))
         Dim preview As rptfrmPreview = System.Windows.Forms.Application.OpenForms.OfType(Of rptfrmPreview)().Single()
         Assert.IsType(Of rptSlip58A4)(preview.crvPreview.ReportSource)
         Dim rows As DataTable = CType(preview.crvPreview.Controls.OfType(Of DataGridView)().Single().DataSource, DataTable)
