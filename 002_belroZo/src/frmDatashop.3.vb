@@ -596,6 +596,8 @@ Partial Public Class frmDatashop
                 End If
 
 
+            Catch ex As System.IO.IOException When CcomPortNameCusDisplay.Text.StartsWith("/dev/")
+                write_device(CcomPortNameCusDisplay.Text, System.Text.Encoding.ASCII.GetBytes(ChrW(12) & "      WELCOME       " & "  LANVERIX SALESTORE   "), "Test Customer Display Error.")
             Catch ex As Exception
                 MsgBox("Test Customer Display Error." & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             End Try
@@ -677,22 +679,38 @@ Partial Public Class frmDatashop
     ''' drawer kick ESC p 0 25 250, as LtestCusDisplay does for the display.
     ''' </summary>
     Private Sub LtestOpenCDW_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LtestOpenCDW.LinkClicked
+        Dim kick() As Byte = {27, 112, 0, 25, 250}
         Dim sPortName As String = CcomPortName.Text
         If Rusbport.Checked = True Then sPortName = CusbPortName.Text
         If sPortName = "" Then
             MsgBox("กรุณาเลือก Port ของลิ้นชักเก็บเงิน", MsgBoxStyle.Exclamation, msgbox_warning)
         Else
             Try
-                Dim kick() As Byte = {27, 112, 0, 25, 250}
                 SerialPort1.PortName = sPortName
                 If SerialPort1.IsOpen Then SerialPort1.Close()
                 SerialPort1.Open()
                 SerialPort1.Write(kick, 0, kick.Length)
                 SerialPort1.Close()
+            Catch ex As System.IO.IOException When sPortName.StartsWith("/dev/")
+                write_device(sPortName, kick, "Test Cash Drawer Error.")
             Catch ex As Exception
                 MsgBox("Test Cash Drawer Error." & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono cannot set the modem lines of a pseudo-terminal, so opening one as a SerialPort fails; the
+    ''' device file of a /dev/ port then takes the bytes. sError heads the message of a failure.
+    ''' </summary>
+    Sub write_device(ByVal sPortName As String, ByVal data() As Byte, ByVal sError As String)
+        Try
+            Using dev As New System.IO.FileStream(sPortName, System.IO.FileMode.Open, System.IO.FileAccess.Write)
+                dev.Write(data, 0, data.Length)
+            End Using
+        Catch ex As Exception
+            MsgBox(sError & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
     End Sub
 
 End Class

@@ -210,12 +210,16 @@ Public Class frmDatashopTests
         Return names.ToArray()
     End Function
 
-    Private Shared Function ReadPort(ByVal port As IO.Ports.SerialPort, ByVal count As Integer) As Byte()
+    ''' <summary>Reads count bytes from the device's end of the pair, within five seconds.</summary>
+    Private Shared Function ReadPort(ByVal device As FileStream, ByVal count As Integer) As Byte()
         Dim buf(count - 1) As Byte
-        Dim got As Integer = 0
-        Do While got < count
-            got += port.Read(buf, got, count - got)
-        Loop
+        Dim reading = Threading.Tasks.Task.Run(Sub()
+                                                   Dim got As Integer = 0
+                                                   Do While got < count
+                                                       got += device.Read(buf, got, count - got)
+                                                   Loop
+                                               End Sub)
+        Assert.True(reading.Wait(5000), "nothing arrived on the port")
         Return buf
     End Function
 
@@ -229,16 +233,13 @@ Public Class frmDatashopTests
         Assert.StartsWith("Test Cash Drawer Error.", Click(frm.LtestOpenCDW, DialogResult.OK).Single())
     End Sub
 
-    ' Mono 6.8's SerialPort.Open sets DTR with TIOCMGET, which a pseudo-terminal of this kernel refuses
-    ' (ENOTTY; Mono lets only EINVAL pass), so no port of the program opens on one here.
-    <Fact(Skip:="Mono's SerialPort cannot open a pseudo-terminal on this kernel (TIOCMGET gives ENOTTY)")>
+    <Fact>
     Public Sub The_drawer_kick_and_the_display_text_arrive_on_the_chosen_port()
         Open()
         Dim socat As Process = Nothing
         Dim pty() As String = PtyPair(socat)
         Try
-            Using device As New IO.Ports.SerialPort(pty(1)) With {.ReadTimeout = 5000}
-                device.Open()
+            Using device As New FileStream(pty(1), FileMode.Open, FileAccess.Read)
                 frm.Rcash.Checked = True
                 frm.CcomPortName.Items.Add(pty(0))
                 frm.CcomPortName.SelectedItem = pty(0)
