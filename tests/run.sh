@@ -3,6 +3,12 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+# The print tests print: CUPS with a cups-pdf queue as this machine's default printer (as root).
+if ! lpstat -d 2>/dev/null | grep -q "system default destination:"; then
+  service cups start >/dev/null 2>&1 || (cupsd >/dev/null 2>&1)
+  for _ in $(seq 1 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
+  lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_noopt.ppd && lpadmin -d PDF
+fi
 passed=0; failed=0; rc=0
 for t in ManageDBbelroZo.Tests belroZo.Tests; do
   dotnet build "tests/$t/$t.vbproj" -nologo -v q || { rc=1; continue; }
