@@ -109,6 +109,17 @@ CREATE TABLE IF NOT EXISTS company (
   PRIMARY KEY (cid)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
+-- Branches of a supplier (frmPO CBbranch: the branch numbers of the supplier in Tcom_id; the chosen
+-- one's name goes to Tbranch_name and its address to the address boxes; orderlist.Obranch_no).
+CREATE TABLE IF NOT EXISTS companybranch (
+  cid           VARCHAR(20)  NOT NULL,
+  cbranch_no    VARCHAR(20)  NOT NULL,
+  cbranch_name  VARCHAR(255) NOT NULL DEFAULT '',
+  caddress1     VARCHAR(255) NOT NULL DEFAULT '',
+  caddress2     VARCHAR(255) NOT NULL DEFAULT '',
+  PRIMARY KEY (cid, cbranch_no)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8;
+
 -- Employees / sellers (frmemployee, frmDialogSeller, frmQU Tsale_name).
 CREATE TABLE IF NOT EXISTS employee (
   emp_id    VARCHAR(20)  NOT NULL,

@@ -28,6 +28,7 @@ Partial Public Class frmStockIn
             dt_stocklog.Columns.Add("code")
             dt_stocklog.Columns.Add("qty_in")
             dt_stocklog.Columns.Add("qty_balance")
+            dt_stocklog.Columns.Add("lot")
             Dim ar As Integer
             For ar = 0 To dgvData.RowCount - 1
                 With Cmd
@@ -48,7 +49,7 @@ Partial Public Class frmStockIn
                         ' allows only one open reader at a time.
                         Dr.Close()
                         ' Only the first matching log row is kept.
-                        dt_stocklog.Rows.Add(dt.Rows(0).Item("Pcode").ToString, dt.Rows(0).Item("Pqty_in").ToString, dt.Rows(0).Item("Pqty_balance").ToString)
+                        dt_stocklog.Rows.Add(dt.Rows(0).Item("Pcode").ToString, dt.Rows(0).Item("Pqty_in").ToString, dt.Rows(0).Item("Pqty_balance").ToString, dgvData.Rows(ar).Cells("Clot_id").Value.ToString)
                     Else
                         Dr.Close()
                         dgvData.Rows(ar).DefaultCellStyle.ForeColor = Color.Orange
@@ -58,11 +59,10 @@ Partial Public Class frmStockIn
                 End With
             Next
             Dim ar2, ac2 As Integer
-            ' This pass matches on code alone, not lot, so a later entry with the same code
-            ' overwrites an earlier colour, orange included.
+            ' This pass matches on code and lot, so two lines of one product each meet their own lot.
             For ar2 = 0 To dgvData.RowCount - 1
                 For ac2 = 0 To dt_stocklog.Rows.Count - 1
-                    If dgvData.Rows(ar2).Cells("Ccode").Value.ToString = dt_stocklog.Rows(ac2)("code").ToString Then
+                    If dgvData.Rows(ar2).Cells("Ccode").Value.ToString = dt_stocklog.Rows(ac2)("code").ToString And dgvData.Rows(ar2).Cells("Clot_id").Value.ToString = dt_stocklog.Rows(ac2)("lot").ToString Then
                         ' The values are compared as text, so 10 against 10.00 counts as a
                         ' mismatch and turns the row red.
                         If dgvData.Rows(ar2).Cells("Cqty").Value.ToString = dt_stocklog.Rows(ac2)("qty_balance").ToString Then

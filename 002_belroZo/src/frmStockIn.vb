@@ -25,7 +25,7 @@ Partial Public Class frmStockIn
     Friend WithEvents BshowPproduct As System.Windows.Forms.Button
     Friend WithEvents PanelUCproduct As System.Windows.Forms.Panel
 
-    Private Sub frmStockIn_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+    Private Sub frmStockIn_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             With Conn
                 If .State = ConnectionState.Open Then .Close()
@@ -47,7 +47,7 @@ Partial Public Class frmStockIn
         End Try
     End Sub
 
-    Private Sub frmAddStockIn_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frmAddStockIn_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             With Conn
                 If .State = ConnectionState.Open Then .Close()
@@ -121,8 +121,7 @@ Partial Public Class frmStockIn
 
     End Sub
     Public Sub showOrderData(ByVal order_id As String)
-        ' PO_ID is set before the query runs, so it holds this order id even if no lines are
-        ' found.
+        ' PO_ID is set before the query runs; an order with no lines clears it again.
         PO_ID = order_id
 
         Try
@@ -179,6 +178,7 @@ Partial Public Class frmStockIn
                         cal_price()
                     Else
                         Dr.Close()
+                        PO_ID = ""
                         MsgBox("ไม่มีข้อมูลเลขที่ใบสั่งซื้อเลขที่ " & order_id, MsgBoxStyle.Information, msgbox_info)
                         dgvData2.DataSource = Nothing
                     End If
@@ -285,6 +285,17 @@ Partial Public Class frmStockIn
                         End With
                     Next
                     cal_price()
+                    Tre1.Clear()
+                    Tre2.Clear()
+                    Tre3.Clear()
+                    .CommandText = "SELECT re_row1, re_row2, re_row3 FROM remarkrp WHERE Rid=@rec_id"
+                    Dr = .ExecuteReader
+                    If Dr.Read Then
+                        Tre1.Text = Dr("re_row1").ToString
+                        Tre2.Text = Dr("re_row2").ToString
+                        Tre3.Text = Dr("re_row3").ToString
+                    End If
+                    Dr.Close()
                 Else
                     Dr.Close()
                     MsgBox("ไม่มีข้อมูลใบรับสินค้าเลขที่ " & rec_id, MsgBoxStyle.Information, msgbox_info)
@@ -315,6 +326,16 @@ Partial Public Class frmStockIn
         Raddress_head.Enabled = False
         Raddress_branch.Enabled = False
         cbox_remark.Enabled = False
+        CBbranch.Enabled = False
+        Tdis_rate.Enabled = False
+        dis_type.Enabled = False
+        Bsave.Enabled = False
+        Bcancel.Enabled = False
+        Badd.Enabled = True
+        ' Edit, delete and print work on the receipt shown on the screen.
+        Bedit.Enabled = Tid.Text <> ""
+        Bdel.Enabled = Tid.Text <> ""
+        Bprint.Enabled = Tid.Text <> ""
     End Sub
 
     Sub ready()
@@ -334,6 +355,17 @@ Partial Public Class frmStockIn
         Tre3.Enabled = True
         Raddress_head.Enabled = True
         Raddress_branch.Enabled = True
+        cbox_remark.Enabled = True
+        CBbranch.Enabled = Raddress_branch.Checked
+        Tdis_rate.Enabled = True
+        dis_type.Enabled = True
+        Bsave.Enabled = True
+        Bcancel.Enabled = True
+        Badd.Enabled = False
+        Bedit.Enabled = False
+        Bdel.Enabled = False
+        Bprint.Enabled = False
+        PstockWarning.Visible = False
     End Sub
 
     Sub clear_form()
@@ -353,6 +385,11 @@ Partial Public Class frmStockIn
         Tre3.Clear()
         Raddress_head.Checked = True
         Luser.Text = ""
+        Tdis_rate.Text = "0.00"
+        dis_type.Text = DisType(0)
+        RvatIn.Checked = True
+        PO_ID = ""
+        PstockWarning.Visible = False
     End Sub
 
     Private Sub BS_company_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BScom.Click
@@ -450,7 +487,7 @@ Partial Public Class frmStockIn
                     Else
                         MsgBox("ค่านี้ไม่ใช่ตัวเลข กรุณาระบุจำนวนเป็นตัวเลข", MsgBoxStyle.Exclamation, msgbox_warning)
                         .CurrentRow.Cells("Cqty").Value = "0"
-                        .CurrentRow.Cells("Cprice").Value = "0.00"
+                        .CurrentRow.Cells("Ccost").Value = "0.00"
                     End If
                 End If
             End With
@@ -466,6 +503,412 @@ Partial Public Class frmStockIn
                 cal_price()
             End If
         End With
+    End Sub
+
+    ' True while the receipt on the screen is being edited under its own number (Bedit).
+    Dim rec_edit As Boolean = False
+
+    Private Sub Badd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Badd.Click
+        clear_form()
+        rec_edit = False
+        ready()
+        run_id()
+        Luser.Text = login_name
+        If cbox_remark.Checked Then cbox_remark_CheckedChanged(cbox_remark, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' The supplier in Tcom_id: its name from company and its branch numbers from companybranch
+    ''' into CBbranch.
+    ''' </summary>
+    Private Sub Tcom_id_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Tcom_id.TextChanged
+        If Conn.State <> ConnectionState.Open Then Exit Sub
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT cname FROM company WHERE cid=@cid"
+                .Parameters.AddWithValue("@cid", Tcom_id.Text)
+                Tcom_name.Text = Convert.ToString(.ExecuteScalar)
+                .CommandText = "SELECT cbranch_no FROM companybranch WHERE cid=@cid ORDER BY cbranch_no"
+                Dr = .ExecuteReader
+                CBbranch.Items.Clear()
+                Tbranch_name.Clear()
+                While Dr.Read
+                    CBbranch.Items.Add(Dr("cbranch_no").ToString)
+                End While
+                Dr.Close()
+            End With
+            If Raddress_branch.Checked And CBbranch.Items.Count > 0 Then CBbranch.SelectedIndex = 0
+        Catch ex As Exception
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Head office leaves the branch empty; a branch takes the first branch number of the supplier
+    ''' until another one is chosen in CBbranch.
+    ''' </summary>
+    Private Sub Raddress_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Raddress_head.CheckedChanged, Raddress_branch.CheckedChanged
+        CBbranch.Enabled = Raddress_branch.Checked And Raddress_branch.Enabled
+        If Raddress_head.Checked Then
+            CBbranch.SelectedIndex = -1
+            Tbranch_name.Clear()
+        ElseIf CBbranch.SelectedIndex < 0 And CBbranch.Items.Count > 0 Then
+            CBbranch.SelectedIndex = 0
+        End If
+    End Sub
+
+    Private Sub CBbranch_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CBbranch.SelectedIndexChanged
+        If CBbranch.SelectedIndex < 0 Then Exit Sub
+        Try
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT cbranch_name FROM companybranch WHERE cid=@cid AND cbranch_no=@cbranch_no"
+                .Parameters.AddWithValue("@cid", Tcom_id.Text)
+                .Parameters.AddWithValue("@cbranch_no", CBbranch.Text)
+                Tbranch_name.Text = Convert.ToString(.ExecuteScalar)
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds the product's line at quantity 1 and the product's cost (from frmProduct and the side
+    ''' product bar while Pro_to_StockIn is set). Nothing is added while no receipt is being written.
+    ''' </summary>
+    Public Sub product_to_stockin(ByVal code As String)
+        If Bsave.Enabled = False Then Exit Sub
+        If code = "" Then Exit Sub
+        Try
+            Dim dt As New DataTable
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT p.Pcode, pt.type_name, p.Pname1, p.Punit, p.Pcost FROM product p LEFT JOIN producttype pt ON p.type_id = pt.type_id WHERE p.Pcode=@Pcode"
+                .Parameters.AddWithValue("@Pcode", code)
+                Dr = .ExecuteReader
+                dt.Load(Dr)
+                Dr.Close()
+            End With
+            If dt.Rows.Count = 0 Then
+                MsgBox("ไม่มีรหัสสินค้า : " & code & " อยู่ในระบบ", MsgBoxStyle.Exclamation, msgbox_warning)
+                Exit Sub
+            End If
+            With dt.Rows(0)
+                dgvData.Rows.Add(.Item("Pcode").ToString, .Item("type_name").ToString, .Item("Pname1").ToString, 1, .Item("Punit").ToString, CDbl(.Item("Pcost")), 0, CDbl(.Item("Pcost")))
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes the lines of a saved purchase order: its number is asked for and showOrderData adds
+    ''' its lines, supplier, discount and VAT.
+    ''' </summary>
+    Private Sub Badd_PO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Badd_PO.Click
+        Dim order_id As String = InputBox("ใส่เลขที่ใบสั่งซื้อที่ต้องการรับสินค้า", "รับสินค้าจากใบสั่งซื้อ", "")
+        If order_id.Trim = "" Then Exit Sub
+        showOrderData(order_id.Trim)
+    End Sub
+
+    Private Sub Tdis_rate_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles Tdis_rate.GotFocus
+        Tdis_rate.Text = CommaCut(Tdis_rate.Text)
+        Tdis_rate.SelectAll()
+    End Sub
+
+    Private Sub Tdis_rate_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Tdis_rate.KeyPress
+        e.Handled = CheckDigitOnly(Asc(e.KeyChar))
+        If e.KeyChar = Chr(13) Then cal_price()
+    End Sub
+
+    Private Sub Tdis_rate_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles Tdis_rate.LostFocus
+        Tdis_rate.Text = num_value(CommaCut(Tdis_rate.Text)).ToString("#,##0.00")
+        cal_price()
+    End Sub
+
+    Private Sub totals_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles dis_type.SelectedIndexChanged, RvatIn.CheckedChanged, RvatOut.CheckedChanged
+        cal_price()
+    End Sub
+
+    Private Sub cbox_remark_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbox_remark.CheckedChanged
+        If cbox_remark.Checked Then
+            Tre1.Text = remark_def_RP(0)
+            Tre2.Text = remark_def_RP(1)
+            Tre3.Text = remark_def_RP(2)
+        End If
+    End Sub
+
+    Private Sub Tre1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Tre1.KeyPress
+        If e.KeyChar = Chr(13) Then Tre2.Focus()
+    End Sub
+
+    Private Sub Tre2_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Tre2.KeyPress
+        If e.KeyChar = Chr(13) Then Tre3.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' A click on a line's LOT NO. tells how much of that lot is still in stock.
+    ''' </summary>
+    Private Sub dgvData_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvData.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex <> dgvData.Columns("Clot_id").Index Then Exit Sub
+        Dim code As String = Convert.ToString(dgvData.Rows(e.RowIndex).Cells("Ccode").Value)
+        Dim lot As String = Convert.ToString(dgvData.Rows(e.RowIndex).Cells("Clot_id").Value)
+        If lot = "" Then Exit Sub
+        Try
+            Dim msg As String = "LOT NO. " & lot & " ถูกลบออกจากระบบแล้ว"
+            With Cmd
+                .CommandType = CommandType.Text
+                .Parameters.Clear()
+                .Connection = Conn
+                .CommandText = "SELECT Pqty_in, Pqty_balance FROM stocklog WHERE Pcode=@Pcode AND Plot_id=@Plot_id"
+                .Parameters.AddWithValue("@Pcode", code)
+                .Parameters.AddWithValue("@Plot_id", lot)
+                Dr = .ExecuteReader
+                If Dr.Read Then msg = "LOT NO. " & lot & " รับเข้า " & CDbl(Dr("Pqty_in")).ToString("#,##0.##") & " คงเหลือ " & CDbl(Dr("Pqty_balance")).ToString("#,##0.##")
+                Dr.Close()
+            End With
+            MsgBox(msg, MsgBoxStyle.Information, msgbox_info)
+        Catch ex As Exception
+            If Dr IsNot Nothing AndAlso Not Dr.IsClosed Then Dr.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    Private Sub dgvData_CellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles dgvData.CellMouseDown
+        ' A right click makes the clicked cell current, so the menu's delete takes that line.
+        If e.Button = Windows.Forms.MouseButtons.Right And e.RowIndex >= 0 And e.ColumnIndex >= 0 Then
+            dgvData.CurrentCell = dgvData(e.ColumnIndex, e.RowIndex)
+        End If
+    End Sub
+
+    Private Sub CMS_Data_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CMS_Data.Opening
+        If Bsave.Enabled = False Or dgvData.CurrentRow Is Nothing Then
+            e.Cancel = True
+            Exit Sub
+        End If
+        CMS_pro_name.Text = Convert.ToString(dgvData.CurrentRow.Cells("Cname").Value)
+    End Sub
+
+    Private Sub CMS_del_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CMS_del.Click
+        If Bsave.Enabled = False Or dgvData.CurrentRow Is Nothing Then Exit Sub
+        dgvData.Rows.Remove(dgvData.CurrentRow)
+        cal_price()
+    End Sub
+
+    ''' <summary>
+    ''' Edits the receipt on the screen, only while check_compare_qty finds all its lots untouched
+    ''' (otherwise its warning panel tells which lines were sold from or deleted).
+    ''' </summary>
+    Private Sub Bedit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bedit.Click
+        If Tid.Text = "" Or dgvData.RowCount = 0 Then Exit Sub
+        check_compare_qty()
+        If show_warn_lot Then Exit Sub
+        ' ready puts the shop's VAT rate back; the receipt keeps its own.
+        Dim vat_rate As String = Tvat_rate.Text
+        rec_edit = True
+        ready()
+        Tvat_rate.Text = vat_rate
+    End Sub
+
+    ''' <summary>
+    ''' Removes the receipt in Tid: the stock lots it brought in, its lines and its remarks.
+    ''' </summary>
+    Sub delete_rec()
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = Conn
+            .Parameters.AddWithValue("@Rid", Tid.Text)
+            .CommandText = "DELETE s FROM stocklog s INNER JOIN orderrec r ON s.Pcode = r.Pcode AND s.Plot_id = r.Plot_id WHERE r.Rid=@Rid"
+            .ExecuteNonQuery()
+            .CommandText = "DELETE FROM orderrec WHERE Rid=@Rid"
+            .ExecuteNonQuery()
+            .CommandText = "DELETE FROM remarkrp WHERE Rid=@Rid"
+            .ExecuteNonQuery()
+        End With
+    End Sub
+
+    Private Sub Bdel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bdel.Click
+        If Tid.Text = "" Or dgvData.RowCount = 0 Then Exit Sub
+        check_compare_qty()
+        If show_warn_lot Then Exit Sub
+        If MsgBox("ต้องการลบใบรับสินค้าเลขที่ " & Tid.Text & " ใช่หรือไม่", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, msgbox_confirm) <> MsgBoxResult.Yes Then Exit Sub
+        Dim Tr As MySqlTransaction = Nothing
+        Try
+            Tr = Conn.BeginTransaction
+            Cmd.Transaction = Tr
+            delete_rec()
+            Tr.Commit()
+            Cmd.Transaction = Nothing
+            clear_form()
+            Tid.Clear()
+            standby()
+        Catch ex As Exception
+            Try
+                Tr.Rollback()
+            Catch ex2 As Exception
+            End Try
+            Cmd.Transaction = Nothing
+            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    Private Sub Bcancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bcancel.Click
+        If rec_edit Then
+            ' An edit is dropped: the saved receipt comes back.
+            rec_edit = False
+            standby()
+            showRecData(Tid.Text)
+        Else
+            clear_form()
+            Tid.Clear()
+            standby()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The next lot number of a product, as the other stock code numbers its lots (highest + 1).
+    ''' </summary>
+    Function next_lot(ByVal code As String) As String
+        With Cmd
+            .CommandType = CommandType.Text
+            .Parameters.Clear()
+            .Connection = Conn
+            .CommandText = "SELECT MAX(Plot_id) FROM stocklog WHERE Pcode=@Pcode"
+            .Parameters.AddWithValue("@Pcode", code)
+            Dim max_lot As Object = .ExecuteScalar
+            If IsDBNull(max_lot) OrElse max_lot Is Nothing Then Return "00001"
+            Return (CDbl(max_lot) + 1).ToString("00000")
+        End With
+    End Function
+
+    ''' <summary>
+    ''' Writes the receipt to orderrec (one row a line, the header on each) and its remarks to
+    ''' remarkrp; each line brings its quantity into stock as a lot of its own in stocklog at the
+    ''' line's cost less its discount. An edited receipt is written anew under its number; its lines
+    ''' keep their lots.
+    ''' </summary>
+    Private Sub Bsave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bsave.Click
+        If dgvData.RowCount = 0 Then
+            MsgBox("กรุณาเลือกรายการสินค้าก่อนบันทึกใบรับสินค้า", MsgBoxStyle.Exclamation, msgbox_warning)
+            Exit Sub
+        End If
+        dgvData.EndEdit()
+        For r As Integer = 0 To dgvData.RowCount - 1
+            If num_value(dgvData.Rows(r).Cells("Cqty").Value) <= 0 Then
+                MsgBox("กรุณาใส่จำนวนสินค้าที่รับเข้า : " & Convert.ToString(dgvData.Rows(r).Cells("Cname").Value), MsgBoxStyle.Exclamation, msgbox_warning)
+                Exit Sub
+            End If
+        Next
+        cal_price()
+        Dim Tr As MySqlTransaction = Nothing
+        Try
+            Tr = Conn.BeginTransaction
+            Cmd.Transaction = Tr
+            If rec_edit Then delete_rec()
+            For r As Integer = 0 To dgvData.RowCount - 1
+                Dim row As DataGridViewRow = dgvData.Rows(r)
+                Dim code As String = Convert.ToString(row.Cells("Ccode").Value)
+                Dim lot As String = Convert.ToString(row.Cells("Clot_id").Value)
+                If lot = "" Then lot = next_lot(code)
+                Dim qty As Double = num_value(row.Cells("Cqty").Value)
+                With Cmd
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@Rid", Tid.Text)
+                    .Parameters.AddWithValue("@Rstock_date", Tstock_date.Value.ToString("yyyy-MM-dd", dten))
+                    .Parameters.AddWithValue("@Rsend_id", Tsend_id.Text)
+                    .Parameters.AddWithValue("@Rsend_date", Tsend_date.Value.ToString("yyyy-MM-dd", dten))
+                    .Parameters.AddWithValue("@RTI", TTI.Text)
+                    .Parameters.AddWithValue("@Oid", PO_ID)
+                    .Parameters.AddWithValue("@cid", Tcom_id.Text)
+                    .Parameters.AddWithValue("@Raddress", If(Raddress_branch.Checked, "1", "0"))
+                    .Parameters.AddWithValue("@Rbranch_no", If(Raddress_branch.Checked, CBbranch.Text, ""))
+                    .Parameters.AddWithValue("@Pcode", code)
+                    .Parameters.AddWithValue("@Plot_id", lot)
+                    .Parameters.AddWithValue("@Rqty", qty)
+                    .Parameters.AddWithValue("@Runit", Convert.ToString(row.Cells("Cunit").Value))
+                    .Parameters.AddWithValue("@Rcost", num_value(row.Cells("Ccost").Value))
+                    .Parameters.AddWithValue("@Rdiscount", num_value(row.Cells("Cdiscount").Value))
+                    .Parameters.AddWithValue("@Rdis_rate", num_value(Tdis_rate.Text))
+                    .Parameters.AddWithValue("@Rdis_type", dis_type.Text)
+                    .Parameters.AddWithValue("@Rdis", num_value(Tdis.Text))
+                    .Parameters.AddWithValue("@Rvattype", If(RvatIn.Checked, 0, 1))
+                    .Parameters.AddWithValue("@Rvat", num_value(Tvat_rate.Text))
+                    .Parameters.AddWithValue("@Raddby", Luser.Text)
+                    .Parameters.AddWithValue("@Pcost", num_value(row.Cells("Ccost").Value) - num_value(row.Cells("Cdiscount").Value))
+                    .Parameters.AddWithValue("@Ptime", Now.ToShortTimeString)
+                    .CommandText = "INSERT INTO orderrec (Rid, Rstock_date, Rsend_id, Rsend_date, RTI, Oid, cid, Raddress, Rbranch_no, Pcode, Plot_id, Rqty, Runit, Rcost, Rdiscount, Rdis_rate, Rdis_type, Rdis, Rvattype, Rvat, Raddby) " &
+                                   "VALUES (@Rid, @Rstock_date, @Rsend_id, @Rsend_date, @RTI, @Oid, @cid, @Raddress, @Rbranch_no, @Pcode, @Plot_id, @Rqty, @Runit, @Rcost, @Rdiscount, @Rdis_rate, @Rdis_type, @Rdis, @Rvattype, @Rvat, @Raddby)"
+                    .ExecuteNonQuery()
+                    .CommandText = "INSERT INTO stocklog (Pcode, Plot_id, Pqty_in, Pcost, Pqty_balance, Paddby, Pdate, Ptime, Pstatus) " &
+                                   "VALUES (@Pcode, @Plot_id, @Rqty, @Pcost, @Rqty, @Raddby, @Rstock_date, @Ptime, '0')"
+                    .ExecuteNonQuery()
+                End With
+            Next
+            With Cmd
+                .Parameters.Clear()
+                .CommandText = "INSERT INTO remarkrp (Rid, re_row1, re_row2, re_row3) VALUES (@Rid, @re_row1, @re_row2, @re_row3)"
+                .Parameters.AddWithValue("@Rid", Tid.Text)
+                .Parameters.AddWithValue("@re_row1", Tre1.Text)
+                .Parameters.AddWithValue("@re_row2", Tre2.Text)
+                .Parameters.AddWithValue("@re_row3", Tre3.Text)
+                .ExecuteNonQuery()
+            End With
+            Tr.Commit()
+            Cmd.Transaction = Nothing
+            rec_edit = False
+            standby()
+            showRecData(Tid.Text)
+            MsgBox("บันทึกใบรับสินค้าเลขที่ " & Tid.Text & " เรียบร้อยแล้ว", MsgBoxStyle.Information, msgbox_info)
+        Catch ex As Exception
+            Try
+                Tr.Rollback()
+            Catch ex2 As Exception
+            End Try
+            Cmd.Transaction = Nothing
+            MsgBox("บันทึกใบรับสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The receipt on the screen through the Crystal report rptStockIn (one dtStockIn row a line,
+    ''' the header and totals on each) in the preview window.
+    ''' </summary>
+    Private Sub Bprint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bprint.Click
+        If dgvData.RowCount = 0 Then Exit Sub
+        Try
+            Dim comSet As New DSSALE
+            Dim sum_all As Double = 0
+            For r As Integer = 0 To dgvData.RowCount - 1
+                sum_all += num_value(dgvData.Rows(r).Cells("Ccostsum").Value)
+            Next
+            For r As Integer = 0 To dgvData.RowCount - 1
+                With dgvData.Rows(r)
+                    comSet.dtStockIn.AdddtStockInRow(MTname, MTaddress1, MTaddress2, MTtel, MTvat_no, Tsend_id.Text, TTI.Text, Tsend_date.Value.ToString(format_dateDMY, dten), Tcom_name.Text,
+                                                     If(Raddress_head.Checked, Raddress_head.Text, ""), If(Raddress_branch.Checked, Raddress_branch.Text, ""), If(Raddress_branch.Checked, CBbranch.Text, ""),
+                                                     Tid.Text, "*" & Tid.Text & "*", Tstock_date.Value.ToString(format_dateDMY, dten), Luser.Text,
+                                                     Convert.ToString(.Cells("Ccode").Value), Convert.ToString(.Cells("Cname").Value), num_value(.Cells("Cqty").Value).ToString("#,##0.##"), Convert.ToString(.Cells("Cunit").Value),
+                                                     num_value(.Cells("Ccost").Value), num_value(.Cells("Cdiscount").Value), num_value(.Cells("Ccostsum").Value),
+                                                     sum_all, num_value(Tsum_row.Text), num_value(Tdis_rate.Text), dis_type.Text, num_value(Tdis.Text), num_value(Tvat_rate.Text), num_value(Tvat.Text), num_value(Ttotal.Text),
+                                                     ThaiBaht(num_value(Ttotal.Text)), Tre1.Text, Tre2.Text, Tre3.Text, Logo_Path)
+                End With
+            Next
+            Dim report As New rptStockIn
+            report.SetDataSource(comSet)
+            Dim frm1 As New rptfrmPreview
+            frm1.crvPreview.ReportSource = report
+            frm1.Show()
+        Catch ex As Exception
+            MsgBox(str_print_error & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        End Try
     End Sub
 
 End Class

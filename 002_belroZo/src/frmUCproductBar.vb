@@ -100,22 +100,7 @@ Public Class frmUCproductBar
         If Pro_to_StockIn = False Then Exit Sub
         Dim host As frmStockIn = TryCast(Me.FindForm, frmStockIn)
         If host Is Nothing Then host = frmStockIn
-        ' As in the host's own grid, nothing is added while its Bsave is disabled.
-        If host.Bsave.Enabled = False Then Exit Sub
-        Try
-            With host.dgvData
-                Dim n As Integer = .Rows.Add()
-                .Rows(n).Cells("Ccode").Value = dgvData.CurrentRow.Cells("Pcode").Value.ToString
-                .Rows(n).Cells("Ctype_name").Value = dgvData.CurrentRow.Cells("type_name").Value.ToString
-                .Rows(n).Cells("Cname").Value = dgvData.CurrentRow.Cells("Pname1").Value.ToString
-                .Rows(n).Cells("Cunit").Value = dgvData.CurrentRow.Cells("Punit").Value.ToString
-                .Rows(n).Cells("Cqty").Value = 1
-                .Rows(n).Cells("Ccost").Value = dgvData.CurrentRow.Cells("Pcost").Value
-                .Rows(n).Cells("Cdiscount").Value = 0
-                .Rows(n).Cells("Ccostsum").Value = dgvData.CurrentRow.Cells("Pcost").Value
-            End With
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
-        End Try
+        ' The host adds nothing while its Bsave is disabled.
+        host.product_to_stockin(dgvData.CurrentRow.Cells("Pcode").Value.ToString)
     End Sub
 End Class
