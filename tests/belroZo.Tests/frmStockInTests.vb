@@ -45,7 +45,8 @@ Public Class frmStockInTests
             frm.product_to_stockin("6700001")
             SetCell(r, "Cqty", qty(r))
         Next
-        Save()
+        Dim texts = Save()
+        Assert.Equal({"บันทึกใบรับสินค้าเลขที่ " & frm.Tid.Text & " เรียบร้อยแล้ว"}, texts)
         Return frm.Tid.Text
     End Function
 
