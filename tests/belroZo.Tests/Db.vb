@@ -9,6 +9,32 @@ Public Module Db
     Public ReadOnly Name As String = If(Environment.GetEnvironmentVariable("BELROZO_TEST_DB"), "belrozo_test")
 
     Public Sub Reset()
+        ' The forms of earlier tests keep their connections open as the program's forms do until they
+        ' close: end them on the server and start a new pool, so that they do not add up.
+        MySqlConnection.ClearAllPools()
+        ' The flags between forms start False, as at the program's start.
+        For Each f As FieldInfo In GetType(Module1).GetFields().Where(Function(x) x.FieldType Is GetType(Boolean) AndAlso (x.Name.Contains("_to_") OrElse x.Name = "Flag_Product"))
+            f.SetValue(Nothing, False)
+        Next
+        Try
+            Dim ids As New List(Of Object)
+            Using conn As New MySqlConnection(strconn), cmd As New MySqlCommand("SELECT ID FROM information_schema.PROCESSLIST WHERE DB=@p0 AND ID<>CONNECTION_ID()", conn)
+                cmd.Parameters.AddWithValue("@p0", Name)
+                conn.Open()
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        ids.Add(r(0))
+                    End While
+                End Using
+                For Each id In ids
+                    cmd.CommandText = "KILL " & CLng(id)
+                    cmd.ExecuteNonQuery()
+                Next
+            End Using
+            MySqlConnection.ClearAllPools()
+        Catch ex As MySqlException
+            ' No test database yet.
+        End Try
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until Directory.Exists(Path.Combine(root, "002_belroZo"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
