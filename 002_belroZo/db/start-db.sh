@@ -62,14 +62,10 @@ GRANT ALL PRIVILEGES ON \`$DB\`.* TO '$DB_USER'@'127.0.0.1';
 FLUSH PRIVILEGES;
 EOF
 
-# The schema counts as loaded when its last table exists (schema.sql creates tables only where
-# they are missing, so a broken load resumes); the seed counts as loaded when headbill has its
-# row (seed.sql is one transaction).
-n="$(sql -e "SELECT COUNT(*) FROM information_schema.tables WHERE table_schema='$DB' AND table_name='quotation'")" \
-    || die "cannot read the tables of $DB"
-if [ "$n" = "0" ]; then
-    sql --default-character-set=utf8 "$DB" < "$HERE/schema.sql" || die "schema.sql failed on $DB"
-fi
+# schema.sql creates only the tables that are missing, so it runs every time (a table added since
+# a database was loaded comes in); the seed counts as loaded when headbill has its row (seed.sql is
+# one transaction).
+sql --default-character-set=utf8 "$DB" < "$HERE/schema.sql" || die "schema.sql failed on $DB"
 n="$(sql -e "SELECT COUNT(*) FROM \`$DB\`.headbill")" || die "cannot read headbill of $DB"
 if [ "$n" = "0" ]; then
     sql --default-character-set=utf8 "$DB" < "$HERE/seed.sql" || die "seed.sql failed on $DB"
