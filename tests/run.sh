@@ -12,7 +12,7 @@ fi
 passed=0; failed=0; rc=0
 for t in ManageDBbelroZo.Tests belroZo.Tests; do
   dotnet build "tests/$t/$t.vbproj" -nologo -v q || { rc=1; continue; }
-  out=$(cd "tests/$t/bin/Debug" && mono xunit.console.exe "$t.dll" 2>&1) || rc=1
+  out=$(cd "tests/$t/bin/Debug" && timeout 1500 mono xunit.console.exe "$t.dll" 2>&1) || rc=1
   echo "$out"
   sum=$(echo "$out" | grep -oE "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" | tail -1)
   [ -n "$sum" ] || { rc=1; continue; }

@@ -10,13 +10,13 @@ Public Class Dialogs
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If Not f.Modal OrElse seen.Contains(f) Then Continue For
+                                   If Not f.Modal Then Continue For
                                    If f.GetType().Name = "MessageBoxForm" Then
-                                       seen.Add(f)
-                                       texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                       If seen.Add(f) Then texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                       ' Answered again on each tick while it stays open: an answer given before its
+                                       ' modal loop has started does not close it.
                                        f.DialogResult = reply
-                                   ElseIf other IsNot Nothing Then
-                                       seen.Add(f)
+                                   ElseIf other IsNot Nothing AndAlso seen.Add(f) Then
                                        other(f)
                                    End If
                                Next

@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>Entering many products in one grid, through the screen's own handlers on the MariaDB schema.</summary>
 Public Class frmAddProductListTests
     Implements IDisposable

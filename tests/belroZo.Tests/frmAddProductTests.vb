@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The add-product screen's jobs (frmAddProduct), opened from the product list as the program does.</summary>
 Public Class frmAddProductTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The shop settings' jobs, through the screen's own handlers on the MariaDB schema.</summary>
 Public Class frmDatashopTests
     Implements IDisposable

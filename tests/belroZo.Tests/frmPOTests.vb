@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The purchase order screen's jobs, through its own handlers on the MariaDB schema.</summary>
 Public Class frmPOTests
     Implements IDisposable

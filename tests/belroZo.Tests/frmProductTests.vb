@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The product list's jobs (frmProduct), through its own handlers on the MariaDB schema.</summary>
 Public Class frmProductTests
     Implements IDisposable

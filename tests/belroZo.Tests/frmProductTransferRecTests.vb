@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>Receiving goods transferred from another branch, through the screen's own handlers on the MariaDB schema.</summary>
 Public Class frmProductTransferRecTests
     Implements IDisposable

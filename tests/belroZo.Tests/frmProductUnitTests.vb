@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The split-unit screen (frmProductUnit) on the OleDb stand-in, opened from the product list.</summary>
 Public Class frmProductUnitTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The quotation screen's jobs, through its own handlers on the MariaDB schema, opened from the main window.</summary>
 Public Class frmQUTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports belroZo.My
-
 ''' <summary>The sale screen's jobs, from the main window's Sale button, on the MariaDB schema.</summary>
 Public Class frmSaleTests
     Implements IDisposable
