@@ -6,7 +6,6 @@
 Public Class frmCompany
     Dim Conn As New MySql.Data.MySqlClient.MySqlConnection
     Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand
-    Dim Dr As MySql.Data.MySqlClient.MySqlDataReader
 
     Private Sub frmCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -34,28 +33,7 @@ Public Class frmCompany
     End Sub
 
     Sub show_company()
-        Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "Select cid,cname From company where cid Like @keyword or cname Like @keyword order by cid"
-                .Parameters.AddWithValue("@keyword", "%" & Tsearch.Text.Trim & "%")
-                Dr = .ExecuteReader
-                Dim dt As New DataTable
-                dt.Load(Dr)
-                Dr.Close()
-                With dgvData
-                    .DataSource = dt
-                    .Columns("cid").HeaderText = "รหัสบริษัท"
-                    .Columns("cname").HeaderText = "ชื่อบริษัท / ผู้จำหน่าย"
-                    .Columns("cid").Width = 100
-                    .Columns("cname").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                End With
-            End With
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
-        End Try
+        show_pick_list(Cmd, Conn, dgvData, "Select cid,cname From company where cid Like @keyword or cname Like @keyword order by cid", Tsearch.Text.Trim, "รหัสบริษัท", "ชื่อบริษัท / ผู้จำหน่าย")
     End Sub
 
     Sub select_company()

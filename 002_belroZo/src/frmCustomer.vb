@@ -6,7 +6,6 @@
 Public Class frmCustomer
     Dim Conn As New MySql.Data.MySqlClient.MySqlConnection
     Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand
-    Dim Dr As MySql.Data.MySqlClient.MySqlDataReader
 
     Private Sub frmCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -35,28 +34,7 @@ Public Class frmCustomer
     End Sub
 
     Sub show_customer()
-        Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "Select cus_id,cus_name From customer where cus_id Like @keyword or cus_name Like @keyword order by cus_id"
-                .Parameters.AddWithValue("@keyword", "%" & Tsearch.Text.Trim & "%")
-                Dr = .ExecuteReader
-                Dim dt As New DataTable
-                dt.Load(Dr)
-                Dr.Close()
-                With dgvData
-                    .DataSource = dt
-                    .Columns("cus_id").HeaderText = "รหัสลูกค้า"
-                    .Columns("cus_name").HeaderText = "ชื่อลูกค้า"
-                    .Columns("cus_id").Width = 100
-                    .Columns("cus_name").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                End With
-            End With
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
-        End Try
+        show_pick_list(Cmd, Conn, dgvData, "Select cus_id,cus_name From customer where cus_id Like @keyword or cus_name Like @keyword order by cus_id", Tsearch.Text.Trim, "รหัสลูกค้า", "ชื่อลูกค้า")
     End Sub
 
     Sub select_customer()

@@ -7,7 +7,6 @@
 Public Class frmProductType
     Dim Conn As New MySql.Data.MySqlClient.MySqlConnection
     Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand
-    Dim Dr As MySql.Data.MySqlClient.MySqlDataReader
 
     Private Sub frmProductType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = program_name
@@ -46,28 +45,7 @@ Public Class frmProductType
 
     Sub show_type()
         db_conn_now()
-        Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "Select type_id,type_name From producttype where type_name Like @type_name order by type_id"
-                .Parameters.AddWithValue("@type_name", "%" & Tsearch.Text.Trim & "%")
-                Dr = .ExecuteReader
-                Dim dt As New DataTable
-                dt.Load(Dr)
-                Dr.Close()
-                With dgvData
-                    .DataSource = dt
-                    .Columns("type_id").HeaderText = "รหัสประเภท"
-                    .Columns("type_name").HeaderText = "ประเภทสินค้า"
-                    .Columns("type_id").Width = 100
-                    .Columns("type_name").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                End With
-            End With
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
-        End Try
+        show_pick_list(Cmd, Conn, dgvData, "Select type_id,type_name From producttype where type_name Like @keyword order by type_id", Tsearch.Text.Trim, "รหัสประเภท", "ประเภทสินค้า")
     End Sub
 
     Sub select_type()
