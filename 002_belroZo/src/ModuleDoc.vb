@@ -1,7 +1,7 @@
 ''' <summary>
-''' Pieces the document screens share (quotation; the purchase order and stock-in screens work the
-''' same way): document numbers, the totals of a document's lines, the side product bar and the
-''' rounded buttons.
+''' Pieces the document screens share (quotation and purchase order; the sale and stock-in screens take
+''' the numbering and the bill's totals): document numbers, the totals of a document's lines, the side
+''' product bar and the rounded buttons.
 ''' </summary>
 Public Module ModuleDoc
 
@@ -32,10 +32,8 @@ Public Module ModuleDoc
     ''' <summary>
     ''' Works the totals out from the lines: each line with a numeric quantity gets in sum_col its
     ''' quantity times (price less its per-unit discount); lines without a quantity (detail text)
-    ''' are left out. The bill discount (Tdis_rate as a percent of the lines' sum when dis_type is
-    ''' "%", else as an amount) goes to Tdis and what is left to Tsum_row. With VAT included the
-    ''' VAT is taken out of that amount through vat_div and the total stays; with VAT apart it is
-    ''' added at the rate in Tvat_rate. Returns the lines' sum.
+    ''' are left out. The bill's totals then follow from the lines' sum (cal_bill), with the
+    ''' discount of Tdis_rate and dis_type and the VAT rate of Tvat_rate. Returns the lines' sum.
     ''' </summary>
     Public Function cal_doc(ByVal dgv As DataGridView, ByVal price_col As String, ByVal sum_col As String,
                             ByVal Tdis_rate As TextBox, ByVal dis_type As ComboBox, ByVal RvatIn As RadioButton, ByVal Tvat_rate As TextBox,
@@ -50,24 +48,34 @@ Public Module ModuleDoc
                 End If
             End With
         Next
-        Dim dis As Double = num_value(CommaCut(Tdis_rate.Text))
-        If dis_type.Text = "%" Then dis = sum_all * dis / 100
+        cal_bill(sum_all, num_value(CommaCut(Tdis_rate.Text)), dis_type.Text = "%", RvatIn.Checked, num_value(CommaCut(Tvat_rate.Text)), Tdis, Tsum_row, Tvat, Ttotal)
+        Return sum_all
+    End Function
+
+    ''' <summary>
+    ''' A bill's totals from its lines' sum, as the sale, stock-in, PO and quotation screens show them:
+    ''' the bill discount (dis, a percent of the sum when dis_percent, else an amount) goes to Tdis and
+    ''' what is left to Tsum_row. With VAT included the VAT is taken out of that amount through vat_div
+    ''' and the total stays; with VAT apart it is added at vat_rate.
+    ''' </summary>
+    Public Sub cal_bill(ByVal sum_all As Double, ByVal dis As Double, ByVal dis_percent As Boolean, ByVal vat_in As Boolean, ByVal vat_rate As Double,
+                        ByVal Tdis As TextBox, ByVal Tsum_row As TextBox, ByVal Tvat As TextBox, ByVal Ttotal As TextBox)
+        If dis_percent Then dis = sum_all * dis / 100
         Dim after_dis As Double = sum_all - dis
         Dim vat As Double
         Dim total As Double
-        If RvatIn.Checked = True Then
+        If vat_in Then
             vat = after_dis - (after_dis / vat_div) * 100
             total = after_dis
         Else
-            vat = after_dis * num_value(CommaCut(Tvat_rate.Text)) / 100
+            vat = after_dis * vat_rate / 100
             total = after_dis + vat
         End If
         Tdis.Text = dis.ToString("#,##0.00")
         Tsum_row.Text = after_dis.ToString("#,##0.00")
         Tvat.Text = vat.ToString("#,##0.00")
         Ttotal.Text = total.ToString("#,##0.00")
-        Return sum_all
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Opens the side product list in the screen's panel (the panel takes the form's width less

@@ -425,16 +425,8 @@ Partial Public Class frmSale
     ''' </summary>
     Function next_bill_no(ByVal prefix As String, ByVal col As String) As String
         Try
-            With Cmd
-                .CommandType = CommandType.Text
-                .Parameters.Clear()
-                .Connection = Conn
-                .CommandText = "SELECT MAX(RIGHT(" & col & ",6)) FROM salelist WHERE " & col & "<>''"
-                Dim max_no As Object = .ExecuteScalar
-                Dim run_no As Double = 1
-                If Not IsDBNull(max_no) Then run_no = Val(max_no) + 1
-                Return prefix & Now.Date.ToString("yyMM-", dten) & run_no.ToString("000000")
-            End With
+            Cmd.Connection = Conn
+            Return run_doc_id(Cmd, "SELECT MAX(RIGHT(" & col & ",6)) FROM salelist WHERE " & col & "<>''", prefix)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
             Return ""
@@ -569,22 +561,7 @@ Partial Public Class frmSale
             qty_all += cell_num(dgvSale.Rows(r).Cells("Cqty").Value)
         Next
         sum_all_list = sum_all
-        Dim dis As Double = cell_num(Tdis_rate.Text)
-        If dis_type.Text = DisType(0) Then dis = sum_all * dis / 100
-        Dim after_dis As Double = sum_all - dis
-        Dim vat As Double
-        Dim total As Double
-        If RvatIn.Checked Then
-            vat = after_dis - (after_dis / vat_div) * 100
-            total = after_dis
-        Else
-            vat = after_dis * cell_num(Tvat_rate.Text) / 100
-            total = after_dis + vat
-        End If
-        Tdis.Text = dis.ToString("#,##0.00")
-        Tsum_row.Text = after_dis.ToString("#,##0.00")
-        Tvat.Text = vat.ToString("#,##0.00")
-        Ttotal.Text = total.ToString("#,##0.00")
+        cal_bill(sum_all, cell_num(Tdis_rate.Text), dis_type.Text = DisType(0), RvatIn.Checked, cell_num(Tvat_rate.Text), Tdis, Tsum_row, Tvat, Ttotal)
         Lqtyunit.Text = "รายการ: " & dgvSale.RowCount.ToString & "   จำนวนชิ้น: " & qty_all.ToString("#,##0.##")
     End Sub
 

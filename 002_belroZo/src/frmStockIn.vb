@@ -205,32 +205,10 @@ Partial Public Class frmStockIn
                     sum_all += line_sum
                 End With
             Next
-            Dim dis As Double = num_value(Tdis_rate.Text)
-            If dis_type.Text = "%" Then dis = sum_all * dis / 100
-            Dim after_dis As Double = sum_all - dis
-            Dim vat As Double
-            Dim total As Double
-            If RvatIn.Checked = True Then
-                vat = after_dis - (after_dis / vat_div) * 100
-                total = after_dis
-            Else
-                vat = after_dis * num_value(Tvat_rate.Text) / 100
-                total = after_dis + vat
-            End If
-            Tdis.Text = dis.ToString("#,##0.00")
-            Tsum_row.Text = after_dis.ToString("#,##0.00")
-            Tvat.Text = vat.ToString("#,##0.00")
-            Ttotal.Text = total.ToString("#,##0.00")
+            cal_bill(sum_all, num_value(Tdis_rate.Text), dis_type.Text = "%", RvatIn.Checked, num_value(Tvat_rate.Text), Tdis, Tsum_row, Tvat, Ttotal)
         Catch ex As Exception
         End Try
     End Sub
-
-    ''' <summary>
-    ''' A cell or box as a number; empty or non-numeric text counts as 0.
-    ''' </summary>
-    Private Function num_value(ByVal value As Object) As Double
-        If IsNumeric(value) Then Return CDbl(value) Else Return 0
-    End Function
 
     ''' <summary>
     ''' Loads a saved receipt from orderrec: its header into the boxes and its lines, with their
