@@ -147,8 +147,8 @@ Public Module Module1
     Public CusDisplayPortType As String = ""
     Public CusDisplayPortName As String = ""
     Public Logo_Path As String = Application.StartupPath & "\logo.jpg"
-    Public logo_width As Integer = 300
-    Public logo_height As Integer = 150
+    Public logo_width As Integer = 90
+    Public logo_height As Integer = 72
 
     Public remark_def_SALE(2) As String
     Public remark_def_PO(2) As String

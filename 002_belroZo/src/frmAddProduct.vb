@@ -807,6 +807,16 @@ Partial Public Class frmAddProduct
     End Sub
 
     ''' <summary>
+    ''' Text that reaches a quantity box another way than typing (a paste) keeps only what money_KeyPress lets through.
+    ''' </summary>
+    Private Sub qty_TextChanged(sender As Object, e As EventArgs) Handles Pqty.TextChanged, Tbuy_qty.TextChanged, Tdiscount_buy_qty.TextChanged, Tpromo_qty.TextChanged
+        Dim t As TextBox = CType(sender, TextBox)
+        If t.ReadOnly Then Exit Sub
+        Dim s As String = New String(t.Text.Where(Function(c) Not CheckDigitOnly(Asc(c))).ToArray())
+        If s <> t.Text Then t.Text = s : t.SelectionStart = s.Length
+    End Sub
+
+    ''' <summary>
     ''' The split-unit calculator: the cost of one small unit is the pack's cost over its pieces;
     ''' Bok puts it into the cost.
     ''' </summary>

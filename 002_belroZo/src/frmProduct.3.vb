@@ -195,9 +195,9 @@ Partial Public Class frmProduct
     ''' </summary>
     Private Sub dgvList_type_SelectionChanged(sender As Object, e As EventArgs) Handles dgvList_type.SelectionChanged
         Try
-            ' A selection change on an empty list is ignored, so no product load runs without a
-            ' current row.
-            If dgvList_type.RowCount > 0 Then
+            ' A selection change on an empty list, or while the list is refilled, is ignored, so no
+            ' product load runs without a current row.
+            If dgvList_type.RowCount > 0 AndAlso dgvList_type.CurrentRow IsNot Nothing Then
                 type_id.Text = dgvList_type.CurrentRow.Cells("type_id").Value.ToString
                 type_name.Text = dgvList_type.CurrentRow.Cells("type_name").Value.ToString
                 what_search.Text = Rtype.Text & ": " & type_name.Text

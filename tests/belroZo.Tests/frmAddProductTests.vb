@@ -149,6 +149,15 @@ Public Class frmAddProductTests
     End Sub
 
     <Fact>
+    Public Sub A_quantity_pasted_into_a_quantity_box_keeps_what_typing_lets_through()
+        Dim frm As frmAddProduct = OpenNew()
+        For Each t As TextBox In {frm.Pqty, frm.Tbuy_qty, frm.Tdiscount_buy_qty, frm.Tpromo_qty}
+            t.Text = "12ab"
+            Assert.Equal("12", t.Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub The_price_helpers_set_the_cost_and_the_price_levels()
         Dim frm As frmAddProduct = OpenNew()
         Ui.Raise(frm.BsplitUnit, "OnClick", EventArgs.Empty)

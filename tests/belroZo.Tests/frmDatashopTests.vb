@@ -222,6 +222,33 @@ Public Class frmDatashopTests
     End Function
 
     <Fact>
+    Public Sub A_logo_larger_than_the_screen_states_is_refused_and_one_of_that_size_is_taken()
+        Open()
+        Dim pick As Func(Of Integer, Integer, List(Of String)) =
+            Function(w, h)
+                Dim file As String = Path.Combine(Path.GetTempPath(), "logo" & w & ".jpg")
+                Using b As New Bitmap(w, h)
+                    b.Save(file, Imaging.ImageFormat.Jpeg)
+                End Using
+                ' Mono's file dialog: the file name typed into its box, then its Open button.
+                Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm.OpenFileDialog1)
+                Return Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.picboxLogo, "OnClick", EventArgs.Empty),
+                                      Sub(f)
+                                          CType(field("fileNameComboBox"), ComboBox).Text = file
+                                          CType(field("openSaveButton"), Button).PerformClick()
+                                      End Sub)
+            End Function
+        Try
+            Assert.Equal("รูปภาพโลโก้จะต้องมีความกว้างไม่เกิน 90 Pixel, ความสูงไม่เกิน 72 Pixel.", pick(200, 100).Single())
+            Assert.False(File.Exists(Logo_Path))
+            Assert.Equal("บันทึกรูปภาพสำเร็จ", pick(90, 72).Single())
+            Assert.True(File.Exists(Logo_Path))
+        Finally
+            File.Delete(Logo_Path)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub The_drawer_test_asks_for_a_port_and_tells_when_the_port_cannot_be_opened()
         Open()
         frm.Rcash.Checked = True

@@ -67,6 +67,22 @@ Public Class frmProductTests
     End Sub
 
     <Fact>
+    Public Sub Searching_the_type_list_again_raises_no_error_and_lists_the_matching_types()
+        frm.Show()
+        frm.Rtype.Checked = True
+        frm.Tsearch_type.Text = "ขนม"
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub()
+                                                         Ui.Key(frm.Tsearch_type, Keys.Enter, ChrW(13))
+                                                         Ui.Key(frm.Tsearch_type, Keys.Enter, ChrW(13))
+                                                         frm.Bclear_search.PerformClick()
+                                                         frm.Tsearch_type.Text = "เครื่อง"
+                                                         Ui.Key(frm.Tsearch_type, Keys.Enter, ChrW(13))
+                                                     End Sub))
+        Assert.Equal({"เครื่องดื่ม"}, frm.dgvList_type.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("type_name").Value.ToString).ToArray())
+        Assert.Equal({"P001", "P002"}, Codes())
+    End Sub
+
+    <Fact>
     Public Sub Lists_by_remaining_quantity()
         frm.Show()
         frm.Rqty.Checked = True
