@@ -244,6 +244,7 @@ Partial Public Class frmSale
     Sub sale_standby()
         Bopen.Enabled = True
         Bsave.Enabled = False
+        Bopen.BringToFront()
         Bclose.Enabled = False
         BbillBreak.Enabled = False
         BScus.Enabled = False
@@ -384,9 +385,10 @@ Partial Public Class frmSale
                         price = CDbl(.Cells("Cprice").Value)
                     End With
                 Else
-                    ' Values go in the designer's column order, as the held-bill copy reads them.
+                    ' Values go in the designer's column order, as the held-bill copy reads them. Quantity
+                    ' and discount go in as Double, so the grid parses later edits of them as Double.
                     dgvSale.Rows.Add(.Item("Pcode").ToString, .Item("type_name").ToString, .Item("Pname1").ToString, serial_input,
-                                     1, .Item("Punit").ToString, price, 0, price, qty_have, cost, cost, .Item("Psn").ToString,
+                                     1.0, .Item("Punit").ToString, price, 0.0, price, qty_have, cost, cost, .Item("Psn").ToString,
                                      .Item("Ppromotion").ToString, "0")
                     row_same = dgvSale.RowCount - 1
                 End If
@@ -452,6 +454,7 @@ Partial Public Class frmSale
         Pprint1.Visible = False : Pprint2.Visible = False
         Bopen.Enabled = False
         Bsave.Enabled = True
+        Bsave.BringToFront()
         Bclose.Enabled = True
         BbillBreak.Enabled = True
         BScus.Enabled = True

@@ -63,12 +63,14 @@ Public Class frmSaleBillBreak
         End If
         Dim slot As Integer = CInt(dgvData.CurrentRow.Cells("slot").Value) - 1
         Dim dt As DataTable = BillBreak_dt(slot)
-        ' The held table has the sale grid's 15 column names, so values go back cell by cell.
+        ' The held table has the sale grid's 15 column names, so values go back cell by cell; the
+        ' quantities and amounts, held as text, go back as the numbers product_to_sale put in.
+        Dim nums() As String = {"Cqty", "Cprice", "Cdiscount", "Cpricesum", "Chave", "Ccost", "Ccostsum"}
         With frmSale.dgvSale
             For Each r As DataRow In dt.Rows
                 Dim n As Integer = .Rows.Add()
                 For Each col As DataColumn In dt.Columns
-                    .Rows(n).Cells(col.ColumnName).Value = r(col.ColumnName)
+                    .Rows(n).Cells(col.ColumnName).Value = If(nums.Contains(col.ColumnName), CObj(CDbl(CommaCut(r(col.ColumnName).ToString))), r(col.ColumnName))
                 Next
             Next
         End With

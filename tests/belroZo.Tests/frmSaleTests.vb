@@ -139,6 +139,42 @@ Public Class frmSaleTests
     End Sub
 
     <Fact>
+    Public Sub A_line_keeps_a_fractional_quantity_and_unit_discount_typed_into_it_and_saves_them()
+        Open()
+        Scan("1000002")
+        For Each edit In {({"Cqty", "1.5"}), ({"Cdiscount", "1.50"})}
+            frm.dgvSale.CurrentCell = frm.dgvSale.Rows(0).Cells(edit(0))
+            frm.dgvSale.BeginEdit(True)
+            frm.dgvSale.EditingControl.Text = edit(1)
+            frm.dgvSale.EndEdit()
+        Next
+        Assert.Equal(1.5, CDbl(Cell(0, "Cqty")))
+        Assert.Equal(1.5, CDbl(Cell(0, "Cdiscount")))
+        Assert.Equal("27.75", frm.Ttotal.Text)
+        Dim id As String = frm.Tid.Text
+
+        Assert.Empty(Save())
+        Assert.Equal(1.5, CDbl(Db.Scalar("SELECT Sqty FROM salelist WHERE Sid=@p0", id)))
+        Assert.Equal(1.5, CDbl(Db.Scalar("SELECT Sdiscount FROM salelist WHERE Sid=@p0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub A_click_where_save_and_open_stand_reaches_the_one_the_bill_calls_for()
+        ' Both buttons stand at one place; a click goes to the top one there.
+        Dim click = Function() Dialogs.Answer(DialogResult.OK, Sub() CType(frm.GetChildAtPoint(frm.Bsave.Location + New Size(30, 30)), Button).PerformClick())
+        Assert.Empty(click())
+        Scan("1000001")
+        Dim id As String = frm.Tid.Text
+
+        Assert.Empty(click())
+        Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM salelist WHERE Sid=@p0", id)))
+        Assert.True(frm.Bopen.Enabled)
+        Assert.Empty(click())
+        Assert.NotEqual(id, frm.Tid.Text)
+        Assert.True(frm.Bsave.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub The_price_menu_and_the_price_level_reprice_lines()
         Db.Exec("UPDATE product SET Pprice2=90 WHERE Pcode='1000001'")
         Open()
@@ -250,6 +286,7 @@ Public Class frmSaleTests
         list.Brecall.PerformClick()
 
         Assert.Equal(2, frm.dgvSale.RowCount)
+        Assert.Equal("107.00", frm.dgvSale.Rows(0).Cells("Cpricesum").FormattedValue)
         Assert.Equal("127.00", frm.Ttotal.Text)
         Assert.Equal(str_cash(0), frm.Tcus_id.Text)
         Assert.Equal("", frm.BbillBreak.Text)
