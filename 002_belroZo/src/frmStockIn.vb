@@ -220,7 +220,7 @@ Partial Public Class frmStockIn
                 .CommandType = CommandType.Text
                 .Parameters.Clear()
                 .Connection = Conn
-                .CommandText = "SELECT r.Rid, r.Rstock_date, r.Rsend_id, r.Rsend_date, r.RTI, r.cid, c.cname, r.Raddress, r.Rbranch_no, r.Pcode, p.Pname1, r.Rqty, r.Runit, r.Rcost, r.Rdiscount, r.Plot_id, r.Rdis_rate, r.Rdis_type, r.Rdis, r.Rvattype, r.Rvat, r.Raddby " &
+                .CommandText = "SELECT r.Rid, r.Rstock_date, r.Rsend_id, r.Rsend_date, r.RTI, r.Oid, r.cid, c.cname, r.Raddress, r.Rbranch_no, r.Pcode, p.Pname1, r.Rqty, r.Runit, r.Rcost, r.Rdiscount, r.Plot_id, r.Rdis_rate, r.Rdis_type, r.Rdis, r.Rvattype, r.Rvat, r.Raddby " &
                                "FROM (orderrec r INNER JOIN product p ON r.Pcode = p.Pcode) LEFT JOIN company c ON r.cid = c.cid WHERE r.Rid=@rec_id"
                 .Parameters.AddWithValue("@rec_id", rec_id)
                 Dr = .ExecuteReader
@@ -234,6 +234,7 @@ Partial Public Class frmStockIn
                         Tsend_id.Text = .Item("Rsend_id").ToString
                         Tsend_date.Value = CDate(.Item("Rsend_date"))
                         TTI.Text = .Item("RTI").ToString
+                        PO_ID = .Item("Oid").ToString
                         Tcom_id.Text = .Item("cid").ToString
                         Tcom_name.Text = .Item("cname").ToString
                         If .Item("Raddress").ToString = "1" Then
@@ -266,6 +267,9 @@ Partial Public Class frmStockIn
                     Tre1.Clear()
                     Tre2.Clear()
                     Tre3.Clear()
+                    ' The supplier and branch handlers above use Cmd too: the receipt number is bound again.
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@rec_id", rec_id)
                     .CommandText = "SELECT re_row1, re_row2, re_row3 FROM remarkrp WHERE Rid=@rec_id"
                     Dr = .ExecuteReader
                     If Dr.Read Then

@@ -144,13 +144,9 @@ Public Class frmStockInTests
         Next
         Click(frm.Badd)
 
-        Dim ask = Function(number As String) Dialogs.Answer(DialogResult.OK, Sub() Click(frm.Badd_PO), Sub(f)
-                                                                                                   f.Controls.OfType(Of TextBox).First().Text = number
-                                                                                                   f.DialogResult = DialogResult.OK
-                                                                                               End Sub)
-        Assert.Equal({"ไม่มีข้อมูลเลขที่ใบสั่งซื้อเลขที่ PO-NONE"}, ask("PO-NONE"))
+        Assert.Equal({"ไม่มีข้อมูลเลขที่ใบสั่งซื้อเลขที่ PO-NONE"}, ImportPO("PO-NONE"))
         Assert.Equal(0, frm.dgvData.RowCount)
-        Assert.Empty(ask(po))
+        Assert.Empty(ImportPO(po))
 
         Assert.Equal(2, frm.dgvData.RowCount)
         Assert.Equal("บริษัท ก", frm.Tcom_name.Text)
@@ -163,6 +159,53 @@ Public Class frmStockInTests
         Save()
         Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM orderrec WHERE Oid=@p0 AND Rbranch_no='00001'", po))
         Assert.Equal(17.0, TestData.Stock("6700001"))
+    End Sub
+
+    ''' <summary>Badd_PO, answering its question with the PO number.</summary>
+    Private Function ImportPO(ByVal number As String) As List(Of String)
+        Return Dialogs.Answer(DialogResult.OK, Sub() Click(frm.Badd_PO), Sub(f)
+                                                                            f.Controls.OfType(Of TextBox).First().Text = number
+                                                                            f.DialogResult = DialogResult.OK
+                                                                        End Sub)
+    End Function
+
+    <Fact>
+    Public Sub A_cancelled_edit_on_another_branch_brings_back_the_remarks_and_a_later_save_keeps_them()
+        remark_def_RP = {"ตรวจรับครบ", "", ""}
+        Click(frm.Badd)
+        frm.cbox_remark.Checked = True
+        frm.Tcom_id.Text = "C01"
+        frm.Raddress_branch.Checked = True
+        frm.CBbranch.SelectedIndex = 0
+        frm.product_to_stockin("6700001")
+        SetCell(0, "Cqty", 2)
+        Save()
+        Dim rid As String = frm.Tid.Text
+
+        Click(frm.Bedit)
+        frm.CBbranch.SelectedIndex = 1
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Click(frm.Bcancel)))
+        Assert.Equal("ตรวจรับครบ", frm.Tre1.Text)
+        Click(frm.Bedit)
+        Save()
+        Assert.Equal("ตรวจรับครบ", Db.Scalar("SELECT re_row1 FROM remarkrp WHERE Rid=@p0", rid))
+    End Sub
+
+    <Fact>
+    Public Sub A_cancelled_edit_after_importing_another_po_leaves_the_receipt_on_its_own_po()
+        Dim po As String = "PO" & Now.ToString("yyMM-", dten) & "00000"
+        Db.Exec("INSERT INTO orderlist (Oid, Oorder_date, Osend_date, cid, Pcode, Oqty, Ocost) VALUES (@p0, CURDATE(), CURDATE(), 'C01', '6700001', 3, 4), (@p1, CURDATE(), CURDATE(), 'C01', '6700002', 5, 2)", po & "1", po & "2")
+        Click(frm.Badd)
+        ImportPO(po & "1")
+        Save()
+        Dim rid As String = frm.Tid.Text
+
+        Click(frm.Bedit)
+        ImportPO(po & "2")
+        Click(frm.Bcancel)
+        Click(frm.Bedit)
+        Save()
+        Assert.Equal(po & "1", Db.Scalar("SELECT DISTINCT Oid FROM orderrec WHERE Rid=@p0", rid))
     End Sub
 
     <Fact>
