@@ -7,15 +7,20 @@
 #   BELROZO_DB_USER      user name                (default belrozo)
 #   BELROZO_DB_PASSWORD  user password            (default belrozo)
 #   BELROZO_DB_RESET=1   or option --reset: drop the database and load it anew (for tests)
+#   --center             then the same for the central database that frmProTransOnline reads:
+#                        BELROZO_CENTER_DB (default dbdatacenter), BELROZO_CENTER_DB_USER (default dbuser),
+#                        BELROZO_CENTER_DB_PASSWORD (default YOUR_DB_PASSWORD)
 set -u
 
 DB="${BELROZO_DB:-belrozo}"
 DB_USER="${BELROZO_DB_USER:-belrozo}"
 DB_PASS="${BELROZO_DB_PASSWORD:-belrozo}"
 RESET="${BELROZO_DB_RESET:-0}"
+CENTER=0
 for arg in "$@"; do
     case "$arg" in
         --reset) RESET=1 ;;
+        --center) CENTER=1 ;;
         *) echo "start-db.sh: unknown option: $arg" >&2; exit 2 ;;
     esac
 done
@@ -69,5 +74,10 @@ sql --default-character-set=utf8 "$DB" < "$HERE/schema.sql" || die "schema.sql f
 n="$(sql -e "SELECT COUNT(*) FROM \`$DB\`.headbill")" || die "cannot read headbill of $DB"
 if [ "$n" = "0" ]; then
     sql --default-character-set=utf8 "$DB" < "$HERE/seed.sql" || die "seed.sql failed on $DB"
+fi
+if [ "$CENTER" = "1" ]; then
+    BELROZO_DB="${BELROZO_CENTER_DB:-dbdatacenter}" BELROZO_DB_USER="${BELROZO_CENTER_DB_USER:-dbuser}" \
+        BELROZO_DB_PASSWORD="${BELROZO_CENTER_DB_PASSWORD:-YOUR_DB_PASSWORD}" BELROZO_DB_RESET="$RESET" \
+        bash "$HERE/start-db.sh" || exit 1
 fi
 exit 0

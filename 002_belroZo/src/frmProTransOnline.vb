@@ -24,13 +24,14 @@ Public Class frmProTransOnline
     Private Sub frmProTransOnline_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'ฐานข้อมูล
         'ฐานข้อมูล MySQL
-        Dim MServer As String = "db.example"
+        'ฐานข้อมูลส่วนกลาง จากค่า CenterDbServer, CenterDbPort, CenterDbName, CenterDbUser, CenterDbPassword
+        Dim MServer As String = My.Settings.CenterDbServer
         Dim MDB As String
-        Dim MUser As String = "dbuser"
-        Dim MPass As String = "YOUR_DB_PASSWORD"
-        MDB = "dbdatacenter"
+        Dim MUser As String = My.Settings.CenterDbUser
+        Dim MPass As String = My.Settings.CenterDbPassword
+        MDB = My.Settings.CenterDbName
         'กำหนดค่า Connectionstring
-        Dim connstr As String = "Server=" & MServer & ";" & "User Id=" & MUser & ";" _
+        Dim connstr As String = "Server=" & MServer & ";" & "Port=" & My.Settings.CenterDbPort & ";" & "User Id=" & MUser & ";" _
                             & "Password=" & MPass & ";Database=" & MDB & ";" _
                             & "Convert Zero Datetime=true;CharSet=utf8"
         'ฐานข้อมูล MySQL

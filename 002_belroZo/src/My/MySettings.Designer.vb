@@ -88,6 +88,51 @@ Namespace My
                 Return CType(Me("DbPassword"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+        Public ReadOnly Property CenterDbServer() As String
+            Get
+                Return CType(Me("CenterDbServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("3306")>  _
+        Public ReadOnly Property CenterDbPort() As Integer
+            Get
+                Return CType(Me("CenterDbPort"),Integer)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("dbdatacenter")>  _
+        Public ReadOnly Property CenterDbName() As String
+            Get
+                Return CType(Me("CenterDbName"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("dbuser")>  _
+        Public ReadOnly Property CenterDbUser() As String
+            Get
+                Return CType(Me("CenterDbUser"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_DB_PASSWORD")>  _
+        Public ReadOnly Property CenterDbPassword() As String
+            Get
+                Return CType(Me("CenterDbPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
