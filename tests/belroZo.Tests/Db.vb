@@ -8,7 +8,11 @@ Public Module Db
     ''' <summary>BELROZO_TEST_DB names another test database, e.g. for a second checkout on the same server.</summary>
     Public ReadOnly Name As String = If(Environment.GetEnvironmentVariable("BELROZO_TEST_DB"), "belrozo_test")
 
-    Public Sub Reset()
+    ''' <summary>The central database of frmProTransOnline's test, beside the test database.</summary>
+    Public ReadOnly CenterName As String = Name & "_center"
+
+    ''' <summary>With center True the central database (CenterName) is loaded anew too, and the program is pointed at it.</summary>
+    Public Sub Reset(Optional ByVal center As Boolean = False)
         ' The forms of earlier tests keep their connections open as the program's forms do until they
         ' close: end them on the server and start a new pool, so that they do not add up.
         MySqlConnection.ClearAllPools()
@@ -39,8 +43,10 @@ Public Module Db
         Do Until Directory.Exists(Path.Combine(root, "002_belroZo"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
         Loop
-        Dim psi As New ProcessStartInfo("bash", Path.Combine(root, "002_belroZo", "db", "start-db.sh") & " --reset") With {.UseShellExecute = False, .RedirectStandardError = True}
+        Dim psi As New ProcessStartInfo("bash", Path.Combine(root, "002_belroZo", "db", "start-db.sh") & " --reset" & If(center, " --center", "")) With {.UseShellExecute = False, .RedirectStandardError = True}
         psi.EnvironmentVariables("BELROZO_DB") = Name
+        psi.EnvironmentVariables("BELROZO_CENTER_DB") = CenterName
+        If center Then MySettings.Default("CenterDbName") = CenterName
         Using p As Process = Process.Start(psi)
             Dim err As String = p.StandardError.ReadToEnd()
             p.WaitForExit()
