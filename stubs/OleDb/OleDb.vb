@@ -1,5 +1,6 @@
 ' Stand-in for System.Data.OleDb (Mono's throws NotImplementedException): each call is handed on to MySql.Data
-' on the connection string the program gives; the ? markers of the SQL bind by position.
+' on the connection string the program gives; the ? markers of the SQL bind by position, and its Jet SQL is
+' turned into MariaDB's.
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
@@ -90,25 +91,29 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
-        ' The MySQL command: each ? outside quotes becomes @oledbN, bound to the N-th parameter added.
+        ' The MySQL command: each ? outside quotes becomes @oledbN, bound to the N-th parameter added, and the
+        ' Jet SQL outside quotes is turned into MariaDB's (FromJet).
         Private Function Prepared() As MySql.Data.MySqlClient.MySqlCommand
             Dim sql As New Global.System.Text.StringBuilder
+            Dim texts As New List(Of String)
             Dim quote As Char = Nothing
+            Dim start As Integer = 0
             Dim n As Integer = 0
             Dim i As Integer = 0
             While i < CommandText.Length
                 Dim ch As Char = CommandText(i)
                 If quote <> Nothing Then
-                    sql.Append(ch)
-                    If ch = "\"c AndAlso i + 1 < CommandText.Length Then
+                    If ch = "\"c Then
                         i += 1
-                        sql.Append(CommandText(i))
                     ElseIf ch = quote Then
+                        ' The quoted text waits aside, marked by its number, until FromJet is done.
                         quote = Nothing
+                        sql.Append(ChrW(1) & texts.Count & ChrW(1))
+                        texts.Add(CommandText.Substring(start, i - start + 1))
                     End If
                 ElseIf ch = "'"c OrElse ch = """"c OrElse ch = "`"c Then
                     quote = ch
-                    sql.Append(ch)
+                    start = i
                 ElseIf ch = "?"c Then
                     sql.Append("@oledb" & n)
                     n += 1
@@ -117,13 +122,57 @@ Namespace Global.System.Data.OleDb
                 End If
                 i += 1
             End While
-            Dim c As New MySql.Data.MySqlClient.MySqlCommand(sql.ToString(), Connection.Inner)
+            If quote <> Nothing Then sql.Append(CommandText.Substring(start))
+            Dim text_sql As String = Regex.Replace(FromJet(sql.ToString()), ChrW(1) & "(\d+)" & ChrW(1),
+                Function(m) texts(CInt(m.Groups(1).Value)))
+            Dim c As New MySql.Data.MySqlClient.MySqlCommand(text_sql, Connection.Inner)
             c.CommandType = CommandType
             If Transaction IsNot Nothing AndAlso Not Transaction.Done Then c.Transaction = Transaction.Inner
             For k As Integer = 0 To Parameters.Count - 1
                 c.Parameters.AddWithValue("@oledb" & k, Parameters(k).Value)
             Next
             Return c
+        End Function
+
+        ' Jet's dialect in MariaDB's: #MM-dd-yyyy# dates, Val, IIF, the select's TOP n (as in Jet, rows tied
+        ' with the last one stay where there is an ORDER BY), and aliases that later items of the same select
+        ' list use, which take the aliased expression there.
+        Private Shared Function FromJet(ByVal s As String) As String
+            Dim ic As RegexOptions = RegexOptions.IgnoreCase
+            s = Regex.Replace(s, "#(\d+)-(\d+)-(\d+)#", "'$3-$1-$2'")
+            s = Regex.Replace(s, "\bVal\s*\(", "(0+", ic)
+            s = Regex.Replace(s, "\bIIF\s*\(", "IF(", ic)
+            Dim top As Match = Regex.Match(s, "^(\s*SELECT\s+(DISTINCT\w*\s+|ALL\s+)?)TOP\s+(\d+)\s+", ic)
+            If top.Success Then s = top.Groups(1).Value & s.Substring(top.Length) & " FETCH FIRST " & top.Groups(3).Value &
+                If(Regex.IsMatch(s, "\bORDER\s+BY\b", ic), " ROWS WITH TIES", " ROWS ONLY")
+            Dim head As Match = Regex.Match(s, "^\s*SELECT\s+(DISTINCT\w*\s+|ALL\s+)?", ic)
+            If Not head.Success Then Return s
+            ' The select list's items, split at the commas outside brackets, up to its FROM.
+            Dim aliases As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            Dim items As New List(Of String)
+            Dim from_word As New Regex("\G\s*\bFROM\b", ic)
+            Dim depth As Integer = 0
+            Dim start As Integer = head.Length
+            Dim i As Integer = head.Length
+            Do
+                If i = s.Length OrElse depth = 0 AndAlso (s(i) = ","c OrElse from_word.IsMatch(s, i)) Then
+                    Dim item As String = s.Substring(start, i - start)
+                    For Each a As KeyValuePair(Of String, String) In aliases
+                        item = Regex.Replace(item, "(?<![.\w])" & Regex.Escape(a.Key) & "\b", Function(m) "(" & a.Value & ")", ic)
+                    Next
+                    Dim named As Match = Regex.Match(item, "^(.*?)\s*\bAS\s+(\w+)\s*$", ic Or RegexOptions.Singleline)
+                    If named.Success Then aliases(named.Groups(2).Value) = named.Groups(1).Value
+                    items.Add(item)
+                    If i = s.Length OrElse s(i) <> ","c Then Exit Do
+                    start = i + 1
+                ElseIf s(i) = "("c Then
+                    depth += 1
+                ElseIf s(i) = ")"c Then
+                    depth -= 1
+                End If
+                i += 1
+            Loop
+            Return s.Substring(0, head.Length) & String.Join(",", items) & s.Substring(i)
         End Function
     End Class
 
