@@ -479,6 +479,22 @@ Partial Public Class frmBarcode2
     End Sub
 
     ''' <summary>
+    ''' The A4 sheet's labels for Bprint3's reports: a line for each grid row that holds any, with the
+    ''' row's first col_count labels (the report's columns), each as code, name and price.
+    ''' </summary>
+    Friend Function label_rows(ByVal col_count As Integer) As List(Of String)
+        Dim rows As New List(Of String)
+        For Each r As DataGridViewRow In dgvData.Rows
+            Dim labels As New List(Of String)
+            For c As Integer = 1 To col_count
+                If r.Cells("A" & c).Value <> "" Then labels.Add(r.Cells("A" & c).Value & "  " & r.Cells("B" & c).Value & "  " & r.Cells("C" & c).Value)
+            Next
+            If labels.Count > 0 Then rows.Add(String.Join("   |   ", labels))
+        Next
+        Return rows
+    End Function
+
+    ''' <summary>
     ''' Opens the override panel for the cell last clicked in the grid, which row_idx and col_idx
     ''' hold. Any existing override text is prefilled.
     ''' </summary>

@@ -29,9 +29,13 @@ Namespace Global.GrapeCity.ActiveReports
     Public Class SectionReport
         Public ReadOnly Property Document As New SectionDocument With {.Title = Me.GetType().Name}
 
-        ' Lays the report out into its document; the report classes of the program hold no fields, so it stays empty.
+        ' Raised as Run starts laying the report out: the report writes its document's lines here.
+        Public Event ReportStart As EventHandler
+
+        ' Lays the report out into its document anew.
         Public Sub Run(Optional ByVal syncDocument As Boolean = True)
             Document.Lines.Clear()
+            RaiseEvent ReportStart(Me, EventArgs.Empty)
         End Sub
     End Class
 

@@ -286,12 +286,15 @@ Public Class frmBarcode2Tests
     End Sub
 
     <Fact>
-    Public Sub Bprint3_previews_the_A4_layouts_only()
+    Public Sub Bprint3_previews_the_labels_of_the_A4_layouts_only()
         For Each layout As RadioButton In {frm.RcolumnType1, frm.RcolumnType2, frm.RcolumnType3}
             Ui.Raise(layout, "OnClick", EventArgs.Empty)
+            frm.target_barcode("8850001", "น้ำดื่ม", "7")
+            frm.target_barcode("8850002", "ขนม", "12.5")
             Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.Bprint3, "OnClick", EventArgs.Empty)))
+            Assert.Equal({"8850001  น้ำดื่ม  7   |   8850002  ขนม  12.5"}, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Last().Viewer1.Document.Lines)
         Next
-        Assert.Equal(3, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count(Function(f) f.Viewer1.Document IsNot Nothing))
+        Assert.Equal(3, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count())
         frm.Rtype2.Checked = True
         Ui.Raise(frm.Bprint3, "OnClick", EventArgs.Empty)
         Assert.Equal(3, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count())

@@ -260,12 +260,15 @@ Public Class frmProductTests
     End Sub
 
     <Fact>
-    Public Sub Printing_the_list_previews_it_on_the_report_viewer()
+    Public Sub Printing_the_list_previews_its_products_on_the_report_viewer()
         frm.Show()
         frm.MENUBAR_print.PerformClick()
         Dim preview As rptfrmPreviewAR = Application.OpenForms.OfType(Of rptfrmPreviewAR)().Single()
         Assert.Same(MyProject.Forms.rptfrmPreviewAR, preview)
-        Assert.NotNull(preview.Viewer1.Document)
+        Dim lines = preview.Viewer1.Document.Lines
+        Assert.StartsWith("รหัสสินค้า  ชื่อสินค้า", lines(0))
+        Assert.Equal("P001  น้ำดื่ม  50.00  ชิ้น  10.00  500.00  6.00  300.00", lines(1))
+        Assert.Equal({"P002", "P003"}, lines.Skip(2).Select(Function(l) l.Split(" "c)(0)))
         Assert.Equal("Print", preview.Viewer1.Toolbar.ToolStrip.Items(2).Text)
     End Sub
 End Class
