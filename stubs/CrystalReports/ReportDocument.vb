@@ -93,16 +93,16 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
-        ' The data rows, one line each with the fields apart, then the parameter values.
+        ' The data rows, each with its fields apart and broken into lines that fit the page, then the parameter values.
         Friend Function Lines() As Global.System.Collections.Generic.List(Of String)
             Dim list As New Global.System.Collections.Generic.List(Of String)
             If Table IsNot Nothing Then
                 For Each row As System.Data.DataRow In Table.Rows
-                    list.Add(String.Join("  ", Global.System.Linq.Enumerable.Select(row.ItemArray, Function(v) Convert.ToString(v))))
+                    list.AddRange(TextPrinting.Wrap(String.Join("  ", Global.System.Linq.Enumerable.Select(row.ItemArray, Function(v) Convert.ToString(v)))))
                 Next
             End If
             For Each v As Object In Parameters.Values
-                list.Add(Convert.ToString(v))
+                list.AddRange(TextPrinting.Wrap(Convert.ToString(v)))
             Next
             Return list
         End Function
@@ -120,6 +120,22 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
 
     ' Sends lines of text to a printer page by page (the default printer when the name is empty).
     Friend Module TextPrinting
+        ' The characters of the print font that a line of an A4 page holds within margins of half an inch.
+        Friend Const LineChars As Integer = 80
+
+        ' Breaks a line at its spaces (a longer word anywhere) into lines of at most LineChars characters.
+        Friend Function Wrap(ByVal line As String) As Global.System.Collections.Generic.List(Of String)
+            Dim list As New Global.System.Collections.Generic.List(Of String)
+            Do While line.Length > LineChars
+                Dim cut As Integer = line.LastIndexOf(" "c, LineChars)
+                If cut <= 0 Then cut = LineChars
+                list.Add(line.Substring(0, cut).TrimEnd())
+                line = line.Substring(cut).TrimStart()
+            Loop
+            list.Add(line)
+            Return list
+        End Function
+
         Friend Sub PrintLines(ByVal title As String, ByVal lines As Global.System.Collections.Generic.List(Of String), ByVal printerName As String, ByVal copies As Integer, ByVal collated As Boolean, ByVal margins As System.Drawing.Printing.Margins)
             Using doc As New System.Drawing.Printing.PrintDocument, font As New System.Drawing.Font("Tahoma", 9)
                 If printerName <> "" Then
@@ -134,9 +150,12 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
                 doc.PrinterSettings.Copies = CShort(Math.Max(copies, 1))
                 doc.PrinterSettings.Collate = collated
                 doc.DefaultPageSettings.Margins = margins
+                lines = Global.System.Linq.Enumerable.ToList(Global.System.Linq.Enumerable.SelectMany(lines, AddressOf Wrap))
                 Dim nextLine As Integer = 0
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+                        ' Mono draws a unit of the page (1/100 inch) as a point (1/72 inch): scaled back, the whole page reaches the paper.
+                        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.72F, 0.72F)
                         Dim y As Single = e.MarginBounds.Top
                         Dim h As Single = font.GetHeight(e.Graphics)
                         While nextLine < lines.Count AndAlso (y + h <= e.MarginBounds.Bottom OrElse y = e.MarginBounds.Top)

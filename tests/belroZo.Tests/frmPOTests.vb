@@ -256,6 +256,13 @@ Public Class frmPOTests
         Assert.Equal(CDbl(frm.Ttotal.Text), rows(1)("Ctotal"))
         Assert.Equal(frm.Tid.Text, rows(0)("Cid"))
         Assert.Equal(ThaiBaht(CDbl(frm.Ttotal.Text)), rows(0)("Cstringtotal"))
+        ' Printed, every value is on a line that fits an A4 page's width (794 dots at 96 an inch).
+        Dim printed = report.Lines()
+        Dim words = printed.SelectMany(Function(l) l.Split(" "c))
+        Assert.Empty(New String() {frm.Tid.Text, "P1", "2", "100", "200", "P2", "1", "50", "40", CDbl(frm.Ttotal.Text).ToString, ThaiBaht(CDbl(frm.Ttotal.Text))}.Except(words))
+        Using font As New Font("Tahoma", 9)
+            Assert.All(printed, Sub(l) Assert.InRange(TextRenderer.MeasureText(l, font).Width, 0, 794))
+        End Using
     End Sub
 
     <Fact>
