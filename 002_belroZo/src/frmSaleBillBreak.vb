@@ -70,7 +70,7 @@ Public Class frmSaleBillBreak
             For Each r As DataRow In dt.Rows
                 Dim n As Integer = .Rows.Add()
                 For Each col As DataColumn In dt.Columns
-                    .Rows(n).Cells(col.ColumnName).Value = If(nums.Contains(col.ColumnName), CObj(CDbl(CommaCut(r(col.ColumnName).ToString))), r(col.ColumnName))
+                    .Rows(n).Cells(col.ColumnName).Value = If(nums.Contains(col.ColumnName), CObj(frmSale.cell_num(r(col.ColumnName))), r(col.ColumnName))
                 Next
             Next
         End With

@@ -142,11 +142,11 @@ Namespace Global.System.Data.OleDb
             s = Regex.Replace(s, "#(\d+)-(\d+)-(\d+)#", "'$3-$1-$2'")
             s = Regex.Replace(s, "\bVal\s*\(", "(0+", ic)
             s = Regex.Replace(s, "\bIIF\s*\(", "IF(", ic)
-            Dim top As Match = Regex.Match(s, "^(\s*SELECT\s+(DISTINCT\w*\s+|ALL\s+)?)TOP\s+(\d+)\s+", ic)
-            If top.Success Then s = top.Groups(1).Value & s.Substring(top.Length) & " FETCH FIRST " & top.Groups(3).Value &
-                If(Regex.IsMatch(s, "\bORDER\s+BY\b", ic), " ROWS WITH TIES", " ROWS ONLY")
             Dim head As Match = Regex.Match(s, "^\s*SELECT\s+(DISTINCT\w*\s+|ALL\s+)?", ic)
             If Not head.Success Then Return s
+            Dim top As Match = Regex.Match(s.Substring(head.Length), "^TOP\s+(\d+)\s+", ic)
+            If top.Success Then s = s.Substring(0, head.Length) & s.Substring(head.Length + top.Length) & " FETCH FIRST " & top.Groups(1).Value &
+                If(Regex.IsMatch(s, "\bORDER\s+BY\b", ic), " ROWS WITH TIES", " ROWS ONLY")
             ' The select list's items, split at the commas outside brackets, up to its FROM.
             Dim aliases As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
             Dim items As New List(Of String)
