@@ -156,7 +156,7 @@ Partial Public Class frmPO
                 Exit Sub
             End If
             With dt.Rows(0)
-                dgvSale.Rows.Add(.Item("Pcode").ToString, .Item("type_name").ToString, .Item("Pname1").ToString, 1, .Item("Punit").ToString, CDbl(.Item("Pcost")), 0, CDbl(.Item("Pcost")))
+                dgvSale.Rows.Add(.Item("Pcode").ToString, .Item("type_name").ToString, .Item("Pname1").ToString, 1.0, .Item("Punit").ToString, CDbl(.Item("Pcost")), 0.0, CDbl(.Item("Pcost")))
             End With
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)

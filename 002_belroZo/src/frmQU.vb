@@ -453,7 +453,7 @@ Partial Public Class frmQU
                 ' PriceLevel(0) quotes Pprice, PriceLevel(1) to (4) Pprice1 to Pprice4.
                 Dim level As Integer = Array.IndexOf(PriceLevel, Tprice.Text)
                 Dim price As Double = CDbl(.Item(If(level < 1, "Pprice", "Pprice" & level.ToString)))
-                add_line(.Item("Pcode").ToString, .Item("Pname1").ToString, 1, .Item("Punit").ToString, price, 0)
+                add_line(.Item("Pcode").ToString, .Item("Pname1").ToString, 1.0, .Item("Punit").ToString, price, 0.0)
             End With
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)

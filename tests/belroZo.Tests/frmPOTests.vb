@@ -24,6 +24,7 @@ Public Class frmPOTests
         MyProject.Forms.frmPO = Nothing
         MyProject.Forms.frmCompany = Nothing
         MyProject.Forms.frmStockIn = Nothing
+        MyProject.Forms.frmQU = Nothing
     End Sub
 
     ''' <summary>A new PO with P1 at quantity 2 and P2 with a discount of 10 a unit: lines 200 and 40.</summary>
@@ -285,5 +286,46 @@ Public Class frmPOTests
                      Function(r) String.Join(" ", r.Cells("Ccode").Value, r.Cells("Cqty").Value, r.Cells("Ccost").Value, r.Cells("Cdiscount").Value)))
         Assert.True(stockin.RvatOut.Checked)
         Assert.Equal(frm.Ttotal.Text, stockin.Ttotal.Text)
+    End Sub
+    ''' <summary>Types text into a line's cell through the grid's own editing box, as a user does.</summary>
+    Private Shared Sub Type_cell(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(col)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub A_fractional_quantity_and_unit_discount_typed_on_new_lines_stay_and_are_saved_on_the_PO_quotation_and_stock_in()
+        Db.Exec("UPDATE product SET Pcost=8, Pprice=8 WHERE Pcode='P1'")
+        Db.Exec("UPDATE product SET Pcost=25, Pprice=25 WHERE Pcode='P2'")
+        Dim qu As frmQU = MyProject.Forms.frmQU
+        Dim stockin As frmStockIn = MyProject.Forms.frmStockIn
+        Quiet(Sub()
+                  qu.Show()
+                  stockin.Show()
+              End Sub)
+        ' One screen: 2.5 x 8.00 and 3 x (25.00 - 1.25) typed on two new lines, then saved.
+        Dim check = Sub(badd As Button, add As Action(Of String), grid As DataGridView, sum As String, sum_row As TextBox, save As Button, id As TextBox, saved As String)
+                        Quiet(Sub()
+                                  badd.PerformClick()
+                                  add("P1")
+                                  add("P2")
+                                  Type_cell(grid, 0, "Cqty", "2.5")
+                                  Type_cell(grid, 1, "Cqty", "3")
+                                  Type_cell(grid, 1, "Cdiscount", "1.25")
+                              End Sub)
+                        Assert.Equal({20.0, 71.25}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells(sum).Value)))
+                        Assert.Equal("91.25", sum_row.Text)
+                        Dim bill As String = id.Text
+                        Assert.Single(Dialogs.Answer(DialogResult.OK, Sub() save.PerformClick()))
+                        Assert.Equal("2.5 0;3 1.25", Db.Scalar(saved, bill))
+                    End Sub
+        check(frm.Badd, AddressOf frm.product_to_PO, frm.dgvSale, "Ccostsum", frm.Tsum_row, frm.Bsave, frm.Tid,
+              "SELECT GROUP_CONCAT(Oqty, ' ', Odiscount ORDER BY Pcode SEPARATOR ';') FROM orderlist WHERE Oid=@p0")
+        check(qu.Badd, AddressOf qu.product_to_QU, qu.dgvSale, "Cpricesum", qu.Tsum_row, qu.Bsave, qu.Tid,
+              "SELECT GROUP_CONCAT(qqty, ' ', qdiscount ORDER BY qseq SEPARATOR ';') FROM quotation WHERE qid=@p0")
+        check(stockin.Badd, AddressOf stockin.product_to_stockin, stockin.dgvData, "Ccostsum", stockin.Tsum_row, stockin.Bsave, stockin.Tid,
+              "SELECT GROUP_CONCAT(Rqty, ' ', Rdiscount ORDER BY Pcode SEPARATOR ';') FROM orderrec WHERE Rid=@p0")
     End Sub
 End Class
