@@ -480,14 +480,15 @@ Partial Public Class frmBarcode2
 
     ''' <summary>
     ''' The A4 sheet's labels for Bprint3's reports: a line for each grid row that holds any, with the
-    ''' row's first col_count labels (the report's columns), each as code, name and price.
+    ''' row's first col_count labels (the report's columns), each as code, name and price (no price
+    ''' while CshowPrice is unticked).
     ''' </summary>
     Friend Function label_rows(ByVal col_count As Integer) As List(Of String)
         Dim rows As New List(Of String)
         For Each r As DataGridViewRow In dgvData.Rows
             Dim labels As New List(Of String)
             For c As Integer = 1 To col_count
-                If r.Cells("A" & c).Value <> "" Then labels.Add(r.Cells("A" & c).Value & "  " & r.Cells("B" & c).Value & "  " & r.Cells("C" & c).Value)
+                If r.Cells("A" & c).Value <> "" Then labels.Add(r.Cells("A" & c).Value & "  " & r.Cells("B" & c).Value & If(CshowPrice.Checked, "  " & r.Cells("C" & c).Value, ""))
             Next
             If labels.Count > 0 Then rows.Add(String.Join("   |   ", labels))
         Next

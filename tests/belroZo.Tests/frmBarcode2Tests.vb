@@ -294,9 +294,13 @@ Public Class frmBarcode2Tests
             Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.Bprint3, "OnClick", EventArgs.Empty)))
             Assert.Equal({"8850001  น้ำดื่ม  7   |   8850002  ขนม  12.5"}, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Last().Viewer1.Document.Lines)
         Next
-        Assert.Equal(3, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count())
+        ' "Show price" unticked: code and name only.
+        frm.CshowPrice.Checked = False
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.Bprint3, "OnClick", EventArgs.Empty)))
+        Assert.Equal({"8850001  น้ำดื่ม   |   8850002  ขนม"}, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Last().Viewer1.Document.Lines)
+        Assert.Equal(4, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count())
         frm.Rtype2.Checked = True
         Ui.Raise(frm.Bprint3, "OnClick", EventArgs.Empty)
-        Assert.Equal(3, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count())
+        Assert.Equal(4, Application.OpenForms.OfType(Of rptfrmPreviewAR)().Count())
     End Sub
 End Class
