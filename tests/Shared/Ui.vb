@@ -18,4 +18,12 @@ Public Class Ui
         If ch <> Nothing Then Raise(target, "OnKeyPress", New KeyPressEventArgs(ch))
         Raise(target, "OnKeyUp", New KeyEventArgs(k))
     End Sub
+
+    ''' <summary>Types text into a grid's cell through the grid's own editing box and leaves the cell.</summary>
+    Public Shared Sub TypeCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(col)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
 End Class

@@ -33,10 +33,7 @@ Public Class frmAddProductListTests
 
     ''' <summary>Types a code into the row's code cell and leaves it.</summary>
     Private Sub SetCode(ByVal r As Integer, ByVal code As String)
-        frm.dgvData.CurrentCell = frm.dgvData.Rows(r).Cells("Ccode")
-        frm.dgvData.BeginEdit(False)
-        frm.dgvData.EditingControl.Text = code
-        frm.dgvData.EndEdit()
+        Ui.TypeCell(frm.dgvData, r, "Ccode", code)
     End Sub
 
     <Fact>

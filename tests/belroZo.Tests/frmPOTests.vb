@@ -287,14 +287,6 @@ Public Class frmPOTests
         Assert.True(stockin.RvatOut.Checked)
         Assert.Equal(frm.Ttotal.Text, stockin.Ttotal.Text)
     End Sub
-    ''' <summary>Types text into a line's cell through the grid's own editing box, as a user does.</summary>
-    Private Shared Sub Type_cell(ByVal grid As DataGridView, ByVal row As Integer, ByVal col As String, ByVal text As String)
-        grid.CurrentCell = grid.Rows(row).Cells(col)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        grid.EndEdit()
-    End Sub
-
     <Fact>
     Public Sub A_fractional_quantity_and_unit_discount_typed_on_new_lines_stay_and_are_saved_on_the_PO_quotation_and_stock_in()
         Db.Exec("UPDATE product SET Pcost=8, Pprice=8 WHERE Pcode='P1'")
@@ -311,9 +303,9 @@ Public Class frmPOTests
                                   badd.PerformClick()
                                   add("P1")
                                   add("P2")
-                                  Type_cell(grid, 0, "Cqty", "2.5")
-                                  Type_cell(grid, 1, "Cqty", "3")
-                                  Type_cell(grid, 1, "Cdiscount", "1.25")
+                                  Ui.TypeCell(grid, 0, "Cqty", "2.5")
+                                  Ui.TypeCell(grid, 1, "Cqty", "3")
+                                  Ui.TypeCell(grid, 1, "Cdiscount", "1.25")
                               End Sub)
                         Assert.Equal({20.0, 71.25}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells(sum).Value)))
                         Assert.Equal("91.25", sum_row.Text)

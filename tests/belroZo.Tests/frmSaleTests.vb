@@ -142,12 +142,8 @@ Public Class frmSaleTests
     Public Sub A_line_keeps_a_fractional_quantity_and_unit_discount_typed_into_it_and_saves_them()
         Open()
         Scan("1000002")
-        For Each edit In {({"Cqty", "1.5"}), ({"Cdiscount", "1.50"})}
-            frm.dgvSale.CurrentCell = frm.dgvSale.Rows(0).Cells(edit(0))
-            frm.dgvSale.BeginEdit(True)
-            frm.dgvSale.EditingControl.Text = edit(1)
-            frm.dgvSale.EndEdit()
-        Next
+        Ui.TypeCell(frm.dgvSale, 0, "Cqty", "1.5")
+        Ui.TypeCell(frm.dgvSale, 0, "Cdiscount", "1.50")
         Assert.Equal(1.5, CDbl(Cell(0, "Cqty")))
         Assert.Equal(1.5, CDbl(Cell(0, "Cdiscount")))
         Assert.Equal("27.75", frm.Ttotal.Text)
