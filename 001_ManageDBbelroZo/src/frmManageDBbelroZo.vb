@@ -77,6 +77,9 @@ Public Class frmManageDBbelroZo
                                 MsgBox("การกระชับและซ่อมแซมฐานข้อมูลเสร็จสมบูรณ์", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                             Catch ex As Exception
                                 MsgBox("การกระชับและซ่อมแซมฐานข้อมูลล้มเหลว!!!  " & ex.Message, MsgBoxStyle.Critical, "แจ้งผลการทำงาน")
+                                If File.Exists(Application.StartupPath & "\compactDB\" & temp_file2) = True Then
+                                    File.Delete(Application.StartupPath & "\compactDB\" & temp_file2)
+                                End If
                             End Try
                         Else
                             MsgBox("การกระชับและซ่อมแซมฐานข้อมูลล้มเหลว!!!  ", MsgBoxStyle.Critical, "แจ้งผลการทำงาน")
@@ -90,6 +93,7 @@ Public Class frmManageDBbelroZo
                 MsgBox("ฐานข้อมูลกำลังเปิดใช้งานอยู่ ปิดไฟล์ฐานข้อมูลก่อนดำเนินการ", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "แจ้งผลการทำงาน")
             End If
         Catch ex As Exception
+            MsgBox("การกระชับและซ่อมแซมฐานข้อมูลล้มเหลว!!!  " & ex.Message, MsgBoxStyle.Critical, "แจ้งผลการทำงาน")
         End Try
     End Sub
 
