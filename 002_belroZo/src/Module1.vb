@@ -286,6 +286,17 @@ Public Module Module1
 
 #Region "Function"
     ''' <summary>
+    ''' Rolls back a transaction in a Catch. A missing, finished or broken transaction is passed
+    ''' over, so the caller goes on to show the error that brought it there.
+    ''' </summary>
+    Public Sub rollback_tr(ByVal tr As Object)
+        Try
+            If tr IsNot Nothing Then tr.Rollback()
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Removes the thousands separators, e.g. "1,250.00" gives "1250.00".
     ''' </summary>
     Public Function CommaCut(ByVal str As String) As String

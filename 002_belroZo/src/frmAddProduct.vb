@@ -127,6 +127,10 @@ Partial Public Class frmAddProduct
 
     Private Sub Bsave_Click(sender As Object, e As System.EventArgs) Handles Bsave.Click
         Call db_conn_now()
+        If Conn.State <> ConnectionState.Open Then
+            MsgBox(dbconnect_error, MsgBoxStyle.Exclamation, msgbox_error)
+            Exit Sub
+        End If
         Dim strIN As String
         Dim strEDIT As String
 
@@ -305,7 +309,7 @@ Partial Public Class frmAddProduct
         Catch ex As Exception
             ' Only the product insert or update is inside Tr; the promotion and log writes are
             ' outside it.
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
