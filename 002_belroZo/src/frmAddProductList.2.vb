@@ -86,13 +86,12 @@ Partial Public Class frmAddProductList
         Try
             If e.ColumnIndex = dgvData.Columns("Cqty").Index Then
                 With dgvData
-                    ' Reads CurrentRow rather than e.RowIndex, so it checks the row that holds the
-                    ' cursor.
-                    If Not IsNumeric(.CurrentRow.Cells("Cqty").Value) Then
+                    ' Reads e.RowIndex, so it checks the row whose value changed.
+                    If Not IsNumeric(.Rows(e.RowIndex).Cells("Cqty").Value) Then
                         MsgBox("กรุณาระบุจำนวนเป็นตัวเลข", MsgBoxStyle.Exclamation, msgbox_warning)
                         ' Setting the cell raises CellValueChanged again. That second pass sees 0,
                         ' which is numeric, so no second message appears.
-                        .CurrentRow.Cells("Cqty").Value = 0
+                        .Rows(e.RowIndex).Cells("Cqty").Value = 0
                     End If
                 End With
             End If
