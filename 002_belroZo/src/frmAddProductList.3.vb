@@ -51,8 +51,8 @@ Partial Public Class frmAddProductList
                 ' nor counted as ready.
                 If CBool(dgvData.Rows(i).Cells("Cblock").Value) Or CBool(dgvData.Rows(i).Cells("Cblock2").Value) Then Continue For
                 ' A row is auto-numbered only when its code cell holds exactly the marker text
-                ' placed by LinksetAutoCode. An empty cell makes ToString throw, and rows added
-                ' before that point are still saved because the Catch below does not return.
+                ' placed by LinksetAutoCode. An empty cell makes ToString throw, and the Catch
+                ' below then returns so no row is saved.
                 If dgvData.Rows(i).Cells("Ccode").Value.ToString = AutoProCodeText Then
                     Me.iMaxID = Now.Date.ToString("yy", Module1.dten) & iMaxNum.ToString("00000")
                     iMaxNum += 1
@@ -79,6 +79,7 @@ Partial Public Class frmAddProductList
             Next
         Catch ex As Exception
             MsgBox("กรุณาตรวจสอบความถูกต้องของรายการสินค้า" & vbNewLine & CStr(Err.Number) & vbNewLine & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Return
         End Try
         ' With no ready rows, only the counts are shown and nothing is inserted.
         If dtabelProcode.Rows.Count < 1 Then
@@ -136,7 +137,7 @@ Partial Public Class frmAddProductList
                 Next
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox("บันทึกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             ' A product failure returns here, so no stock or promotion rows are written for any
             ' row. Products already committed stay without them.
@@ -173,7 +174,7 @@ Partial Public Class frmAddProductList
                 Next
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             ' A stock failure does not return, so the promotion loop still runs. The counters then
             ' differ and the check below shows the error branch.
             MsgBox("บันทึกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
@@ -211,7 +212,7 @@ Partial Public Class frmAddProductList
                 Next
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox("บันทึกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
 
