@@ -66,6 +66,7 @@ Partial Public Class frmAddProductList
 
         Dim gradient As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(shape, Color.Gold, Color.Gold, Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(gradient, shape)
+        gradient.Dispose()
 
     End Sub
 
@@ -80,14 +81,17 @@ Partial Public Class frmAddProductList
         gps.StartFigure()
         gps.AddArc(New Rectangle(0, 0, Radius, Radius), 180, 90)
         gps.AddLine(Radius, 0, ctl.Width - Radius, 0)
-        gps.AddArc(New Rectangle(ctl.Width - Radius, 0, Radius, Radius * 2), -90, 90)
+        gps.AddArc(New Rectangle(ctl.Width - Radius, 0, Radius, Radius), -90, 90)
         gps.AddLine(ctl.Width, Radius, ctl.Width, ctl.Height - Radius)
         gps.AddArc(New Rectangle(ctl.Width - Radius, ctl.Height - Radius, Radius, Radius), 0, 90)
         gps.AddLine(ctl.Width - Radius, ctl.Height, Radius, ctl.Height)
         gps.AddArc(New Rectangle(0, ctl.Height - Radius, Radius, Radius), 90, 90)
         gps.CloseFigure()
         ' Pixels outside the path are neither painted nor hit-tested.
+        Dim oldRegion As Region = ctl.Region
         ctl.Region = New Region(gps)
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
+        gps.Dispose()
 
     End Sub
 
