@@ -556,6 +556,10 @@ Partial Public Class frmAddProductList
     End Sub
     Private Sub cmsAutoProCode_Opening(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles cmsAutoProCode.Opening
         ' The check mark shows whether the current row holds the automatic code placeholder.
+        If dgvData.CurrentRow Is Nothing Then
+            e.Cancel = True
+            Exit Sub
+        End If
         If dgvData.CurrentRow.Cells("Ccode").Value.ToString.Trim = AutoProCodeText Then
             cmsSetAutoProCode.Checked = True
         Else
