@@ -196,7 +196,12 @@ Partial Public Class frmDatashop
                 If Key_Preview = 0 Then ' ถ้ากดพิมพ์สลิป ให้พิมพ์โดยไม่ต้อง Preview
 
                     ' One copy, not collated. Start and end page 0 print every page.
-                    report.PrintToPrinter(1, False, 0, 0)
+                    Try
+                        report.PrintToPrinter(1, False, 0, 0)
+                    Finally
+                        report.Close()
+                        report.Dispose()
+                    End Try
 
                 Else ' ถ้ากดเพื่อ Preview ให้เปิดหน้าต่าง Preview
 
@@ -587,12 +592,15 @@ Partial Public Class frmDatashop
                 If SerialPortCusDisplay.IsOpen = True Then
 
                     ' A form feed character (code 12) is sent before the two greeting lines.
-                    SerialPortCusDisplay.Write(Convert.ToString(ChrW(12)))
-                    SerialPortCusDisplay.Write("      WELCOME       ")
-                    SerialPortCusDisplay.Write("  LANVERIX SALESTORE   ")
+                    Try
+                        SerialPortCusDisplay.Write(Convert.ToString(ChrW(12)))
+                        SerialPortCusDisplay.Write("      WELCOME       ")
+                        SerialPortCusDisplay.Write("  LANVERIX SALESTORE   ")
 
 
-                    SerialPortCusDisplay.Close()
+                    Finally
+                        SerialPortCusDisplay.Close()
+                    End Try
                 End If
 
 

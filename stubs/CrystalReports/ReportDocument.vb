@@ -111,6 +111,16 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             PrintTo(PrintOptions.PrinterName, nCopies, collated)
         End Sub
 
+        ' Lets go of the data and parameter values.
+        Public Sub Close()
+            _data = Nothing
+            Parameters.Clear()
+        End Sub
+
+        Public Sub Dispose()
+            Close()
+        End Sub
+
         Friend Sub PrintTo(ByVal printerName As String, ByVal copies As Integer, ByVal collated As Boolean)
             Dim pm As Global.CrystalDecisions.Shared.PageMargins = PrintOptions.Margins
             Dim m As New System.Drawing.Printing.Margins(CInt(pm.Left / 14.4), CInt(pm.Right / 14.4), CInt(pm.Top / 14.4), CInt(pm.Bottom / 14.4))
