@@ -351,9 +351,10 @@ Partial Public Class frmMain
     ''' (fields 27 to 34).
     ''' </summary>
     Sub read_SetClient()
+        Dim ReadText As System.IO.StreamReader = Nothing
         Try
             Dim AllStr As String
-            Dim ReadText As New System.IO.StreamReader(Application.StartupPath & "\Setclient.txt", System.Text.Encoding.UTF8) 'Create New Text Reader path ของไฟล์ ที่เก็บการตั่งค่า printer
+            ReadText = New System.IO.StreamReader(Application.StartupPath & "\Setclient.txt", System.Text.Encoding.UTF8) 'Create New Text Reader path ของไฟล์ ที่เก็บการตั่งค่า printer
             ' ReadToEnd consumes the whole stream, so this loop body runs at most once. An empty
             ' file skips it and leaves the Setting_Client arrays unchanged.
             Do While (ReadText.Peek <> -1)
@@ -443,6 +444,8 @@ Partial Public Class frmMain
             ' A missing file, a short field list or a read error all end here with a message. Any
             ' values read before the failure stay set.
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        Finally
+            If ReadText IsNot Nothing Then ReadText.Close()
         End Try
     End Sub
 
