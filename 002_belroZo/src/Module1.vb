@@ -95,9 +95,9 @@ Public Module Module1
     Public MTemail As String = ""
     Public MTvat_rate As String = "7"
     ''' <summary>
-    ''' 100 when the VAT rate is zero, else 107.
+    ''' 100 plus the shop's VAT rate, e.g. 107 for 7 percent.
     ''' </summary>
-    Public vat_div As Integer = 107
+    Public vat_div As Double = 107
 
     Public Bill_SALE As String = "SA"
     Public Bill_PO As String = "PO"

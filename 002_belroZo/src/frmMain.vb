@@ -84,10 +84,10 @@ Partial Public Class frmMain
         Call show_remark()
         Call read_SetClient()
 
-        ' Only these five spellings of zero select 100. Any other text, such as "0.00000", " 0" or
-        ' "7", selects 107, whatever the stored rate is.
-        If MTvat_rate = "0" Or MTvat_rate = "0.0" Or MTvat_rate = "0.00" Or MTvat_rate = "0.000" Or MTvat_rate = "0.0000" Then
-            vat_div = 100
+        ' A numeric stored rate selects 100 plus that rate. Text that is not a number selects
+        ' 107.
+        If IsNumeric(MTvat_rate) Then
+            vat_div = 100 + Val(MTvat_rate)
         Else : vat_div = 107
         End If
 
