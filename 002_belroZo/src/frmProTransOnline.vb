@@ -61,6 +61,16 @@ Public Class frmProTransOnline
         Me.Text = program_name
         load_ProductType()
     End Sub
+    Private Sub frmProTransOnline_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Try
+            If Conn.State <> ConnectionState.Closed Then Conn.Close()
+        Catch ex As Exception
+        End Try
+        Try
+            If Conn_Acc.State <> ConnectionState.Closed Then Conn_Acc.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub Bsearch_Click(sender As Object, e As EventArgs) Handles Bsearch.Click
         showProduct()
     End Sub
@@ -527,8 +537,9 @@ Public Class frmProTransOnline
     Private Sub PselectionCopy_Paint(sender As Object, e As PaintEventArgs) Handles PselectionCopy.Paint
         Dim ctrl As Control = CType(sender, Control)
         Dim rect As New Rectangle(0, 0, ctrl.Width, ctrl.Height)
-        Dim fill As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.FromArgb(140, 140, 140), Color.FromArgb(64, 64, 64), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-        e.Graphics.FillRectangle(fill, rect)
+        Using fill As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.FromArgb(140, 140, 140), Color.FromArgb(64, 64, 64), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
+            e.Graphics.FillRectangle(fill, rect)
+        End Using
     End Sub
     Private Sub Bcodesame_Paint(sender As Object, e As PaintEventArgs) Handles Bcodesame.Paint, Bcodenew.Paint, BclosePselectionCopy.Paint, PselectionCopy.Paint
         Dim ctrl As Control = CType(sender, Control)
