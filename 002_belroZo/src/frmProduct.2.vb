@@ -141,8 +141,8 @@ Partial Public Class frmProduct
                 'สั่งปิด Timer สไลด์นี้
                 TimerPmsg.Enabled = False
 
-                'สั่งเริ่ม TimerPmsgDelay
-                TimerPmsgDelay.Enabled = True
+                'Hide the notice once it is fully down
+                Pmsg.Visible = False
                 msg_slide_close = False
             End If
         End If
@@ -191,8 +191,8 @@ Partial Public Class frmProduct
             MsgBox(dbconnect_error & ex.Message, vbExclamation, msgbox_error)
         End Try
 
-        MenuToolBar.BackColor = colorSearchBar
-        SearchBar.BackColor = colorMenuToolBar
+        MenuToolBar.BackColor = colorMenuToolBar
+        SearchBar.BackColor = colorSearchBar
         CMS_PriceAll.Text = column_price_show
 
         'เรียกแสดงค่า settings ต่าง ๆ - เรียกรายการสินค้าประจำ
