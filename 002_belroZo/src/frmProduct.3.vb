@@ -503,7 +503,7 @@ Partial Public Class frmProduct
                         Bsearch.PerformClick()
                     End With
                 Catch ex As Exception
-                    Tr.Rollback()
+                    rollback_tr(Tr)
                     MsgBox("การทำรายการผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
                 End Try
             End If
@@ -525,7 +525,7 @@ Partial Public Class frmProduct
                         Bsearch.PerformClick()
                     End With
                 Catch ex As Exception
-                    Tr.Rollback()
+                    rollback_tr(Tr)
                     MsgBox("การทำรายการผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
                 End Try
             End If
