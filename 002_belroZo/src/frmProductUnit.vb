@@ -471,7 +471,7 @@ Public Class frmProductUnit
             Try
                 ' The pack quantity must be greater than zero. It becomes the divisor of the cost
                 ' per packed unit in ShowUnitByGroup.
-                If TunitUnit.Text > 0 Then
+                If IsNumeric(TunitUnit.Text) AndAlso TunitUnit.Text > 0 Then
                 Else
                     MsgBox("กรุณากำหนด > จำนวนบรรจุ ให้มากกว่า 0", vbExclamation, msgbox_warning)
                     TunitUnit.Focus()
@@ -487,6 +487,17 @@ Public Class frmProductUnit
                         End If
                     Next
                 End If
+                With Cmd
+                    .CommandType = CommandType.Text
+                    .Parameters.Clear()
+                    .Connection = Conn
+                    .CommandText = "SELECT COUNT(*) FROM productunit where Pcode=?"
+                    .Parameters.AddWithValue("?", TunitCode.Text.Trim)
+                    If CInt(.ExecuteScalar()) > 0 Then
+                        MsgBox("รหัสสินค้านี้ถูกเพิ่มเข้าระบบแล้ว", vbExclamation, msgbox_warning)
+                        Exit Sub
+                    End If
+                End With
 
             Catch ex As Exception
 
@@ -522,7 +533,7 @@ Public Class frmProductUnit
 
                 End With
             Catch ex As Exception
-                Tr.Rollback() ' ไม่สำเร็จ
+                rollback_tr(Tr) ' ไม่สำเร็จ
                 MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
             End Try
         End If
