@@ -15,7 +15,7 @@ Partial Public Class frmSale
         ' A serial already in the sale list needs explicit confirmation; No abandons the entry.
         If check_sn_in_salelist(serial_input) = True Then
             If MsgBox("Serial Number / IMEI : " & serial_input & " ได้ขายไปแล้ว" & vbNewLine & vbNewLine &
-                      "กรุณายืนยันการขายสินค้านี้", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question,
+                      "กรุณายืนยันการขายสินค้านี้", MsgBoxStyle.YesNo + MsgBoxStyle.Question,
                       msgbox_warning) = MsgBoxResult.No Then Exit Sub
         End If
 
@@ -495,7 +495,10 @@ Partial Public Class frmSale
         ctrlpath.AddLine(old.Width - 10, old.Height, 10, old.Height)
         ctrlpath.AddArc(New Rectangle(0, old.Height - 10, 10, 10), 90, 90)
         ctrlpath.CloseFigure()
+        Dim oldRegion As Region = old.Region
         old.Region = New Region(ctrlpath)
+        ctrlpath.Dispose()
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
     End Sub
 
     Private Sub PmultiQty_MouseDown(sender As Object, e As MouseEventArgs) Handles PmultiQty.MouseDown
@@ -529,6 +532,7 @@ Partial Public Class frmSale
             Dim rect As New Rectangle(0, 0, .Width, .Height)
             Dim brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.FromArgb(110, 110, 110), Color.FromArgb(88, 88, 88), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         End With
     End Sub
 
