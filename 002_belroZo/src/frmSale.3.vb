@@ -26,6 +26,7 @@ Partial Public Class frmSale
              Color.FromArgb(220, 220, 220), _
              System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(gb, r)
+        gb.Dispose()
     End Sub
     ''' <summary>
     ''' Focus goes back to the barcode box so scanning can continue.
@@ -67,11 +68,11 @@ Partial Public Class frmSale
             ' Left at 170.
             PanelQtyWarning.Top = MousePosition.Y - mousey
             PanelQtyWarning.Left = MousePosition.X - mousex
-            ' These lines keep the whole panel inside the form's outer Width and Height.
+            ' These lines keep the whole panel inside the form's client area.
             If PanelQtyWarning.Top < 0 Then PanelQtyWarning.Top = 0
             If PanelQtyWarning.Left < 0 Then PanelQtyWarning.Left = 0
-            If PanelQtyWarning.Top > Me.Height - PanelQtyWarning.Height Then PanelQtyWarning.Top = Me.Height - PanelQtyWarning.Height
-            If PanelQtyWarning.Left > Me.Width - PanelQtyWarning.Width Then PanelQtyWarning.Left = Me.Width - PanelQtyWarning.Width
+            If PanelQtyWarning.Top > Me.ClientSize.Height - PanelQtyWarning.Height Then PanelQtyWarning.Top = Me.ClientSize.Height - PanelQtyWarning.Height
+            If PanelQtyWarning.Left > Me.ClientSize.Width - PanelQtyWarning.Width Then PanelQtyWarning.Left = Me.ClientSize.Width - PanelQtyWarning.Width
         End If
     End Sub
     Private Sub LtitleQtyWarning_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles LtitleQtyWarning.MouseUp
@@ -261,7 +262,7 @@ Partial Public Class frmSale
         End If
     End Sub
     Private Sub BrefreshProduct_Click(sender As System.Object, e As System.EventArgs) Handles BrefreshProduct.Click
-        showProductPside(Pcode_name.Text.Trim) 'ค้นหาสินค้า
+        showProductPside(If(Pcode_name.Text.Trim = "ค้นหารหัส ชื่อสินค้า...", "", Pcode_name.Text.Trim)) 'ค้นหาสินค้า
     End Sub
     ''' <summary>
     ''' This sets the control's region to a rectangle with rounded corners of 5 pixels. Because it
@@ -274,13 +275,16 @@ Partial Public Class frmSale
         p.StartFigure()
         p.AddArc(New Rectangle(0, 0, 5, 5), 180, 90) 'มุนซ้ายบน
         p.AddLine(5, 0, ctrl.Width - 5, 0)
-        p.AddArc(New Rectangle(ctrl.Width - 5, 0, 5, 10), -90, 90) 'มุนบนขวา
+        p.AddArc(New Rectangle(ctrl.Width - 5, 0, 5, 5), -90, 90) 'มุนบนขวา
         p.AddLine(ctrl.Width, 5, ctrl.Width, ctrl.Height - 5)
         p.AddArc(New Rectangle(ctrl.Width - 5, ctrl.Height - 5, 5, 5), 0, 90) 'มุนขวาล่าง
         p.AddLine(ctrl.Width - 5, ctrl.Height, 5, ctrl.Height)
         p.AddArc(New Rectangle(0, ctrl.Height - 5, 5, 5), 90, 90) 'มุนล่างซ้าย
         p.CloseFigure()
+        Dim oldRegion As Region = ctrl.Region
         ctrl.Region = New Region(p)
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
+        p.Dispose()
     End Sub
     Private Sub PanelProduct_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles PanelProduct.Paint, BshowPproduct.Paint
         BorderRadius5(sender)
