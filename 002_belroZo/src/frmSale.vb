@@ -63,6 +63,7 @@ Partial Public Class frmSale
                 .Open()
             End With
         Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
         End Try
     End Sub
     Private Sub frmSale_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
