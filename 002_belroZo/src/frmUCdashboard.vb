@@ -474,7 +474,7 @@ Partial Public Class frmUCdashboard
         _TopLeft.StartFigure()
         _TopLeft.AddArc(New Rectangle(0, 0, 5, 5), 180, 90)
         _TopLeft.AddLine(5, 0, _Border.Width - 5, 0)
-        _TopLeft.AddArc(New Rectangle(_Border.Width - 5, 0, 5, 10), -90, 90)
+        _TopLeft.AddArc(New Rectangle(_Border.Width - 5, 0, 5, 5), -90, 90)
         _TopLeft.AddLine(_Border.Width, 5, _Border.Width, _Border.Height - 5)
         _TopLeft.AddArc(New Rectangle(_Border.Width - 5, _Border.Height - 5, 5, 5), 0, 90)
         _TopLeft.AddLine(_Border.Width - 5, _Border.Height, 5, _Border.Height)
@@ -517,7 +517,7 @@ Partial Public Class frmUCdashboard
             ' Removes the current controls so InitializeComponent can add fresh ones. Assigning
             ' the WithEvents fields again rewires every Handles clause to the new controls, and
             ' the Load routine fills them.
-            Controls.Clear()
+            ClearAndDisposeControls()
             InitializeComponent()
             frmUCdashboard_Load(e, e)
         End If
@@ -525,8 +525,19 @@ Partial Public Class frmUCdashboard
 
     Private Sub Brefresh_Click(sender As System.Object, e As System.EventArgs) Handles Brefresh.Click
         ' Same rebuild as when the countdown expires.
-        Controls.Clear()
+        ClearAndDisposeControls()
         InitializeComponent()
         frmUCdashboard_Load(e, e)
+    End Sub
+
+    Private Sub ClearAndDisposeControls()
+        tmrCountdown.Stop()
+        tmrCountdown.Dispose()
+        Dim oldControls(Controls.Count - 1) As Control
+        Controls.CopyTo(oldControls, 0)
+        Controls.Clear()
+        For Each oldControl As Control In oldControls
+            oldControl.Dispose()
+        Next
     End Sub
 End Class
