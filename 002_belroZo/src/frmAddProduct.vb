@@ -525,7 +525,7 @@ Partial Public Class frmAddProduct
                 Tr.Commit()
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox("บันทึกโปรโมชั่นสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
@@ -548,7 +548,7 @@ Partial Public Class frmAddProduct
                 Tr.Commit()
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox("แก้ไขโปรโมชั่นสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             Exit Sub
         End Try
@@ -597,7 +597,7 @@ Partial Public Class frmAddProduct
                 Tr.Commit()
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox("บันทึกสต๊อกสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub

@@ -352,7 +352,7 @@ Partial Public Class frmBarcode2
                 show_barcode()
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub

@@ -341,7 +341,7 @@ Partial Public Class frmDatashop
                 show_remark()
             End With
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub
@@ -800,7 +800,7 @@ Partial Public Class frmDatashop
             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, msgbox_info)
             disable_txt()
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub

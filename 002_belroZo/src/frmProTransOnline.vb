@@ -424,7 +424,7 @@ Public Class frmProTransOnline
 
                     End With
                 Catch ex As Exception
-                    Tr_Acc.Rollback()
+                    rollback_tr(Tr_Acc)
                     frmAddProduct.type_id.Text = ""
                     frmAddProduct.type_name.Text = ""
                     MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, msgbox_error)

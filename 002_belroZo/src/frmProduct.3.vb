@@ -640,7 +640,7 @@ Partial Public Class frmProduct
             MsgBox("ลบสินค้าเสร็จสมบูรณ์", MsgBoxStyle.Information, msgbox_info)
             Bsearch.PerformClick()
         Catch ex As Exception
-            Tr.Rollback()
+            rollback_tr(Tr)
             MsgBox("การทำรายการผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
     End Sub

@@ -130,7 +130,7 @@ Partial Public Class frmProductTransferRec
                     Tr.Commit()
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                rollback_tr(Tr)
                 MsgBox("เพิ่มรายการสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
                 Exit Sub
             End Try
@@ -170,7 +170,7 @@ Partial Public Class frmProductTransferRec
                     Tr.Commit()
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                rollback_tr(Tr)
                 MsgBox("เพิ่มสต๊อกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
                 save_ok = False
             End Try
@@ -204,7 +204,7 @@ Partial Public Class frmProductTransferRec
                     Tr.Commit()
                 End With
             Catch ex As Exception
-                Tr.Rollback()
+                rollback_tr(Tr)
                 MsgBox("เพิ่มโปรโมชั่นสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
                 save_ok = False
             End Try

@@ -618,7 +618,7 @@ Public Class frmProductUnit
                     MsgBox("ลบข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, msgbox_info)
                 End With
             Catch ex As Exception
-                Tr.Rollback() ' ไม่สำเร็จ
+                rollback_tr(Tr) ' ไม่สำเร็จ
                 MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
             End Try
         End If
