@@ -553,7 +553,10 @@ Public Class frmProTransOnline
         border.AddLine(ctrl.Width - 20, ctrl.Height, 20, ctrl.Height)
         border.AddArc(New Rectangle(0, ctrl.Height - 20, 20, 20), 90, 90)
         border.CloseFigure()
+        Dim oldRegion As Region = ctrl.Region
         ctrl.Region = New Region(border)
+        If oldRegion IsNot Nothing Then oldRegion.Dispose()
+        border.Dispose()
     End Sub
     Private Sub BorderRadius(ByVal obj As Control)
         Dim ctrl As Control = CType(obj, Control)

@@ -489,7 +489,7 @@ Partial Public Class frmSale
         ctrlpath.StartFigure()
         ctrlpath.AddArc(New Rectangle(0, 0, 10, 10), 180, 90)
         ctrlpath.AddLine(10, 0, old.Width - 10, 0)
-        ctrlpath.AddArc(New Rectangle(old.Width - 10, 0, 10, 20), -90, 90)
+        ctrlpath.AddArc(New Rectangle(old.Width - 10, 0, 10, 10), -90, 90)
         ctrlpath.AddLine(old.Width, 10, old.Width, old.Height - 10)
         ctrlpath.AddArc(New Rectangle(old.Width - 10, old.Height - 10, 10, 10), 0, 90)
         ctrlpath.AddLine(old.Width - 10, old.Height, 10, old.Height)

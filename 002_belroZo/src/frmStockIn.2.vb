@@ -131,13 +131,16 @@ Partial Public Class frmStockIn
             path.StartFigure()
             path.AddArc(New Rectangle(0, 0, 5, 5), 180, 90)
             path.AddLine(5, 0, .Width - 5, 0)
-            path.AddArc(New Rectangle(.Width - 5, 0, 5, 10), -90, 90)
+            path.AddArc(New Rectangle(.Width - 5, 0, 5, 5), -90, 90)
             path.AddLine(.Width, 5, .Width, .Height - 5)
             path.AddArc(New Rectangle(.Width - 5, .Height - 5, 5, 5), 0, 90)
             path.AddLine(.Width - 5, .Height, 5, .Height)
             path.AddArc(New Rectangle(0, .Height - 5, 5, 5), 90, 90)
             path.CloseFigure()
+            Dim oldRegion As Region = .Region
             .Region = New Region(path)
+            If oldRegion IsNot Nothing Then oldRegion.Dispose()
+            path.Dispose()
         End With
     End Sub
     ''' <summary>
