@@ -157,7 +157,7 @@ Partial Public Class frmAddProduct
             If Code_Already = True Then
                 ' Yes loads the existing product read-only with Save off, and No returns focus to
                 ' the code box; neither choice saves anything.
-                If MsgBox("มีสินค้ารหัส: " & Pcode.Text & " อยู่ในระบบแล้ว ต้องการดูข้อมูลสินค้าหรือไม่?", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo, msgbox_warning) = MsgBoxResult.Yes Then
+                If MsgBox("มีสินค้ารหัส: " & Pcode.Text & " อยู่ในระบบแล้ว ต้องการดูข้อมูลสินค้าหรือไม่?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, msgbox_warning) = MsgBoxResult.Yes Then
                     show_Select_Pro()
                     Badd.Enabled = True
                     Bcopy.Enabled = True
