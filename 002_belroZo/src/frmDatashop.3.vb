@@ -225,7 +225,12 @@ Partial Public Class frmDatashop
                 '--------------------------------------------- Print View or Print Setting ----------------------------------------------
                 If Key_Preview = 0 Then ' ถ้ากดพิมพ์สลิป ให้พิมพ์โดยไม่ต้อง Preview
 
-                    report.PrintToPrinter(1, False, 0, 0)
+                    Try
+                        report.PrintToPrinter(1, False, 0, 0)
+                    Finally
+                        report.Close()
+                        report.Dispose()
+                    End Try
 
                 Else ' ถ้ากดเพื่อ Preview ให้เปิดหน้าต่าง Preview
 

@@ -425,7 +425,12 @@ Partial Public Class frmSale
                     crv.crvPreview.ReportSource = report
                     crv.Show()
                 Else
-                    report.PrintToPrinter(copies, False, 0, 0)
+                    Try
+                        report.PrintToPrinter(copies, False, 0, 0)
+                    Finally
+                        report.Close()
+                        report.Dispose()
+                    End Try
                 End If
             Else
                 With PrnDoc
