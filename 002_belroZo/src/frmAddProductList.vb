@@ -360,7 +360,7 @@ Partial Public Class frmAddProductList
         End If
     End Sub
     ''' <summary>
-    ''' This always closes and reopens Conn, and any error is ignored silently.
+    ''' This always closes and reopens Conn; a failure is shown to the user.
     ''' </summary>
     Sub db_conn_now()
         Try
@@ -373,6 +373,7 @@ Partial Public Class frmAddProductList
             End With
 
         Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
         End Try
     End Sub
     Sub show_type()

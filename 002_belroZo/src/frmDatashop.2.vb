@@ -211,7 +211,7 @@ Partial Public Class frmDatashop
     End Sub
 
     ''' <summary>
-    ''' This always closes and reopens Conn, and any error is ignored silently.
+    ''' This always closes and reopens Conn; a failure is shown to the user.
     ''' </summary>
     Sub db_conn_now()
         Try
@@ -224,6 +224,7 @@ Partial Public Class frmDatashop
             End With
 
         Catch ex As Exception
+            MsgBox(dbconnect_error & ex.Message, MsgBoxStyle.Exclamation, msgbox_error)
         End Try
     End Sub
 
