@@ -90,4 +90,21 @@ Public Class frmAddProductListTests
         Assert.Equal(Color.FromArgb(255, 230, 160), frm.dgvData.Rows(0).Cells("Ccode").Style.BackColor)
         Assert.Equal(Color.FromArgb(255, 200, 200), frm.dgvData.Rows(1).Cells("Ccode").Style.BackColor)
     End Sub
+
+    <Fact>
+    Public Sub A_number_that_cannot_be_read_in_a_later_row_saves_no_row()
+        Dialogs.Answer(DialogResult.OK, Sub() frm.Show())
+        SetCode(0, "AAA")
+        FillRow(0, "ปากกา", "1")
+        AddRow()
+        SetCode(1, "BBB")
+        FillRow(1, "ดินสอ", "2")
+        frm.dgvData.Rows(1).Cells("Cwarn1").Value = "2.5"
+
+        Dim texts = Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.Bsave, "OnClick", EventArgs.Empty))
+
+        Assert.StartsWith("กรุณาตรวจสอบความถูกต้องของรายการสินค้า", Assert.Single(texts))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM product")))
+        Assert.Equal(2, frm.dgvData.RowCount)
+    End Sub
 End Class

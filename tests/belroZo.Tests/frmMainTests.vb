@@ -32,6 +32,15 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
+    Public Sub A_stored_VAT_rate_other_than_seven_takes_its_own_divisor()
+        Db.Exec("UPDATE datashop SET sh_vat_rate=10")
+
+        Dialogs.Answer(DialogResult.OK, Sub() frm.Show())
+
+        Assert.Equal(110.0, vat_div)
+    End Sub
+
+    <Fact>
     Public Sub A_refused_right_names_the_right_and_opens_nothing()
         MCu14 = "0"
         Try

@@ -204,6 +204,17 @@ Public Class frmProductTests
         Dim row As DataGridViewRow = sale.dgvSale.Rows.Cast(Of DataGridViewRow)().Single()
         Assert.Equal("P002", row.Cells("Ccode").Value)
         Assert.Equal(2.0, CDbl(row.Cells("Cqty").Value))
+
+        ' The notice of the pick rises, waits, slides back down and hides; then no timer runs on.
+        For tick As Integer = 1 To 100
+            If frm.TimerPmsg.Enabled Then
+                Ui.Call(frm, "TimerPmsg_Tick", frm, EventArgs.Empty)
+            ElseIf frm.TimerPmsgDelay.Enabled Then
+                Ui.Call(frm, "TimerPmsgDelay_Tick", frm, EventArgs.Empty)
+            End If
+        Next
+        Assert.False(frm.TimerPmsg.Enabled Or frm.TimerPmsgDelay.Enabled)
+        Assert.False(frm.Pmsg.Visible)
     End Sub
 
     Private Sub Raise_ctrl_enter()

@@ -50,4 +50,25 @@ Public Class frmProductUnitTests
         Assert.Equal({"BOX12=12"}, Members(frm))
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM productunit WHERE Pcode='BTL'")))
     End Sub
+
+    <Fact>
+    Public Sub A_product_already_in_another_group_is_not_added_to_this_one()
+        Db.Exec("INSERT INTO productunit (UnitGroup, Pcode, UnitUnit) VALUES ('00007', 'BTL', 1)")
+        Dim list As frmProduct = MyProject.Forms.frmProduct
+        list.Show()
+        list.dgvData.CurrentCell = list.dgvData.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("Pcode").Value.ToString = "BOX12").Cells("Pcode")
+        list.CMS_SplitUnit.PerformClick()
+        Dim frm As frmProductUnit = MyProject.Forms.frmProductUnit
+        frm.TunitUnit.Text = "12"
+        Dialogs.Answer(DialogResult.OK, Sub() frm.Badd.PerformClick())
+
+        frm.Badd.PerformClick()
+        frm.TsearchPro.Text = "ขวด"
+        Ui.Key(frm.TsearchPro, Keys.Enter, ChrW(13))
+        frm.TunitUnit.Text = "1"
+
+        Assert.Equal({"รหัสสินค้านี้ถูกเพิ่มเข้าระบบแล้ว"}, Dialogs.Answer(DialogResult.OK, Sub() frm.Badd.PerformClick()))
+        Assert.Equal({"BOX12=12"}, Members(frm))
+        Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM productunit WHERE Pcode='BTL'")))
+    End Sub
 End Class

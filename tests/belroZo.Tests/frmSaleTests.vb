@@ -307,6 +307,17 @@ Public Class frmSaleTests
     End Sub
 
     <Fact>
+    Public Sub Refresh_with_the_search_box_left_empty_lists_every_product()
+        frm.Pcode_name.Text = ""
+        Ui.Raise(frm.Pcode_name, "OnLostFocus", EventArgs.Empty)
+        frm.showProductPside("1000002")
+
+        Ui.Raise(frm.BrefreshProduct, "OnClick", EventArgs.Empty)
+
+        Assert.Equal(2, frm.dgvData.RowCount)
+    End Sub
+
+    <Fact>
     Public Sub The_stock_warning_pops_up_over_the_background_for_a_product_out_of_stock()
         Db.Exec("UPDATE stocklog SET Pqty_balance=0 WHERE Pcode='1000002'")
         Open()
