@@ -260,9 +260,6 @@ Partial Public Class frmSale
                 ' The reader is closed before the unit form opens and runs its own lookup.
                 Dr = .ExecuteReader
                 If Dr.HasRows Then
-                    Dim DT As New DataTable
-                    DT.Clear()
-                    DT.Load(Dr)
                     Dr.Close()
                     frmProductUnit.Show()
                     frmProductUnit.Activate()
@@ -484,19 +481,18 @@ Partial Public Class frmSale
     ''' so it follows changes of height such as 137 to 237.
     ''' </summary>
     Private Sub BorderRadius(ByVal obj As Control)
-        Dim old As Control = obj
         Dim ctrlpath As New System.Drawing.Drawing2D.GraphicsPath
         ctrlpath.StartFigure()
         ctrlpath.AddArc(New Rectangle(0, 0, 10, 10), 180, 90)
-        ctrlpath.AddLine(10, 0, old.Width - 10, 0)
-        ctrlpath.AddArc(New Rectangle(old.Width - 10, 0, 10, 10), -90, 90)
-        ctrlpath.AddLine(old.Width, 10, old.Width, old.Height - 10)
-        ctrlpath.AddArc(New Rectangle(old.Width - 10, old.Height - 10, 10, 10), 0, 90)
-        ctrlpath.AddLine(old.Width - 10, old.Height, 10, old.Height)
-        ctrlpath.AddArc(New Rectangle(0, old.Height - 10, 10, 10), 90, 90)
+        ctrlpath.AddLine(10, 0, obj.Width - 10, 0)
+        ctrlpath.AddArc(New Rectangle(obj.Width - 10, 0, 10, 10), -90, 90)
+        ctrlpath.AddLine(obj.Width, 10, obj.Width, obj.Height - 10)
+        ctrlpath.AddArc(New Rectangle(obj.Width - 10, obj.Height - 10, 10, 10), 0, 90)
+        ctrlpath.AddLine(obj.Width - 10, obj.Height, 10, obj.Height)
+        ctrlpath.AddArc(New Rectangle(0, obj.Height - 10, 10, 10), 90, 90)
         ctrlpath.CloseFigure()
-        Dim oldRegion As Region = old.Region
-        old.Region = New Region(ctrlpath)
+        Dim oldRegion As Region = obj.Region
+        obj.Region = New Region(ctrlpath)
         ctrlpath.Dispose()
         If oldRegion IsNot Nothing Then oldRegion.Dispose()
     End Sub

@@ -269,20 +269,18 @@ Partial Public Class frmSale
     ''' runs on Paint, the region follows any size change.
     ''' </summary>
     Private Sub BorderRadius5(obj As Control)
-        Dim ctrl As Control
-        ctrl = DirectCast(obj, Control)
         Dim p As New System.Drawing.Drawing2D.GraphicsPath
         p.StartFigure()
         p.AddArc(New Rectangle(0, 0, 5, 5), 180, 90) 'มุนซ้ายบน
-        p.AddLine(5, 0, ctrl.Width - 5, 0)
-        p.AddArc(New Rectangle(ctrl.Width - 5, 0, 5, 5), -90, 90) 'มุนบนขวา
-        p.AddLine(ctrl.Width, 5, ctrl.Width, ctrl.Height - 5)
-        p.AddArc(New Rectangle(ctrl.Width - 5, ctrl.Height - 5, 5, 5), 0, 90) 'มุนขวาล่าง
-        p.AddLine(ctrl.Width - 5, ctrl.Height, 5, ctrl.Height)
-        p.AddArc(New Rectangle(0, ctrl.Height - 5, 5, 5), 90, 90) 'มุนล่างซ้าย
+        p.AddLine(5, 0, obj.Width - 5, 0)
+        p.AddArc(New Rectangle(obj.Width - 5, 0, 5, 5), -90, 90) 'มุนบนขวา
+        p.AddLine(obj.Width, 5, obj.Width, obj.Height - 5)
+        p.AddArc(New Rectangle(obj.Width - 5, obj.Height - 5, 5, 5), 0, 90) 'มุนขวาล่าง
+        p.AddLine(obj.Width - 5, obj.Height, 5, obj.Height)
+        p.AddArc(New Rectangle(0, obj.Height - 5, 5, 5), 90, 90) 'มุนล่างซ้าย
         p.CloseFigure()
-        Dim oldRegion As Region = ctrl.Region
-        ctrl.Region = New Region(p)
+        Dim oldRegion As Region = obj.Region
+        obj.Region = New Region(p)
         If oldRegion IsNot Nothing Then oldRegion.Dispose()
         p.Dispose()
     End Sub

@@ -469,18 +469,17 @@ Partial Public Class frmUCdashboard
     ''' Width and Height, so it must run after sizing; a later resize keeps the old region.
     ''' </summary>
     Private Sub BorderRadius5(ByVal obj As Control)
-        Dim _Border As Control = obj
-        Dim _TopLeft As New GraphicsPath
-        _TopLeft.StartFigure()
-        _TopLeft.AddArc(New Rectangle(0, 0, 5, 5), 180, 90)
-        _TopLeft.AddLine(5, 0, _Border.Width - 5, 0)
-        _TopLeft.AddArc(New Rectangle(_Border.Width - 5, 0, 5, 5), -90, 90)
-        _TopLeft.AddLine(_Border.Width, 5, _Border.Width, _Border.Height - 5)
-        _TopLeft.AddArc(New Rectangle(_Border.Width - 5, _Border.Height - 5, 5, 5), 0, 90)
-        _TopLeft.AddLine(_Border.Width - 5, _Border.Height, 5, _Border.Height)
-        _TopLeft.AddArc(New Rectangle(0, _Border.Height - 5, 5, 5), 90, 90)
-        _TopLeft.CloseFigure()
-        _Border.Region = New Region(_TopLeft)
+        Dim path As New GraphicsPath
+        path.StartFigure()
+        path.AddArc(New Rectangle(0, 0, 5, 5), 180, 90)
+        path.AddLine(5, 0, obj.Width - 5, 0)
+        path.AddArc(New Rectangle(obj.Width - 5, 0, 5, 5), -90, 90)
+        path.AddLine(obj.Width, 5, obj.Width, obj.Height - 5)
+        path.AddArc(New Rectangle(obj.Width - 5, obj.Height - 5, 5, 5), 0, 90)
+        path.AddLine(obj.Width - 5, obj.Height, 5, obj.Height)
+        path.AddArc(New Rectangle(0, obj.Height - 5, 5, 5), 90, 90)
+        path.CloseFigure()
+        obj.Region = New Region(path)
     End Sub
 
     Private Sub PanelTopSale_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PanelTopSale.Paint, PanelSaleCredit.Paint, PanelChart.Paint, PanelSummary.Paint, PanelAllProduct.Paint
