@@ -230,7 +230,6 @@ Partial Public Class frmDatashop
 
     Sub save_remark()
         Try
-            Dim Sub_TEMP As String
             Dim sRow1 As String = ""
             Dim sRow2 As String = ""
             Dim sRow3 As String = ""
@@ -241,61 +240,52 @@ Partial Public Class frmDatashop
                 ' flag, and all flags are cleared only on the success path after the commit.
                 If Flag_SALE = True Then
                     ' The text is trimmed, so leading and trailing spaces are never stored.
-                    sRow1 = TSALE1.Text.ToString.Trim
-                    sRow2 = TSALE2.Text.ToString.Trim
-                    sRow3 = TSALE3.Text.ToString.Trim
+                    sRow1 = TSALE1.Text.Trim
+                    sRow2 = TSALE2.Text.Trim
+                    sRow3 = TSALE3.Text.Trim
                     ' The re_id values '001' to '009' must stay in step with the row positions
                     ' read by show_remark.
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='001'"
-                    .CommandText = Sub_TEMP
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='001'"
                 ElseIf Flag_PO = True Then
-                    sRow1 = TPO1.Text.ToString.Trim
-                    sRow2 = TPO2.Text.ToString.Trim
-                    sRow3 = TPO3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='002'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TPO1.Text.Trim
+                    sRow2 = TPO2.Text.Trim
+                    sRow3 = TPO3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='002'"
                 ElseIf Flag_RP = True Then
-                    sRow1 = TRP1.Text.ToString.Trim
-                    sRow2 = TRP2.Text.ToString.Trim
-                    sRow3 = TRP3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='003'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TRP1.Text.Trim
+                    sRow2 = TRP2.Text.Trim
+                    sRow3 = TRP3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='003'"
                 ElseIf Flag_IV = True Then
-                    sRow1 = TIV1.Text.ToString.Trim
-                    sRow2 = TIV2.Text.ToString.Trim
-                    sRow3 = TIV3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='004'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TIV1.Text.Trim
+                    sRow2 = TIV2.Text.Trim
+                    sRow3 = TIV3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='004'"
                 ElseIf Flag_TI = True Then
-                    sRow1 = TTI1.Text.ToString.Trim
-                    sRow2 = TTI2.Text.ToString.Trim
-                    sRow3 = TTI3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='005'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TTI1.Text.Trim
+                    sRow2 = TTI2.Text.Trim
+                    sRow3 = TTI3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='005'"
                 ElseIf Flag_BI = True Then
-                    sRow1 = TBI1.Text.ToString.Trim
-                    sRow2 = TBI2.Text.ToString.Trim
-                    sRow3 = TBI3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='006'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TBI1.Text.Trim
+                    sRow2 = TBI2.Text.Trim
+                    sRow3 = TBI3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='006'"
                 ElseIf Flag_QU = True Then
-                    sRow1 = TQU1.Text.ToString.Trim
-                    sRow2 = TQU2.Text.ToString.Trim
-                    sRow3 = TQU3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='007'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TQU1.Text.Trim
+                    sRow2 = TQU2.Text.Trim
+                    sRow3 = TQU3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='007'"
                 ElseIf Flag_TIIV = True Then
-                    sRow1 = TTIIV1.Text.ToString.Trim
-                    sRow2 = TTIIV2.Text.ToString.Trim
-                    sRow3 = TTIIV3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='008'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TTIIV1.Text.Trim
+                    sRow2 = TTIIV2.Text.Trim
+                    sRow3 = TTIIV3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='008'"
                 ElseIf Flag_TIIVBI = True Then
-                    sRow1 = TTIIVBI1.Text.ToString.Trim
-                    sRow2 = TTIIVBI2.Text.ToString.Trim
-                    sRow3 = TTIIVBI3.Text.ToString.Trim
-                    Sub_TEMP = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='009'"
-                    .CommandText = Sub_TEMP
+                    sRow1 = TTIIVBI1.Text.Trim
+                    sRow2 = TTIIVBI2.Text.Trim
+                    sRow3 = TTIIVBI3.Text.Trim
+                    .CommandText = "update remark set re_row1=@re_row1,re_row2=@re_row2,re_row3=@re_row3 where re_id='009'"
                 End If
                 ' Cmd is shared, so parameters left over from an earlier command are removed
                 ' before these are added.
@@ -349,18 +339,18 @@ Partial Public Class frmDatashop
 
     Private Sub picboxLogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picboxLogo.Click
         Try
-            Dim Sub_Name As String
+            Dim file_path As String
             With OpenFileDialog1
                 .Title = "เลือกรูปภาพ"
                 .Filter = "Picture File(*.jpg)|*.jpg"
                 .FileName = ("")
                 .Multiselect = False
                 If .ShowDialog = DialogResult.OK Then
-                    Sub_Name = .FileName
+                    file_path = .FileName
                     ' The path is stored before the size check because save_logo copies from
                     ' source_logo_path, not from img.
-                    source_logo_path = Sub_Name
-                    img = Image.FromFile(Sub_Name)
+                    source_logo_path = file_path
+                    img = Image.FromFile(file_path)
                     ' Either side over its limit rejects the file. Nothing is copied and the
                     ' current logo stays.
                     If img.Width > logo_width Or img.Height > logo_height Then
@@ -466,7 +456,7 @@ Partial Public Class frmDatashop
     ''' </summary>
     Sub write_SetClient()
         Dim sComStream As String = ""
-        Dim sComPort As String = ""
+        Dim sPrinterName As String = ""
         ' Paper codes are 1 to 3 for Rpaper1 to Rpaper3, 4 for the 58 slip and 5 for the 80 slip.
         ' The value stays "1" when no option is checked.
         Dim sSizePaper As String = "1"
@@ -477,7 +467,7 @@ Partial Public Class frmDatashop
         Dim sPortType As String = ""
         Dim sPortName As String = ""
 
-        sComPort = Cprinter_list.Text
+        sPrinterName = Cprinter_list.Text
         If Rpaper1.Checked = True Then
             sSizePaper = "1"
         ElseIf Rpaper2.Checked = True Then
@@ -518,7 +508,7 @@ Partial Public Class frmDatashop
         ' The second and third printers only set the printer name, paper, copy type and preview.
         ' Their footer, cash and port fields are always written with these defaults.
         Dim wComStream As String = ""
-        Dim wComPort As String = ""
+        Dim wPrinterName As String = ""
         Dim wSizePaper As String = "1"
         Dim wCopy_type As String = "0"
         Dim wPrint_Preview As String = "0"
@@ -527,7 +517,7 @@ Partial Public Class frmDatashop
         Dim wPortType As String = ""
         Dim wPortName As String = ""
 
-        wComPort = Cprinter_list2.Text
+        wPrinterName = Cprinter_list2.Text
         If Rpaper1_2.Checked = True Then
             wSizePaper = "1"
         ElseIf Rpaper2_2.Checked = True Then
@@ -551,7 +541,7 @@ Partial Public Class frmDatashop
         End If
 
         Dim qComStream As String = ""
-        Dim qComPort As String = ""
+        Dim qPrinterName As String = ""
         Dim qSizePaper As String = "1"
         Dim qCopy_type As String = "0"
         Dim qPrint_Preview As String = "0"
@@ -560,7 +550,7 @@ Partial Public Class frmDatashop
         Dim qPortType As String = ""
         Dim qPortName As String = ""
 
-        qComPort = Cprinter_list3.Text
+        qPrinterName = Cprinter_list3.Text
         If Rpaper1_3.Checked = True Then
             qSizePaper = "1"
         ElseIf Rpaper2_3.Checked = True Then
@@ -589,8 +579,8 @@ Partial Public Class frmDatashop
         Dim sSubMargin_left As String = ""
         Dim sSubMargin_Right As String = ""
         Dim sCustomerDisplay As String = ""
-        Dim ComCustomerDisplay As String = ""
-        Dim UsbCustomerDisplay As String = ""
+        Dim sCusDisplayPortType As String = ""
+        Dim sCusDisplayPortName As String = ""
         Dim sPathAPWIN As String = ""
 
         sMarginRight = TrightMargin.Text.Trim()
@@ -607,11 +597,11 @@ Partial Public Class frmDatashop
         ' The customer display port uses the same coding, 1 for COM and 2 for USB. When neither is
         ' checked, both fields stay empty.
         If RcomPortCusDisplay.Checked = True Then
-            ComCustomerDisplay = "1"
-            UsbCustomerDisplay = CcomPortNameCusDisplay.Text
+            sCusDisplayPortType = "1"
+            sCusDisplayPortName = CcomPortNameCusDisplay.Text
         ElseIf RusbPortCusDisplay.Checked = True Then
-            ComCustomerDisplay = "2"
-            UsbCustomerDisplay = CusbPortNameCusDisplay.Text
+            sCusDisplayPortType = "2"
+            sCusDisplayPortName = CusbPortNameCusDisplay.Text
         End If
 
         Try
@@ -624,10 +614,10 @@ Partial Public Class frmDatashop
             ' trailing comma. The ComStream fields and sPathAPWIN are always empty. Nothing is
             ' escaped, so a comma in the footer, the receipt header or a port name adds a field
             ' and shifts every later field on that line.
-            objWriter.Write(sComStream & "," & sComPort & "," & sSizePaper & "," & sCopy_type & "," & sPrint_Preview & "," & sFooter & "," & sCash & "," & sPortType & "," & sPortName & "," &
-                            vbNewLine & wComStream & "," & wComPort & "," & wSizePaper & "," & wCopy_type & "," & wPrint_Preview & "," & wFooter & "," & wCash & "," & wPortType & "," & wPortName & "," &
-                            vbNewLine & qComStream & "," & qComPort & "," & qSizePaper & "," & qCopy_type & "," & qPrint_Preview & "," & qFooter & "," & qCash & "," & qPortType & "," & qPortName & "," &
-                            vbNewLine & mComStream & "," & sMarginRight & "," & sHeadReceipt & "," & sSubMargin_left & "," & sSubMargin_Right & "," & sCustomerDisplay & "," & ComCustomerDisplay & "," & UsbCustomerDisplay & "," & sPathAPWIN)
+            objWriter.Write(sComStream & "," & sPrinterName & "," & sSizePaper & "," & sCopy_type & "," & sPrint_Preview & "," & sFooter & "," & sCash & "," & sPortType & "," & sPortName & "," &
+                            vbNewLine & wComStream & "," & wPrinterName & "," & wSizePaper & "," & wCopy_type & "," & wPrint_Preview & "," & wFooter & "," & wCash & "," & wPortType & "," & wPortName & "," &
+                            vbNewLine & qComStream & "," & qPrinterName & "," & qSizePaper & "," & qCopy_type & "," & qPrint_Preview & "," & qFooter & "," & qCash & "," & qPortType & "," & qPortName & "," &
+                            vbNewLine & mComStream & "," & sMarginRight & "," & sHeadReceipt & "," & sSubMargin_left & "," & sSubMargin_Right & "," & sCustomerDisplay & "," & sCusDisplayPortType & "," & sCusDisplayPortName & "," & sPathAPWIN)
             objWriter.Close()
             MsgBox("บันทึกข้อมูลเสร็จสมบูรณ์แล้ว", MsgBoxStyle.Information, msgbox_info)
             show_printerdevice()
