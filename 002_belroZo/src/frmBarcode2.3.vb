@@ -378,11 +378,7 @@ Partial Public Class frmBarcode2
 #End Region
 #Region "print-preview"
     Private Sub PrnPreDlg_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrnPreDlg.Load
-        ' The new dialog is replaced at once by PrnPreDlg, so these settings apply to the form's
-        ' own preview dialog.
-        Dim Prn As New PrintPreviewDialog
-        Prn = PrnPreDlg
-        With Prn
+        With PrnPreDlg
             .WindowState = FormWindowState.Maximized
             ' CBzoom holds a percentage, so 75 gives a zoom of 0.75. Text that is not a number
             ' makes CDbl throw.

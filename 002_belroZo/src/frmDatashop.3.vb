@@ -279,12 +279,9 @@ Partial Public Class frmDatashop
     End Sub
 
     Private Sub PrnPreDlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrnPreDlg.Load
-        Dim PrPreDlg As New PrintPreviewDialog()
-        ' The new dialog is dropped at once; the settings below are applied to PrnPreDlg itself. A
-        ' Zoom of 1 shows the page at full size.
-        PrPreDlg = PrnPreDlg
-        PrPreDlg.WindowState = FormWindowState.Maximized
-        PrPreDlg.PrintPreviewControl.Zoom = 1
+        ' A Zoom of 1 shows the page at full size.
+        PrnPreDlg.WindowState = FormWindowState.Maximized
+        PrnPreDlg.PrintPreviewControl.Zoom = 1
     End Sub
 
     Private Sub PrnDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
@@ -295,10 +292,8 @@ Partial Public Class frmDatashop
             ' row is drawn.
             Static intPrintCurrentRow As Integer = 1
 
-            Dim intPrintTotalPage As Integer
-            Dim intPrintPassTotal As Integer
-            Dim intPrintRowTotal As Integer
-            Dim intPrintLeft As Integer
+            Dim intPrintRowCount As Integer
+            Dim intNameMaxChars As Integer
             Dim intPaperHeight As Integer
             Dim intPaperWidth As Integer
 
@@ -307,16 +302,14 @@ Partial Public Class frmDatashop
             Dim sglPrintLeft As Single
             Dim sglPrintCenter As Single
             Dim sglPrintLineSpace As Single
-            Dim sglPrintPaddingLeft As Single
             Dim sglPrintPaddingTop As Single
             Dim SpaceLength As Single
             '************************************************************************
             '==================== ส่วนรับค่าเพื่อกำหนดขนาดเพื่อพิมพ์ ===================
             '************************************************************************
-            intPrintTotalPage = 3
-            intPrintPassTotal = 1
+            intPrintRowCount = 3
 
-            intPrintLeft = 32
+            intNameMaxChars = 32
             intPaperHeight = PrnDoc.DefaultPageSettings.PaperSize.Height
             ' PaperSize is measured in hundredths of an inch, so 165 leaves 1.65 inches at the
             ' bottom for tearing off the slip. Item rows stop once the pen passes this line.
@@ -325,7 +318,6 @@ Partial Public Class frmDatashop
             sglPrintPaddingTop = 5.0F
             sglPrintLeft = 5.0F
             sglPrintCenter = 0.0F
-            sglPrintPaddingLeft = 10.0F
             sglPrintLineSpace = 14.0F
             intPaperWidth = PrnDoc.DefaultPageSettings.PaperSize.Width
 
@@ -348,7 +340,6 @@ Partial Public Class frmDatashop
             '==================== เตรียมความพร้อม พิมพ์ใบเสร็จบิล =====================
             '************************************************************************
 
-            intPrintRowTotal = PrnDoc.DefaultPageSettings.PaperSize.Height
             sglPrintPosX = 0.0F
             sglPrintPosY = 0.0F
 
@@ -424,10 +415,10 @@ Partial Public Class frmDatashop
 
                         .DrawString("1", font6, Brushes.Black, sglPrintLeft + ((.MeasureString("จำนวน", font7).Width / 2) - (.MeasureString("1", font6).Width / 2)), sglPrintPosY)
 
-                        ' On 58 mm paper the item name is cut to intPrintLeft (32) characters and
+                        ' On 58 mm paper the item name is cut to intNameMaxChars (32) characters and
                         ' drawn in the smaller font6. The 80 mm branch below keeps the full name
                         ' in font7.
-                        .DrawString(Mid("สินค้าทดสอบที่ " & intPrintCurrentRow, 1, intPrintLeft), font6, Brushes.Black, sglPrintPosX + 30, sglPrintPosY)
+                        .DrawString(Mid("สินค้าทดสอบที่ " & intPrintCurrentRow, 1, intNameMaxChars), font6, Brushes.Black, sglPrintPosX + 30, sglPrintPosY)
                         .DrawString("330.00", font6, Brushes.Black, (intPaperWidth - sglPrintLeft - 5) - (.MeasureString("330.00", font6).Width), sglPrintPosY)
 
                     ElseIf Rslip80.Checked = True Then
@@ -439,19 +430,17 @@ Partial Public Class frmDatashop
 
                     End If
 
-                    intPrintPassTotal += 1  'เพิ่ม pass เป็น 1
                     intPrintCurrentRow += 1
                     sglPrintPosY += sglPrintLineSpace
 
-                Loop While sglPrintPosY <= intPaperHeight And intPrintCurrentRow <= intPrintTotalPage
+                Loop While sglPrintPosY <= intPaperHeight And intPrintCurrentRow <= intPrintRowCount
 
                 ' HasMorePages = True makes PrintDocument raise PrintPage again, and drawing
                 ' continues from the row saved in intPrintCurrentRow. The totals block below is
                 ' drawn on every page.
-                If intPrintCurrentRow <= intPrintTotalPage Then
+                If intPrintCurrentRow <= intPrintRowCount Then
                     e.HasMorePages = True
                 Else
-                    intPrintPassTotal = 1
                     intPrintCurrentRow = 1
                     e.HasMorePages = False
                 End If
