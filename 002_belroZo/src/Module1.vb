@@ -307,11 +307,11 @@ Public Module Module1
     ''' <summary>
     ''' KeyPress filter: True blocks the key. Digits, '.', backspace and Enter pass.
     ''' </summary>
-    Public Function CheckDigitOnly(ByVal index As Integer) As Boolean
-        If index >= 48 And index <= 57 Then '0-9
+    Public Function CheckDigitOnly(ByVal key_code As Integer) As Boolean
+        If key_code >= 48 And key_code <= 57 Then '0-9
             Return False
         End If
-        Select Case index
+        Select Case key_code
             Case 8, 13, 46
                 Return False
             Case Else
@@ -322,8 +322,8 @@ Public Module Module1
     ''' <summary>
     ''' KeyPress filter: True blocks the comma, which separates the fields of Setclient.txt.
     ''' </summary>
-    Public Function CheckNoComma(ByVal index As Integer) As Boolean
-        Select Case index
+    Public Function CheckNoComma(ByVal key_code As Integer) As Boolean
+        Select Case key_code
             Case 44
                 Return True
             Case Else
@@ -334,13 +334,13 @@ Public Module Module1
     ''' <summary>
     ''' KeyPress filter for codes: True blocks the key. Digits, A-Z, backspace and Enter pass.
     ''' </summary>
-    Public Function CheckNum_UpperChar(ByVal index As Integer) As Boolean
-        If index >= 48 And index <= 57 Then '0-9
+    Public Function CheckNum_UpperChar(ByVal key_code As Integer) As Boolean
+        If key_code >= 48 And key_code <= 57 Then '0-9
             Return False
-        ElseIf index >= 65 And index <= 90 Then 'A-Z
+        ElseIf key_code >= 65 And key_code <= 90 Then 'A-Z
             Return False
         End If
-        Select Case index
+        Select Case key_code
             Case 8, 13
                 Return False
             Case Else

@@ -48,7 +48,7 @@ Public Module ModuleDoc
                 End If
             End With
         Next
-        cal_bill(sum_all, num_value(CommaCut(Tdis_rate.Text)), dis_type.Text = "%", RvatIn.Checked, num_value(CommaCut(Tvat_rate.Text)), Tdis, Tsum_row, Tvat, Ttotal)
+        cal_bill(sum_all, num_value(CommaCut(Tdis_rate.Text)), dis_type.Text = DisType(0), RvatIn.Checked, num_value(CommaCut(Tvat_rate.Text)), Tdis, Tsum_row, Tvat, Ttotal)
         Return sum_all
     End Function
 

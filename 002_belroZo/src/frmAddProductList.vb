@@ -532,7 +532,7 @@ Partial Public Class frmAddProductList
                 ' one is left as entered.
                 If dgvData.CurrentRow.Cells("Ccode").Value.ToString.Trim.Length > 0 And dgvData.CurrentRow.Cells("Ccode").Value.ToString.Trim.Length <= 25 Then
                     ' A custom code of exactly 7 characters is always rejected and cleared.
-                    If dgvData.CurrentRow.Cells("Ccode").Value.ToString.Trim.Length = 7 Then
+                    If dgvData.CurrentRow.Cells("Ccode").Value.ToString.Trim.Length = len_id_code Then
                         dgvData.CurrentRow.Cells("Ccode").Value = ""
                         MsgBox("รหัสสินค้าที่กำหนดเองต้องมีความยาวไม่เท่ากับ 7 ตัวอักษร", MsgBoxStyle.Exclamation, msgbox_warning)
                     Else

@@ -1,5 +1,5 @@
 Public Class frmDashboard
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmDashboard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Overrides the designer's "Form3" title at runtime.
         Me.Text = Module1.program_name
 

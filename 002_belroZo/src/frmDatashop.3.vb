@@ -175,7 +175,7 @@ Partial Public Class frmDatashop
             For i As Integer = 1 To 3
                 ' There are three identical sample rows at 330 each, matching the fixed total of
                 ' 990.00. Cash 1,000.00 minus 990.00 gives the 10.00 change.
-                crdreport.dtSlip58.Rows.Add(MTname, MTaddress1, MTaddress2, "โทรศัพท์  " & MTtel, "เลขประจำตัวผู้เสียภาษี  " & MTvat_no, "ใบเสร็จรับเงิน", "สมชาย ใจดี", "SA9999-999999", Now.Date.ToString("dd/MM/yyyy", dten) & "  " & Now.ToLongTimeString(), "สินค้าทดสอบที่ " & i.ToString, "1", "330", "990.00", "0.00", "64.77", "990.00", "1,000.00", "10.00", stringTOTAL, "3", "3", login_name)
+                crdreport.dtSlip58.Rows.Add(MTname, MTaddress1, MTaddress2, "โทรศัพท์  " & MTtel, "เลขประจำตัวผู้เสียภาษี  " & MTvat_no, "ใบเสร็จรับเงิน", "สมชาย ใจดี", "SA9999-999999", Now.Date.ToString(format_dateDMY, dten) & "  " & Now.ToLongTimeString(), "สินค้าทดสอบที่ " & i.ToString, "1", "330", "990.00", "0.00", "64.77", "990.00", "1,000.00", "10.00", stringTOTAL, "3", "3", login_name)
 
             Next
 
@@ -383,7 +383,7 @@ Partial Public Class frmDatashop
                 sglPrintPosY += sglPrintLineSpace
 
                 .DrawString("วันที่/เวลา:", font7, Brushes.Black, sglPrintPosX, sglPrintPosY)
-                .DrawString(Now.Date.ToString("dd/MM/yyyy", dten) & "  " & Now.ToLongTimeString(), font7, Brushes.Black, sglPrintPosX + SpaceLength, sglPrintPosY)
+                .DrawString(Now.Date.ToString(format_dateDMY, dten) & "  " & Now.ToLongTimeString(), font7, Brushes.Black, sglPrintPosX + SpaceLength, sglPrintPosY)
                 sglPrintPosY += sglPrintLineSpace
 
                 .DrawString("พนักงานขาย:", font7, Brushes.Black, sglPrintPosX, sglPrintPosY)

@@ -375,9 +375,9 @@ Partial Public Class frmProduct
                 If MCu18 = "1" Then
                     ' The print stamp is the date as dd/MM/yyyy under the dten culture, then three
                     ' spaces, then the long time.
-                    comSet.dtProductType.Rows.Add(MTname, str_search, Row.Cells("Pcode").Value, Row.Cells("type_name").Value, Row.Cells("Pname1").Value, Row.Cells("Pqty").Value, Row.Cells("Punit").Value, Row.Cells("Pprice").Value, Row.Cells("Pprice_sum").Value, Row.Cells("Pcost").Value, Row.Cells("Pcost_sum").Value, Pprice.Text, Pcost.Text, Bwarn1.Text, Bwarn2.Text, qty.Text, login_name, Now.Date.ToString("dd/MM/yyyy", dten) & "   " & Now.ToLongTimeString)
+                    comSet.dtProductType.Rows.Add(MTname, str_search, Row.Cells("Pcode").Value, Row.Cells("type_name").Value, Row.Cells("Pname1").Value, Row.Cells("Pqty").Value, Row.Cells("Punit").Value, Row.Cells("Pprice").Value, Row.Cells("Pprice_sum").Value, Row.Cells("Pcost").Value, Row.Cells("Pcost_sum").Value, Pprice.Text, Pcost.Text, Bwarn1.Text, Bwarn2.Text, qty.Text, login_name, Now.Date.ToString(format_dateDMY, dten) & "   " & Now.ToLongTimeString)
                 Else
-                    comSet.dtProductType.Rows.Add(MTname, str_search, Row.Cells("Pcode").Value, Row.Cells("type_name").Value, Row.Cells("Pname1").Value, Row.Cells("Pqty").Value, Row.Cells("Punit").Value, Row.Cells("Pprice").Value, Row.Cells("Pprice_sum").Value, Empty_Value, Empty_Value, Pprice.Text, Empty_Value, Bwarn1.Text, Bwarn2.Text, qty.Text, login_name, Now.Date.ToString("dd/MM/yyyy", dten) & "   " & Now.ToLongTimeString)
+                    comSet.dtProductType.Rows.Add(MTname, str_search, Row.Cells("Pcode").Value, Row.Cells("type_name").Value, Row.Cells("Pname1").Value, Row.Cells("Pqty").Value, Row.Cells("Punit").Value, Row.Cells("Pprice").Value, Row.Cells("Pprice_sum").Value, Empty_Value, Empty_Value, Pprice.Text, Empty_Value, Bwarn1.Text, Bwarn2.Text, qty.Text, login_name, Now.Date.ToString(format_dateDMY, dten) & "   " & Now.ToLongTimeString)
                 End If
             Next
             comReport = New rptDataProductType
@@ -393,11 +393,11 @@ Partial Public Class frmProduct
 
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Key code 112 is read twice. The first read consumes the "pressed since the last read"
+        ' F1 is read twice. The first read consumes the "pressed since the last read"
         ' low bit. The second value then equals -32768 only while the key is held. Timer1 keeps
         ' ticking, so holding the key can trigger the add-product button on several ticks.
-        Dim keyState = GetAsyncKeyState(112) '112
-        keyState = GetAsyncKeyState(112) '112
+        Dim keyState = GetAsyncKeyState(Keys.F1)
+        keyState = GetAsyncKeyState(Keys.F1)
         If keyState = "-32768" Then
             MENUBAR_addproduct.PerformClick()
         End If

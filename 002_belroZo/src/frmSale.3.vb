@@ -403,7 +403,7 @@ Partial Public Class frmSale
                 Next
                 For r As Integer = 0 To dgvSale.RowCount - 1
                     crdreport.dtSlip58.Rows.Add(MTname, MTaddress1, MTaddress2, "โทรศัพท์  " & MTtel, "เลขประจำตัวผู้เสียภาษี  " & MTvat_no, print_title(kind), Tcus_name.Text, print_no(kind),
-                                                dtpdate.Value.ToString("dd/MM/yyyy", dten) & "  " & Ttime.Text, dgvSale.Rows(r).Cells("Cname").Value.ToString,
+                                                dtpdate.Value.ToString(format_dateDMY, dten) & "  " & Ttime.Text, dgvSale.Rows(r).Cells("Cname").Value.ToString,
                                                 cell_num(dgvSale.Rows(r).Cells("Cqty").Value).ToString("#,##0.##"), cell_num(dgvSale.Rows(r).Cells("Cpricesum").Value),
                                                 cell_num(Tsum_row.Text), cell_num(Tdis.Text), cell_num(Tvat.Text), cell_num(Ttotal.Text), cell_num(Ttotal.Text), 0,
                                                 stringTOTAL, dgvSale.RowCount.ToString, qty_all.ToString("#,##0.##"), Tuser.Text)

@@ -121,7 +121,7 @@ Partial Public Class frmStockIn
     End Sub
 #End Region
 
-#Region "Function RadiusBottom5"
+#Region "Function BorderRadius5"
     ''' <summary>
     ''' Clips the control to a rectangle with 5-pixel rounded corners, using its current size.
     ''' </summary>

@@ -47,7 +47,7 @@ Partial Public Class frmStockIn
         End Try
     End Sub
 
-    Private Sub frmAddStockIn_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmStockIn_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             With Conn
                 If .State = ConnectionState.Open Then .Close()
@@ -374,7 +374,7 @@ Partial Public Class frmStockIn
         PstockWarning.Visible = False
     End Sub
 
-    Private Sub BS_company_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BScom.Click
+    Private Sub BScom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BScom.Click
         ' Exactly one routing flag, the stock-in one, is set before the company lookup opens.
         com_to_PO = False
         com_to_POData = False
