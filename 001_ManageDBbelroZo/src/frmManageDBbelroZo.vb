@@ -65,7 +65,6 @@ Public Class frmManageDBbelroZo
                             Try
                                 Dim dbEngine As JRO.JetEngine
                                 ' Creates JRO.JetEngine late-bound by its ProgID (creation by COM class ID aborts the runtime under Mono).
-                                Dim TypeGuid As Guid = New Guid("DE88C160-FF2C-11D1-BB6F-00C04FAE22DA")
                                 dbEngine = CreateObject("JRO.JetEngine")
                                 ' Engine Type=5 writes the compacted file in Jet 4.0 format.
                                 dbEngine.CompactDatabase("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\compactDB\" & temp_file1 & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD", "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\compactDB\" & temp_file2 & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;Jet OLEDB:Engine Type=5")
@@ -131,14 +130,14 @@ Public Class frmManageDBbelroZo
                             ' UI thread.
                             Me.Refresh()
                             ' FileCopy overwrites an existing backup of the same name.
-                            FileCopy(Application.StartupPath & "\" & db_name, txtfileto.Text.ToString)
+                            FileCopy(Application.StartupPath & "\" & db_name, txtfileto.Text)
                             If Directory.Exists(Application.StartupPath & "\Picture\") = True Then
                                 ' Passing True lets pictures already in the target folder be
                                 ' overwritten.
                                 My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\Picture\", dir_backup & "\Picture\", True)
                             End If
                             Lbackup_processing.Visible = False
-                            MsgBox("ทำการสำรองฐานข้อมูลไว้ที่ " & txtfileto.Text.ToString & " เสร็จสมบูรณ์", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
+                            MsgBox("ทำการสำรองฐานข้อมูลไว้ที่ " & txtfileto.Text & " เสร็จสมบูรณ์", MsgBoxStyle.Information, "แจ้งผลการทำงาน")
                         Catch ex As Exception
                             Lbackup_processing.Visible = False
                             MsgBox("การสำรองฐานข้อมูลผิดพลาด  " & ex.Message, MsgBoxStyle.Critical, "แจ้งผลการทำงาน")

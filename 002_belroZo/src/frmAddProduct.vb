@@ -248,22 +248,22 @@ Partial Public Class frmAddProduct
                 ' Cmd is shared, so parameters left over from an earlier command must be cleared
                 ' before these are added.
                 .Parameters.Clear()
-                .Parameters.AddWithValue("@Pcode", Pcode.Text.ToString.Trim)
-                .Parameters.AddWithValue("@type_id", type_id.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Pname1", Pname1.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Pname2", Pname2.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Pqty", Pqty.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Punit", Punit.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Pcode", Pcode.Text.Trim)
+                .Parameters.AddWithValue("@type_id", type_id.Text.Trim)
+                .Parameters.AddWithValue("@Pname1", Pname1.Text.Trim)
+                .Parameters.AddWithValue("@Pname2", Pname2.Text.Trim)
+                .Parameters.AddWithValue("@Pqty", Pqty.Text.Trim)
+                .Parameters.AddWithValue("@Punit", Punit.Text.Trim)
                 ' Cost and the price levels go through CommaCut, while quantity and warning levels
                 ' are passed as trimmed text.
-                .Parameters.AddWithValue("@Pcost", CommaCut(Pcost.Text.ToString.Trim))
-                .Parameters.AddWithValue("@Pprice", CommaCut(Pprice.Text.ToString.Trim))
-                .Parameters.AddWithValue("@Pprice1", CommaCut(Pprice1.Text.ToString.Trim))
-                .Parameters.AddWithValue("@Pprice2", CommaCut(Pprice2.Text.ToString.Trim))
-                .Parameters.AddWithValue("@Pprice3", CommaCut(Pprice3.Text.ToString.Trim))
-                .Parameters.AddWithValue("@Pprice4", CommaCut(Pprice4.Text.ToString.Trim))
-                .Parameters.AddWithValue("@Pwarn1", Pwarn1.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Pwarn2", Pwarn2.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Pcost", CommaCut(Pcost.Text.Trim))
+                .Parameters.AddWithValue("@Pprice", CommaCut(Pprice.Text.Trim))
+                .Parameters.AddWithValue("@Pprice1", CommaCut(Pprice1.Text.Trim))
+                .Parameters.AddWithValue("@Pprice2", CommaCut(Pprice2.Text.Trim))
+                .Parameters.AddWithValue("@Pprice3", CommaCut(Pprice3.Text.Trim))
+                .Parameters.AddWithValue("@Pprice4", CommaCut(Pprice4.Text.Trim))
+                .Parameters.AddWithValue("@Pwarn1", Pwarn1.Text.Trim)
+                .Parameters.AddWithValue("@Pwarn2", Pwarn2.Text.Trim)
                 ' Only the insert text uses @Paddby, @Pdate and @Ptime, so they are added only in
                 ' add mode.
                 If Flag_Product = False Then

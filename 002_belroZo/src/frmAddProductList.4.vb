@@ -72,7 +72,7 @@ Partial Public Class frmAddProductList
 
     Private Sub BorderRadius(ByVal obj As Control)
         'Declare Control
-        Dim ctl As Control = DirectCast(obj, Control)
+        Dim ctl As Control = obj
         ' The arcs use a Radius-sized bounding box, so the corner curve radius is half of this: a
         ' 10 px box gives a 5 px curve.
         Const Radius As Integer = 10

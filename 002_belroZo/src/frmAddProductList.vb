@@ -187,7 +187,7 @@ Partial Public Class frmAddProductList
         End If
     End Sub
     Private Sub Tsearch_unit_TextChanged(sender As Object, e As System.EventArgs) Handles Tsearch_unit.TextChanged
-        unit_view_to_dt(Tsearch_unit.Text.ToString)
+        unit_view_to_dt(Tsearch_unit.Text)
     End Sub
 
     Private Sub dgvUnitView_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvUnitView.CellClick
@@ -378,7 +378,7 @@ Partial Public Class frmAddProductList
     End Sub
     Sub show_type()
         db_conn_now()
-        Dim xTxt = Tsearch_type.Text.ToString
+        Dim xTxt = Tsearch_type.Text
         ' The placeholder text counts as an empty search, which lists every type.
         If xTxt = "ค้นหาประเภทสินค้า" Then xTxt = ""
         '

@@ -336,14 +336,14 @@ Partial Public Class frmBarcode2
                 .Parameters.Clear()
                 ' The values are sent as trimmed text, not numbers. The conversion to the column
                 ' types happens in MySQL.
-                .Parameters.AddWithValue("@Bleft", Tleft.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Bright", Tright.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Btop", Ttop.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Bbottom", Tbottom.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Bboxwidth", Tbox_width.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Bboxheight", Tbox_height.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Bspacecol", Tspace_col.Text.ToString.Trim)
-                .Parameters.AddWithValue("@Bspacerow", Tspace_row.Text.ToString.Trim)
+                .Parameters.AddWithValue("@Bleft", Tleft.Text.Trim)
+                .Parameters.AddWithValue("@Bright", Tright.Text.Trim)
+                .Parameters.AddWithValue("@Btop", Ttop.Text.Trim)
+                .Parameters.AddWithValue("@Bbottom", Tbottom.Text.Trim)
+                .Parameters.AddWithValue("@Bboxwidth", Tbox_width.Text.Trim)
+                .Parameters.AddWithValue("@Bboxheight", Tbox_height.Text.Trim)
+                .Parameters.AddWithValue("@Bspacecol", Tspace_col.Text.Trim)
+                .Parameters.AddWithValue("@Bspacerow", Tspace_row.Text.Trim)
                 .Transaction = Tr
                 .ExecuteNonQuery()
                 Tr.Commit()

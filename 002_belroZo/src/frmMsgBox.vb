@@ -10,8 +10,8 @@ Public Class frmMsgBox
         Lmsg.Text = frmmsgbox_text
         Bok.Visible = frmmsgbox_ok_show
         If frmmsgbox_ok_show = False Then
-            If CInt(frmmsgbox_ok_number) > 0 Then
-                TimerClose.Interval = CInt(frmmsgbox_ok_number) * 1000
+            If frmmsgbox_ok_number > 0 Then
+                TimerClose.Interval = frmmsgbox_ok_number * 1000
                 TimerClose.Enabled = True
             End If
         End If

@@ -84,10 +84,10 @@ Public Class frmProTransOnline
 
                 If Rcode.Checked Then
                     .CommandText = "SELECT DISTINCTROW p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, Sum(sl.Pqty_balance) AS Pqty, p.Punit, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, sum(p.Pprice * sl.Pqty_balance) AS Pprice_sum, p.Pcost, sum(sl.Pcost * sl.Pqty_balance) AS Pcost_sum, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion, p.Pnosale FROM (product p INNER JOIN stocklog sl ON p.Pcode = sl.Pcode) INNER JOIN producttype pt ON p.type_id = pt.type_id GROUP BY p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, p.Punit, p.Pcost, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion, p.Pnosale HAVING (((p.Pcode) LIKE CONCAT('%', @Pcode, '%') OR (p.Pname1) LIKE CONCAT('%', @Pcode, '%'))) AND (p.Pnosale IS NULL OR p.Pnosale='0') ORDER BY p.type_id"
-                    .Parameters.AddWithValue("@Pcode", Pcode.Text.ToString)
+                    .Parameters.AddWithValue("@Pcode", Pcode.Text)
                 ElseIf Rtype.Checked Then
                     .CommandText = "SELECT DISTINCTROW p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, Sum(sl.Pqty_balance) AS Pqty, p.Punit, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, sum(p.Pprice * sl.Pqty_balance) AS Pprice_sum, p.Pcost, sum(sl.Pcost * sl.Pqty_balance) AS Pcost_sum, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion, p.Pnosale FROM (product p INNER JOIN stocklog sl ON p.Pcode = sl.Pcode) INNER JOIN producttype pt ON p.type_id = pt.type_id GROUP BY p.Pcode, p.type_id, pt.type_name, p.Pname1, p.Pname2, p.Punit, p.Pcost, p.Pprice, p.Pprice1, p.Pprice2, p.Pprice3, p.Pprice4, p.Pwarn1, p.Pwarn2, p.Psn, p.Ppromotion, p.Pnosale HAVING (((p.type_id)=@type_id)) AND (p.Pnosale IS NULL OR p.Pnosale='0') ORDER BY p.type_id"
-                    .Parameters.AddWithValue("@type_id", Tbtype_id.Text.ToString)
+                    .Parameters.AddWithValue("@type_id", Tbtype_id.Text)
                 End If
 
                 Dr = .ExecuteReader
@@ -559,7 +559,7 @@ Public Class frmProTransOnline
         border.Dispose()
     End Sub
     Private Sub BorderRadius(ByVal obj As Control)
-        Dim ctrl As Control = CType(obj, Control)
+        Dim ctrl As Control = obj
         Dim border As New Drawing2D.GraphicsPath
         With border
             .StartFigure()

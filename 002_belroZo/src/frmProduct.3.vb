@@ -163,7 +163,7 @@ Partial Public Class frmProduct
                 ' The search text is wrapped in % for a contains-match. An empty box lists every
                 ' type, and % or _ typed by the user act as LIKE wildcards.
                 .CommandText = "Select type_id,type_name From producttype where type_name Like @type_name order by type_name"
-                .Parameters.AddWithValue("@type_name", "%" & Tsearch_type.Text.ToString & "%")
+                .Parameters.AddWithValue("@type_name", "%" & Tsearch_type.Text & "%")
                 Dr = .ExecuteReader()
                 ' When no type matches, both the type list and the product grid are emptied.
                 If Dr.HasRows Then

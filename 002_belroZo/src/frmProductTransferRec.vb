@@ -58,7 +58,7 @@ Partial Public Class frmProductTransferRec
                     End If
                 End With
             Else
-                strCode = lbl_add_code.Text.Trim.ToString
+                strCode = lbl_add_code.Text.Trim
             End If
             ' ProdDetail must hold at least 17 entries. Entries 1, 3 and 5 to 15 must be
             ' non-empty. Entry 4 may be empty, and entry 16 is not checked. A Nothing entry throws
@@ -110,16 +110,16 @@ Partial Public Class frmProductTransferRec
                     .Parameters.AddWithValue("@Pname2", ProdDetail(4))
                     .Parameters.AddWithValue("@Pqty", ProdDetail(5))
                     .Parameters.AddWithValue("@Punit", ProdDetail(6))
-                    .Parameters.AddWithValue("@Pcost", CStr(CommaCut(ProdDetail(7))))
-                    .Parameters.AddWithValue("@Pprice", CStr(CommaCut(ProdDetail(8))))
-                    .Parameters.AddWithValue("@Pprice1", CStr(CommaCut(ProdDetail(9))))
-                    .Parameters.AddWithValue("@Pprice2", CStr(CommaCut(ProdDetail(10))))
-                    .Parameters.AddWithValue("@Pprice3", CStr(CommaCut(ProdDetail(11))))
-                    .Parameters.AddWithValue("@Pprice4", CStr(CommaCut(ProdDetail(12))))
+                    .Parameters.AddWithValue("@Pcost", CommaCut(ProdDetail(7)))
+                    .Parameters.AddWithValue("@Pprice", CommaCut(ProdDetail(8)))
+                    .Parameters.AddWithValue("@Pprice1", CommaCut(ProdDetail(9)))
+                    .Parameters.AddWithValue("@Pprice2", CommaCut(ProdDetail(10)))
+                    .Parameters.AddWithValue("@Pprice3", CommaCut(ProdDetail(11)))
+                    .Parameters.AddWithValue("@Pprice4", CommaCut(ProdDetail(12)))
                     .Parameters.AddWithValue("@Pwarn1", ProdDetail(13))
                     .Parameters.AddWithValue("@Pwarn2", ProdDetail(14))
                     .Parameters.AddWithValue("@Psn", ProdDetail(15))
-                    .Parameters.AddWithValue("@Paddby", CStr(login_name))
+                    .Parameters.AddWithValue("@Paddby", login_name)
                     ' The same dten format provider is used for the code's year prefix and for
                     ' every stored date.
                     .Parameters.AddWithValue("@Pdate", Now.Date.ToString("yyyy-MM-dd", dten))
@@ -161,8 +161,8 @@ Partial Public Class frmProductTransferRec
                     .Connection = Conn
                     .Parameters.Clear()
                     .Parameters.AddWithValue("@Pcode", strCode)
-                    .Parameters.AddWithValue("@Pcost", CStr(CommaCut(ProdDetail(7))))
-                    .Parameters.AddWithValue("@Paddby", CStr(login_name))
+                    .Parameters.AddWithValue("@Pcost", CommaCut(ProdDetail(7)))
+                    .Parameters.AddWithValue("@Paddby", login_name)
                     .Parameters.AddWithValue("@Pdate", Now.Date.ToString("yyyy-MM-dd", dten))
                     .Parameters.AddWithValue("@Ptime", Now.ToShortTimeString)
                     .Transaction = Tr

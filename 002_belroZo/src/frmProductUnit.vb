@@ -584,7 +584,7 @@ Public Class frmProductUnit
         Try
             If dgvData.RowCount > 0 Then
                 CMS_DataPro.Enabled = True
-                CMS_product_data.Text = dgvData.Columns("Pname1").HeaderText.ToString & ": " & dgvData.CurrentRow.Cells("Pname1").Value.ToString
+                CMS_product_data.Text = dgvData.Columns("Pname1").HeaderText & ": " & dgvData.CurrentRow.Cells("Pname1").Value.ToString
                 CMS_del.Enabled = True
             Else
                 CMS_product_data.Text = "(ว่าง)"

@@ -134,7 +134,7 @@ Partial Public Class frmUCdashboard
 
                     Bwarn2.Text = warning2.ToString("#,##0")
                     Bwarn1.Text = warning1.ToString("#,##0")
-                    ProductQty.Text = CDbl(dt.Rows.Count).ToString("#,##0")
+                    ProductQty.Text = dt.Rows.Count.ToString("#,##0")
                 Else
                     Dr.Close()
                     Bwarn1.Text = "0"
