@@ -7,10 +7,10 @@ Partial Public Class frmAddProductList
     Dim Cmd As New MySqlCommand
     ''' <summary>What a code cell holds while Bsave is to give the row the next automatic code.</summary>
     Dim AutoProCodeText As String = "รหัสอัตโนมัติ"
-    Dim code_dup As Color = Color.FromArgb(255, 200, 200)
-    Dim code_dup_select_back As Color = Color.FromArgb(240, 150, 150)
-    Dim name_dup As Color = Color.FromArgb(255, 230, 160)
-    Dim name_dup_select_back As Color = Color.FromArgb(240, 200, 110)
+    Dim dup_in_grid As Color = Color.FromArgb(255, 200, 200)
+    Dim dup_in_grid_select_back As Color = Color.FromArgb(240, 150, 150)
+    Dim dup_in_db As Color = Color.FromArgb(255, 230, 160)
+    Dim dup_in_db_select_back As Color = Color.FromArgb(240, 200, 110)
     ''' <summary>
     ''' Read through its Pcode and Pname1 columns to mark grid codes and names that already exist as
     ''' products.
@@ -144,8 +144,8 @@ Partial Public Class frmAddProductList
                     For Y As Integer = 0 To .RowCount - 1
                         If .Rows(Y).Cells("Ccode").Value.ToString.Trim = AutoProCodeText Then Continue For
                         If Not i = Y AndAlso .Rows(i).Cells("Ccode").Value.ToString.Trim = .Rows(Y).Cells("Ccode").Value.ToString.Trim Then
-                            .Rows(i).Cells("Ccode").Style.BackColor = code_dup
-                            .Rows(i).Cells("Ccode").Style.SelectionBackColor = code_dup_select_back
+                            .Rows(i).Cells("Ccode").Style.BackColor = dup_in_grid
+                            .Rows(i).Cells("Ccode").Style.SelectionBackColor = dup_in_grid_select_back
                             .Rows(i).Cells("Cblock").Value = True
                         End If
                     Next
@@ -158,8 +158,8 @@ Partial Public Class frmAddProductList
                     ' here.
                     For Y As Integer = 0 To .RowCount - 1
                         If Not i = Y AndAlso .Rows(i).Cells("Cname").Value.ToString.Trim = .Rows(Y).Cells("Cname").Value.ToString.Trim Then
-                            .Rows(i).Cells("Cname").Style.BackColor = code_dup
-                            .Rows(i).Cells("Cname").Style.SelectionBackColor = code_dup_select_back
+                            .Rows(i).Cells("Cname").Style.BackColor = dup_in_grid
+                            .Rows(i).Cells("Cname").Style.SelectionBackColor = dup_in_grid_select_back
                             .Rows(i).Cells("Cblock").Value = True
                         End If
                     Next
@@ -171,15 +171,15 @@ Partial Public Class frmAddProductList
             ''''ตรวจสอบรายการสินค้าที่ซ้ำ
             Try
                 ' This runs after the in-grid check. A cell that repeats both another row and an
-                ' existing product ends up with the name_dup colours.
+                ' existing product ends up with the dup_in_db colours.
                 For i As Integer = 0 To .RowCount - 1
                     ' The same AutoProCodeText rows are also left out of the check against
                     ' existing products, so only names are checked for them.
                     If .Rows(i).Cells("Ccode").Value.ToString.Trim = AutoProCodeText Then Continue For
                     For Y As Integer = 0 To dt_prod.Rows.Count - 1
                         If .Rows(i).Cells("Ccode").Value.ToString.Trim = dt_prod.Rows(Y).Item("Pcode").ToString.Trim Then
-                            .Rows(i).Cells("Ccode").Style.BackColor = name_dup
-                            .Rows(i).Cells("Ccode").Style.SelectionBackColor = name_dup_select_back
+                            .Rows(i).Cells("Ccode").Style.BackColor = dup_in_db
+                            .Rows(i).Cells("Ccode").Style.SelectionBackColor = dup_in_db_select_back
                             .Rows(i).Cells("Cblock").Value = True
                         End If
                     Next
@@ -188,8 +188,8 @@ Partial Public Class frmAddProductList
                 For i As Integer = 0 To .RowCount - 1
                     For Y As Integer = 0 To dt_prod.Rows.Count - 1
                         If .Rows(i).Cells("Cname").Value.ToString.Trim = dt_prod.Rows(Y).Item("Pname1").ToString.Trim Then
-                            .Rows(i).Cells("Cname").Style.BackColor = name_dup
-                            .Rows(i).Cells("Cname").Style.SelectionBackColor = name_dup_select_back
+                            .Rows(i).Cells("Cname").Style.BackColor = dup_in_db
+                            .Rows(i).Cells("Cname").Style.SelectionBackColor = dup_in_db_select_back
                             .Rows(i).Cells("Cblock").Value = True
                         End If
                     Next

@@ -3,7 +3,7 @@ Partial Public Class frmAddProductList
     Inherits System.Windows.Forms.Form
 
     Private Tr As MySqlTransaction
-    Private iMaxID As String
+    Private row_code As String
 
     Friend WithEvents Lcurrentcell As System.Windows.Forms.Label
     Friend WithEvents LinksetAutoCode As System.Windows.Forms.LinkLabel
@@ -54,16 +54,16 @@ Partial Public Class frmAddProductList
                 ' placed by LinksetAutoCode. An empty cell makes ToString throw, and the Catch
                 ' below then returns so no row is saved.
                 If dgvData.Rows(i).Cells("Ccode").Value.ToString = AutoProCodeText Then
-                    Me.iMaxID = Now.Date.ToString("yy", Module1.dten) & iMaxNum.ToString("00000")
+                    Me.row_code = Now.Date.ToString("yy", Module1.dten) & iMaxNum.ToString("00000")
                     iMaxNum += 1
                 Else
-                    iMaxID = dgvData.Rows(i).Cells("Ccode").Value.ToString
+                    row_code = dgvData.Rows(i).Cells("Ccode").Value.ToString
                 End If
 
                 ' Values go in the column order added above. A string from CommaCut that cannot
                 ' convert to the Double, Decimal or Integer column raises an exception that is
                 ' caught below.
-                dtabelProcode.Rows.Add(iMaxID, _
+                dtabelProcode.Rows.Add(row_code, _
                                        dgvData.Rows(i).Cells("Ctype_id").Value, _
                                        dgvData.Rows(i).Cells("Cname").Value, _
                                        CommaCut(dgvData.Rows(i).Cells("Cqty").Value.ToString), _

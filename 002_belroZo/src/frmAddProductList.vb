@@ -91,7 +91,6 @@ Partial Public Class frmAddProductList
         '
         Dim _row As Integer = 0
         Dim _column As Integer = 0
-        Dim _i As Integer = 0
         For u As Integer = 0 To 29
             If u >= dt_unit.Rows.Count Then Exit For
             ' Lays the matches out six per row. For example, u = 13 gives row 2, column 1.
@@ -281,19 +280,19 @@ Partial Public Class frmAddProductList
             With dgvData
                 ' The Contains check stops a second column from being added if this runs again.
                 If .Columns.Contains("Ctype_name") = False Then
-                    Dim Cprice As New DataGridViewLinkColumn
-                    .Columns.Add(Cprice)
-                    Cprice.Name = "Ctype_name"
-                    Cprice.HeaderText = "ประเภท"
-                    Cprice.LinkBehavior = LinkBehavior.HoverUnderline
-                    Cprice.LinkColor = Color.FromArgb(0, 90, 160)
-                    Cprice.VisitedLinkColor = Color.FromArgb(0, 90, 160)
-                    Cprice.ActiveLinkColor = Color.FromArgb(0, 90, 160)
-                    Cprice.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    Cprice.FillWeight = 120
+                    Dim Ctype_name As New DataGridViewLinkColumn
+                    .Columns.Add(Ctype_name)
+                    Ctype_name.Name = "Ctype_name"
+                    Ctype_name.HeaderText = "ประเภท"
+                    Ctype_name.LinkBehavior = LinkBehavior.HoverUnderline
+                    Ctype_name.LinkColor = Color.FromArgb(0, 90, 160)
+                    Ctype_name.VisitedLinkColor = Color.FromArgb(0, 90, 160)
+                    Ctype_name.ActiveLinkColor = Color.FromArgb(0, 90, 160)
+                    Ctype_name.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                    Ctype_name.FillWeight = 120
                     ' Only the on-screen position changes. By index the column stays last, which
                     ' is what the row values in Badd_Click rely on.
-                    Cprice.DisplayIndex = 5
+                    Ctype_name.DisplayIndex = 5
                 End If
             End With
         Catch ex As Exception

@@ -119,7 +119,6 @@ Public Class frmProductUnit
     ''' Lists every stock lot of one product in Plot_id order.
     ''' </summary>
     Public Sub showStock_list(ByVal keycode As String) 'แสดงรายการรับเข้า lot 
-        Dim LOTid As Integer
         Try
             With Cmd
                 .CommandType = CommandType.Text
@@ -137,8 +136,8 @@ Public Class frmProductUnit
                         .DataSource = dt
                         ' Sorting is switched off on every column so the rows keep the lot order
                         ' from the query.
-                        For LOTid = 0 To .Columns.Count - 1
-                            .Columns(LOTid).SortMode = DataGridViewColumnSortMode.NotSortable
+                        For col As Integer = 0 To .Columns.Count - 1
+                            .Columns(col).SortMode = DataGridViewColumnSortMode.NotSortable
                         Next
                         .Columns("Pdate").HeaderText = "วันที่รับ"
                         .Columns("Pdate").Visible = False
