@@ -1,5 +1,5 @@
 ''' <summary>
-''' Opened only from a menu or button of the first commit; its screen is not in the source.
+''' Opened only from a menu or button; its screen is not in the source.
 ''' </summary>
 Public Class frmBankCompany
 
