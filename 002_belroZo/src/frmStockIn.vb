@@ -81,18 +81,15 @@ Partial Public Class frmStockIn
                 .CommandText = "SELECT MAX((RIGHT(Rid,6))) FROM orderrec"
 
                 Dim run_no As Double
-                Dim all_id As String
                 ' An empty orderrec table gives DBNull, so numbering starts at 000001.
                 If IsDBNull(.ExecuteScalar) Then
                     run_no = 1
-                    all_id = Bill_RP & Now.Date.ToString("yyMM-", dten) & run_no.ToString("000000")
-                    Tid.Text = all_id
+                    Tid.Text = Bill_RP & Now.Date.ToString("yyMM-", dten) & run_no.ToString("000000")
                 Else
                     ' If the highest suffix is "000041", run_no becomes 42 and Tid gets Bill_RP &
                     ' "yyMM-" & "000042".
                     run_no = CDbl(.ExecuteScalar) + 1
-                    all_id = Bill_RP & Now.Date.ToString("yyMM-", dten) & run_no.ToString("000000")
-                    Tid.Text = all_id
+                    Tid.Text = Bill_RP & Now.Date.ToString("yyMM-", dten) & run_no.ToString("000000")
                 End If
             End With
         Catch ex As Exception
@@ -462,9 +459,7 @@ Partial Public Class frmStockIn
     Private Sub dgvData_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvData.CellEndEdit
         Try
             With dgvData
-                ' Indexes 3, 5 and 6 are hard-coded and must stay in step with the designer's
-                ' column order for quantity, cost and discount.
-                If .RowCount > 0 And (e.ColumnIndex = 3 Or e.ColumnIndex = 5 Or e.ColumnIndex = 6) Then
+                If .RowCount > 0 And (e.ColumnIndex = Cqty.Index Or e.ColumnIndex = Ccost.Index Or e.ColumnIndex = Cdiscount.Index) Then
                     If IsNumeric(.CurrentRow.Cells("Cqty").Value) And IsNumeric(.CurrentRow.Cells("Ccost").Value) Then
                     Else
                         MsgBox("ค่านี้ไม่ใช่ตัวเลข กรุณาระบุจำนวนเป็นตัวเลข", MsgBoxStyle.Exclamation, msgbox_warning)
@@ -481,7 +476,7 @@ Partial Public Class frmStockIn
         With dgvData
             ' Totals are recalculated on every change to these columns, including each cell filled
             ' while an order is being loaded.
-            If .RowCount > 0 And (e.ColumnIndex = 3 Or e.ColumnIndex = 5 Or e.ColumnIndex = 6) Then
+            If .RowCount > 0 And (e.ColumnIndex = Cqty.Index Or e.ColumnIndex = Ccost.Index Or e.ColumnIndex = Cdiscount.Index) Then
                 cal_price()
             End If
         End With
