@@ -167,10 +167,10 @@ Partial Public Class frmBarcode2
 
             Dim Tsub_height As Double
             Dim Tsub_width As Double
-            Dim Tspace_width_A4 As Double
+            Dim Tbox_width_mm As Double
 
-            Dim Tbox_height_mm As Double
-            Dim Tsub_width_MNUI100_2 As Double
+            Dim Tdetail_height As Double
+            Dim Tspace_col_mm As Double
 
             Dim ReportMargins As PageMargins
             Dim ReportPrintOptions As PrintOptions
@@ -183,8 +183,8 @@ Partial Public Class frmBarcode2
             Dim Tspace_width As Double
             Dim Tspace_height As Double
 
-            Dim Tfontsize As Double
-            Tfontsize = 2
+            Dim Tleft_inset As Double
+            Tleft_inset = 2
 
             'ขนาดกระดาษ 
             Tmarginleft = Tleft.Text
@@ -200,18 +200,18 @@ Partial Public Class frmBarcode2
             Tsub_width = Tbox_width.Text
             Tsub_height = Tbox_height.Text
 
-            'ระยะกึ่งกลาง cystal report - ระยะห่างความกว้าง * 2 แถว  บน ล่าง , ซ้าย ขวา 
-            Tspace_width_A4 = Tbox_width.Text
-            Tsub_width_MNUI100_2 = Tspace_col.Text
+            'ระยะกึ่งกลาง Crystal Report - ระยะห่างความกว้าง * 2 แถว  บน ล่าง , ซ้าย ขวา 
+            Tbox_width_mm = Tbox_width.Text
+            Tspace_col_mm = Tspace_col.Text
 
-            'MNUI-100 2 columns  mm to MNUI=ความหนาตัวอักษรละเอียด ควบคุม Font Cryrtal Report
+            'MNUI-100 2 columns  mm to MNUI=ความหนาตัวอักษรละเอียด ควบคุม Font Crystal Report
             Tmarginleft *= mm_Twips
             Tmarginright *= mm_Twips
             Tmargintop *= mm_Twips
             Tmarginbottom *= mm_Twips
-            ' Tfontsize ends up as a 2 mm left inset, applied to every object of the first column
-            ' and carried into the others.
-            Tfontsize *= mm_Twips
+            ' The 2 mm left inset applies to every object of the first column and is carried into
+            ' the others.
+            Tleft_inset *= mm_Twips
 
             Tspace_width *= mm_Twips
             Tspace_height *= mm_Twips
@@ -222,7 +222,7 @@ Partial Public Class frmBarcode2
             If RcolumnType1.Checked = True Then
                 'คำนวณ 
                 'ความสูง หัก Header , Footer
-                Tbox_height_mm = Tsub_height - 1320  '1030 - barcode กว้าง เพิ่มขึ้น Header , Footer 
+                Tdetail_height = Tsub_height - 1320  '1030 - barcode กว้าง เพิ่มขึ้น Header , Footer 
                 Dim rpt As New rptBarcode2
                 ReportPrintOptions = rpt.PrintOptions
                 With ReportPrintOptions
@@ -232,33 +232,33 @@ Partial Public Class frmBarcode2
                 End With
                 ' The detail section height sets the vertical pitch from one row of labels to the
                 ' next, so the row gap and the label height both go into it.
-                rpt.DetailSection1.Height = Tspace_height + Tbox_height_mm
-                rpt.ReportDefinition.ReportObjects("A11").Left = Tfontsize
-                rpt.ReportDefinition.ReportObjects("AA11").Left = Tfontsize
-                rpt.ReportDefinition.ReportObjects("B11").Left = Tfontsize
-                rpt.ReportDefinition.ReportObjects("P11").Left = Tfontsize
+                rpt.DetailSection1.Height = Tspace_height + Tdetail_height
+                rpt.ReportDefinition.ReportObjects("A11").Left = Tleft_inset
+                rpt.ReportDefinition.ReportObjects("AA11").Left = Tleft_inset
+                rpt.ReportDefinition.ReportObjects("B11").Left = Tleft_inset
+                rpt.ReportDefinition.ReportObjects("P11").Left = Tleft_inset
                 ' The C and U objects sit at fixed twip offsets from the left edge of their label,
                 ' C at 840 and U at 840 + 1440.
-                rpt.ReportDefinition.ReportObjects("C11").Left = Tfontsize + 840
-                rpt.ReportDefinition.ReportObjects("U11").Left = Tfontsize + 840 + 1440
+                rpt.ReportDefinition.ReportObjects("C11").Left = Tleft_inset + 840
+                rpt.ReportDefinition.ReportObjects("U11").Left = Tleft_inset + 840 + 1440
                 ' Here the second column is worked out from values that are already in twips. It
                 ' must end up at the same pitch as the third-column formula, one label width plus
                 ' one gap.
-                rpt.ReportDefinition.ReportObjects("A21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("AA21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("B21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("P21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("C21").Left = Tfontsize + Tsub_width + Tspace_width + 840
-                rpt.ReportDefinition.ReportObjects("U21").Left = Tfontsize + Tsub_width + Tspace_width + 840 + 1440
-                ' Column n starts at Tfontsize + (n - 1) * (label width + column gap), converted
+                rpt.ReportDefinition.ReportObjects("A21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("AA21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("B21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("P21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("C21").Left = Tleft_inset + Tsub_width + Tspace_width + 840
+                rpt.ReportDefinition.ReportObjects("U21").Left = Tleft_inset + Tsub_width + Tspace_width + 840 + 1440
+                ' Column n starts at Tleft_inset + (n - 1) * (label width + column gap), converted
                 ' from millimetres. With a 38 mm label and a 2 mm gap, this third column starts at
-                ' Tfontsize plus 80 mm in twips.
-                rpt.ReportDefinition.ReportObjects("A31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("AA31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("B31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("P31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("C31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips + 840
-                rpt.ReportDefinition.ReportObjects("U31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips + 840 + 1440
+                ' Tleft_inset plus 80 mm in twips.
+                rpt.ReportDefinition.ReportObjects("A31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("AA31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("B31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("P31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("C31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips + 840
+                rpt.ReportDefinition.ReportObjects("U31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips + 840 + 1440
                 ' Only the P, C and U objects are hidden. The A, AA and B objects still print, so
                 ' labels keep their codes without the price parts.
                 If CshowPrice.Checked = False Then
@@ -284,45 +284,45 @@ Partial Public Class frmBarcode2
             Else
                 'คำนวณ 
                 'ความสูง หัก Header , Footer
-                Tbox_height_mm = Tsub_height - 960 '1030 - barcode กว้าง เพิ่มขึ้น Header , Footer 
+                Tdetail_height = Tsub_height - 960 '1030 - barcode กว้าง เพิ่มขึ้น Header , Footer 
                 Dim rpt As New rptBarcode3
                 ReportPrintOptions = rpt.PrintOptions
                 With ReportPrintOptions
                     ReportMargins = New PageMargins(Tmarginleft, Tmargintop, Tmarginright, Tmarginbottom)
                     .ApplyPageMargins(ReportMargins)
                 End With
-                rpt.DetailSection1.Height = Tspace_height + Tbox_height_mm
-                rpt.ReportDefinition.ReportObjects("A11").Left = Tfontsize
-                rpt.ReportDefinition.ReportObjects("AA11").Left = Tfontsize
-                rpt.ReportDefinition.ReportObjects("B11").Left = Tfontsize
-                rpt.ReportDefinition.ReportObjects("P11").Left = Tfontsize
+                rpt.DetailSection1.Height = Tspace_height + Tdetail_height
+                rpt.ReportDefinition.ReportObjects("A11").Left = Tleft_inset
+                rpt.ReportDefinition.ReportObjects("AA11").Left = Tleft_inset
+                rpt.ReportDefinition.ReportObjects("B11").Left = Tleft_inset
+                rpt.ReportDefinition.ReportObjects("P11").Left = Tleft_inset
                 ' In five-column mode these offsets are 480 and 480 + 960.
-                rpt.ReportDefinition.ReportObjects("C11").Left = Tfontsize + 480
-                rpt.ReportDefinition.ReportObjects("U11").Left = Tfontsize + 480 + 960
-                rpt.ReportDefinition.ReportObjects("A21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("AA21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("B21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("P21").Left = Tfontsize + Tsub_width + Tspace_width
-                rpt.ReportDefinition.ReportObjects("C21").Left = Tfontsize + Tsub_width + Tspace_width + 480
-                rpt.ReportDefinition.ReportObjects("U21").Left = Tfontsize + Tsub_width + Tspace_width + 480 + 960
-                rpt.ReportDefinition.ReportObjects("A31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("AA31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("B31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("P31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("C31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips + 480
-                rpt.ReportDefinition.ReportObjects("U31").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 2) + (Tspace_width_A4 * 2)) * mm_Twips + 480 + 960
-                rpt.ReportDefinition.ReportObjects("A41").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 3) + (Tspace_width_A4 * 3)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("AA41").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 3) + (Tspace_width_A4 * 3)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("B41").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 3) + (Tspace_width_A4 * 3)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("P41").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 3) + (Tspace_width_A4 * 3)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("C41").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 3) + (Tspace_width_A4 * 3)) * mm_Twips + 480
-                rpt.ReportDefinition.ReportObjects("U41").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 3) + (Tspace_width_A4 * 3)) * mm_Twips + 480 + 960
-                rpt.ReportDefinition.ReportObjects("A51").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 4) + (Tspace_width_A4 * 4)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("AA51").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 4) + (Tspace_width_A4 * 4)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("B51").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 4) + (Tspace_width_A4 * 4)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("P51").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 4) + (Tspace_width_A4 * 4)) * mm_Twips
-                rpt.ReportDefinition.ReportObjects("C51").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 4) + (Tspace_width_A4 * 4)) * mm_Twips + 480
-                rpt.ReportDefinition.ReportObjects("U51").Left = Tfontsize + ((Tsub_width_MNUI100_2 * 4) + (Tspace_width_A4 * 4)) * mm_Twips + 480 + 960
+                rpt.ReportDefinition.ReportObjects("C11").Left = Tleft_inset + 480
+                rpt.ReportDefinition.ReportObjects("U11").Left = Tleft_inset + 480 + 960
+                rpt.ReportDefinition.ReportObjects("A21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("AA21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("B21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("P21").Left = Tleft_inset + Tsub_width + Tspace_width
+                rpt.ReportDefinition.ReportObjects("C21").Left = Tleft_inset + Tsub_width + Tspace_width + 480
+                rpt.ReportDefinition.ReportObjects("U21").Left = Tleft_inset + Tsub_width + Tspace_width + 480 + 960
+                rpt.ReportDefinition.ReportObjects("A31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("AA31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("B31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("P31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("C31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips + 480
+                rpt.ReportDefinition.ReportObjects("U31").Left = Tleft_inset + ((Tspace_col_mm * 2) + (Tbox_width_mm * 2)) * mm_Twips + 480 + 960
+                rpt.ReportDefinition.ReportObjects("A41").Left = Tleft_inset + ((Tspace_col_mm * 3) + (Tbox_width_mm * 3)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("AA41").Left = Tleft_inset + ((Tspace_col_mm * 3) + (Tbox_width_mm * 3)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("B41").Left = Tleft_inset + ((Tspace_col_mm * 3) + (Tbox_width_mm * 3)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("P41").Left = Tleft_inset + ((Tspace_col_mm * 3) + (Tbox_width_mm * 3)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("C41").Left = Tleft_inset + ((Tspace_col_mm * 3) + (Tbox_width_mm * 3)) * mm_Twips + 480
+                rpt.ReportDefinition.ReportObjects("U41").Left = Tleft_inset + ((Tspace_col_mm * 3) + (Tbox_width_mm * 3)) * mm_Twips + 480 + 960
+                rpt.ReportDefinition.ReportObjects("A51").Left = Tleft_inset + ((Tspace_col_mm * 4) + (Tbox_width_mm * 4)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("AA51").Left = Tleft_inset + ((Tspace_col_mm * 4) + (Tbox_width_mm * 4)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("B51").Left = Tleft_inset + ((Tspace_col_mm * 4) + (Tbox_width_mm * 4)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("P51").Left = Tleft_inset + ((Tspace_col_mm * 4) + (Tbox_width_mm * 4)) * mm_Twips
+                rpt.ReportDefinition.ReportObjects("C51").Left = Tleft_inset + ((Tspace_col_mm * 4) + (Tbox_width_mm * 4)) * mm_Twips + 480
+                rpt.ReportDefinition.ReportObjects("U51").Left = Tleft_inset + ((Tspace_col_mm * 4) + (Tbox_width_mm * 4)) * mm_Twips + 480 + 960
                 If CshowPrice.Checked = False Then
                     rpt.ReportDefinition.ReportObjects("P11").ObjectFormat.EnableSuppress = True
                     rpt.ReportDefinition.ReportObjects("C11").ObjectFormat.EnableSuppress = True
