@@ -20,8 +20,6 @@ Partial Public Class frmBarcode2
     ''' </summary>
     Private Sub PrnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrnDoc.PrintPage
         Try
-            Dim array_str As String
-            array_str = ""
             Dim left As Double = 0.0
             Dim right As Double = 0.0
             Dim top As Double = 0.0
@@ -63,10 +61,6 @@ Partial Public Class frmBarcode2
             Dim price3 As String
             Dim arr_pos_col() As Double = {0.0#, 0.0#, 0.0#, 0.0#}
 
-            Dim temp_pos_col_1 As Double = 0 * mm_Unit
-            Dim temp_pos_col_2 As Double = 0 * mm_Unit
-            Dim temp_pos_col_3 As Double = 0 * mm_Unit
-            Dim temp_pos_col_4 As Double = 0 * mm_Unit
             Dim pos_col_1 As Double = 0 * mm_Unit
             Dim pos_col_2 As Double = 0 * mm_Unit
             Dim pos_col_3 As Double = 0 * mm_Unit
@@ -74,9 +68,7 @@ Partial Public Class frmBarcode2
 
             Dim page_width As Double
             page_width = PrnDoc.DefaultPageSettings.PaperSize.Width
-            Dim x As Single = 0
             Dim y As Single = 0
-            x = left
             y = top
             Dim A4_1 As String = Empty_Value
             Dim A4_2 As String = Empty_Value
@@ -89,8 +81,6 @@ Partial Public Class frmBarcode2
             Dim arr_data2() As String
             arr_data2 = {"", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", ""}
 
-            Dim x_temp As Single
-            Dim y_temp As Single
             Dim my_type As Integer
 
             ' my_type is the last box index, used as the loop bound: 3 gives four boxes (0 to 3),
@@ -305,8 +295,6 @@ Partial Public Class frmBarcode2
                         g.DrawRectangle(Pens.Gray, CInt(pos_col_4), y, CInt(box_w), CInt(box_h))
                     End If
 
-                    x_temp = 90
-                    y_temp = 30
 
                     ' box_l keeps the row's top edge so the next row can be placed from it,
                     ' however far the text lines below moved y.
