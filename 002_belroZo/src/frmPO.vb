@@ -348,10 +348,7 @@ Partial Public Class frmPO
             standby()
             MsgBox("บันทึกใบสั่งซื้อเลขที่ " & Tid.Text & " เรียบร้อยแล้ว", MsgBoxStyle.Information, msgbox_info)
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             Cmd.Transaction = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try

@@ -153,10 +153,7 @@ Public Class frmProductLot
             MsgBox("เพิ่มสต๊อกสินค้าเสร็จสมบูรณ์", MsgBoxStyle.Information, msgbox_info)
             Tqty.Text = "0"
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             MsgBox("เพิ่มสต๊อกสินค้าผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
         show_lot()

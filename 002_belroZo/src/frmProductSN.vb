@@ -96,10 +96,7 @@ Public Class frmProductSN
                 .Transaction = Nothing
             End With
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             MsgBox("บันทึก Serial Number ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
         showProduct_Detail(Lcode.Text)
@@ -126,10 +123,7 @@ Public Class frmProductSN
                 .Transaction = Nothing
             End With
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             MsgBox("การทำรายการผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
         showProduct_Detail(Lcode.Text)

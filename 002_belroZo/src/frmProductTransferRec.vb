@@ -571,10 +571,7 @@ Partial Public Class frmProductTransferRec
                 .Transaction = Nothing
             End With
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             Cmd.Transaction = Nothing
             MsgBox("รับสินค้าเข้าสต๊อกผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             Exit Sub

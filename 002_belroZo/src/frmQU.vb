@@ -256,10 +256,7 @@ Partial Public Class frmQU
             Tr.Commit()
             Return True
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
             Return False
         Finally

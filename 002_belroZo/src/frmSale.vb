@@ -899,10 +899,7 @@ Partial Public Class frmSale
             Tr.Commit()
             Cmd.Transaction = Nothing
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             Cmd.Transaction = Nothing
             MsgBox("บันทึกการขายไม่สำเร็จ " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             Exit Sub

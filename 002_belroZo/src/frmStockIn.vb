@@ -729,10 +729,7 @@ Partial Public Class frmStockIn
             Tid.Clear()
             standby()
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             Cmd.Transaction = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
@@ -846,10 +843,7 @@ Partial Public Class frmStockIn
             showRecData(Tid.Text)
             MsgBox("บันทึกใบรับสินค้าเลขที่ " & Tid.Text & " เรียบร้อยแล้ว", MsgBoxStyle.Information, msgbox_info)
         Catch ex As Exception
-            Try
-                Tr.Rollback()
-            Catch ex2 As Exception
-            End Try
+            rollback_tr(Tr)
             Cmd.Transaction = Nothing
             MsgBox("บันทึกใบรับสินค้าผิดพลาด " & ex.Message, MsgBoxStyle.Critical, msgbox_error)
         End Try
