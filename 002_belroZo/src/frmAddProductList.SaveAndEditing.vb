@@ -91,12 +91,12 @@ Partial Public Class frmAddProductList
         Dim save_success As Integer = 0, save_success_stock As Integer = 0, save_success_promo As Integer = 0
         Dim sql As String
         Try
+            ' One transaction holds the products, their stock and their promotion rows, and it is
+            ' committed after the last promotion row. A failure anywhere rolls every row back, so
+            ' the grid keeps only unsaved rows.
+            Tr = Conn.BeginTransaction
             With Cmd
                 For i As Integer = 0 To dtabelProcode.Rows.Count - 1
-                    ' Each row gets its own transaction and is committed right after its insert.
-                    ' Rows committed before a failure stay saved, and Rollback only touches the
-                    ' transaction of the row that failed.
-                    Tr = Conn.BeginTransaction
                     .CommandType = CommandType.Text
                     ' The column list and the Values list must stay in the same order. Pname2 is
                     ' stored empty, and Psn and Ppromotion start at '0'.
@@ -132,7 +132,6 @@ Partial Public Class frmAddProductList
                     .Parameters.AddWithValue("@Paddby", Module1.login_name)
                     .Transaction = Tr
                     .ExecuteNonQuery()
-                    Tr.Commit()
                     save_success += 1
                 Next
             End With
@@ -140,7 +139,7 @@ Partial Public Class frmAddProductList
             rollback_tr(Tr)
             MsgBox("บันทึกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
             ' A product failure returns here, so no stock or promotion rows are written for any
-            ' row. Products already committed stay without them.
+            ' row.
             Return
         End Try
 
@@ -148,7 +147,6 @@ Partial Public Class frmAddProductList
         Try
             With Cmd
                 For i As Integer = 0 To dtabelProcode.Rows.Count - 1
-                    Tr = Conn.BeginTransaction
                     .CommandType = CommandType.Text
                     sql = "insert into stocklog(Pcode,Plot_id,Pqty_in,Pcost,Pqty_balance,Paddby,Pdate,Ptime,Pstatus)"
                     sql &= "Values(@Pcode,"
@@ -169,22 +167,19 @@ Partial Public Class frmAddProductList
                     .Parameters.AddWithValue("@Paddby", Module1.login_name)
                     .Transaction = Tr
                     .ExecuteNonQuery()
-                    Tr.Commit()
                     save_success_stock += 1
                 Next
             End With
         Catch ex As Exception
             rollback_tr(Tr)
-            ' A stock failure does not return, so the promotion loop still runs. The counters then
-            ' differ and the check below shows the error branch.
             MsgBox("บันทึกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Return
         End Try
 
         '------------add to promotion---------------------
         Try
             With Cmd
                 For i As Integer = 0 To dtabelProcode.Rows.Count - 1
-                    Tr = Conn.BeginTransaction
                     .CommandType = CommandType.Text
                     ' The promotion row begins and ends today with zero discount, giving each
                     ' product an empty promotion record.
@@ -207,18 +202,18 @@ Partial Public Class frmAddProductList
                     .Parameters.AddWithValue("@Pcode", dtabelProcode.Rows(i).Item("Pcode").ToString)
                     .Transaction = Tr
                     .ExecuteNonQuery()
-                    Tr.Commit()
                     save_success_promo += 1
                 Next
             End With
+            Tr.Commit()
         Catch ex As Exception
             rollback_tr(Tr)
             MsgBox("บันทึกสินค้าใหม่ผิดพลาด" & ex.Message, MsgBoxStyle.Critical, msgbox_error)
+            Return
         End Try
 
         ' Success needs all three counters to equal the number of ready rows. Otherwise the grid
-        ' keeps every row, and saving again would try to insert the already committed rows a
-        ' second time.
+        ' keeps every row.
         If save_success = dtabelProcode.Rows.Count And save_success_stock = dtabelProcode.Rows.Count _
             And save_success_promo = dtabelProcode.Rows.Count Then
             LsaveInfo.Text = "รายการทั้งหมด : " & dgvData.RowCount.ToString & "      รายการที่บันทึกสำเร็จ : " & dtabelProcode.Rows.Count.ToString

@@ -237,7 +237,7 @@ Partial Public Class frmDatashop
                 Tr = Conn.BeginTransaction
                 .CommandType = CommandType.Text
                 ' Only the first flag found true in this chain is saved. Each button sets one
-                ' flag, and all flags are cleared only on the success path after the commit.
+                ' flag, and all flags are cleared after every save, failed or not.
                 If Flag_SALE = True Then
                     ' The text is trimmed, so leading and trailing spaces are never stored.
                     sRow1 = TSALE1.Text.Trim
@@ -318,15 +318,6 @@ Partial Public Class frmDatashop
                 ElseIf Flag_TIIVBI = True Then
                     PicTIIVBI.Visible = True
                 End If
-                Flag_SALE = False
-                Flag_PO = False
-                Flag_RP = False
-                Flag_IV = False
-                Flag_TI = False
-                Flag_BI = False
-                Flag_QU = False
-                Flag_TIIV = False
-                Flag_TIIVBI = False
                 ' This reloads all nine groups and the remark_def arrays, so every box shows the
                 ' stored, trimmed text.
                 show_remark()
@@ -334,6 +325,16 @@ Partial Public Class frmDatashop
         Catch ex As Exception
             rollback_tr(Tr)
             MsgBox(ex.Message, MsgBoxStyle.Critical, msgbox_error)
+        Finally
+            Flag_SALE = False
+            Flag_PO = False
+            Flag_RP = False
+            Flag_IV = False
+            Flag_TI = False
+            Flag_BI = False
+            Flag_QU = False
+            Flag_TIIV = False
+            Flag_TIIVBI = False
         End Try
     End Sub
 

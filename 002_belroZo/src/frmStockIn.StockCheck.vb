@@ -63,9 +63,8 @@ Partial Public Class frmStockIn
             For ar2 = 0 To dgvData.RowCount - 1
                 For ac2 = 0 To dt_stocklog.Rows.Count - 1
                     If dgvData.Rows(ar2).Cells("Ccode").Value.ToString = dt_stocklog.Rows(ac2)("code").ToString And dgvData.Rows(ar2).Cells("Clot_id").Value.ToString = dt_stocklog.Rows(ac2)("lot").ToString Then
-                        ' The values are compared as text, so 10 against 10.00 counts as a
-                        ' mismatch and turns the row red.
-                        If dgvData.Rows(ar2).Cells("Cqty").Value.ToString = dt_stocklog.Rows(ac2)("qty_balance").ToString Then
+                        ' The values are compared as numbers, so 10 against 10.00 is a match.
+                        If num_value(dgvData.Rows(ar2).Cells("Cqty").Value) = num_value(dt_stocklog.Rows(ac2)("qty_balance")) Then
                             dgvData.Rows(ar2).DefaultCellStyle.ForeColor = Color.FromArgb(0, 0, 64)
                             dgvData.Rows(ar2).DefaultCellStyle.SelectionForeColor = Color.FromArgb(0, 0, 64)
                         Else

@@ -107,4 +107,34 @@ Public Class frmAddProductListTests
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM product")))
         Assert.Equal(2, frm.dgvData.RowCount)
     End Sub
+
+    <Fact>
+    Public Sub A_stock_row_that_fails_keeps_every_product_out_and_the_next_save_takes_each_once()
+        Dialogs.Answer(DialogResult.OK, Sub() frm.Show())
+        SetCode(0, "AAA")
+        FillRow(0, "ปากกา", "1")
+        AddRow()
+        SetCode(1, "BBB")
+        FillRow(1, "ดินสอ", "2")
+        ' The database refuses the second row's stock line, as when it fails halfway through.
+        Db.Exec("CREATE TRIGGER stock_fails BEFORE INSERT ON stocklog FOR EACH ROW IF NEW.Pcode='BBB' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT='stock refused'; END IF")
+        Dim texts As List(Of String)
+        Try
+            texts = Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.Bsave, "OnClick", EventArgs.Empty))
+        Finally
+            Db.Exec("DROP TRIGGER stock_fails")
+        End Try
+
+        Assert.StartsWith("บันทึกสินค้าใหม่ผิดพลาด", Assert.Single(texts))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM product")))
+        Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM promotion")))
+        Assert.Equal(2, frm.dgvData.RowCount)
+
+        texts = Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.Bsave, "OnClick", EventArgs.Empty))
+
+        Assert.Equal({"[2 รายการ]" & vbNewLine & vbNewLine & "บันทึกข้อมูลสินค้าเสร็จสมบูรณ์"}, texts)
+        Assert.Equal(1, TestData.Stock("AAA"))
+        Assert.Equal(2, TestData.Stock("BBB"))
+        Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM promotion")))
+    End Sub
 End Class

@@ -132,6 +132,25 @@ Public Class frmDatashopTests
     End Sub
 
     <Fact>
+    Public Sub After_a_failed_save_the_next_kind_saves_its_own_remarks()
+        Open()
+        frm.TSALE1.Text = "ไม่ได้บันทึก"
+        ' The table is away while the receipt's remarks are saved, as when the database fails.
+        Db.Exec("RENAME TABLE remark TO remark_away")
+        Try
+            Assert.Single(Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.BsaveSALE, "OnClick", EventArgs.Empty)))
+        Finally
+            Db.Exec("RENAME TABLE remark_away TO remark")
+        End Try
+        frm.TPO1.Text = "ส่งของภายใน 7 วัน"
+
+        Assert.Empty(Dialogs.Answer(DialogResult.OK, Sub() Ui.Raise(frm.BsavePO, "OnClick", EventArgs.Empty)))
+
+        Assert.Equal("ส่งของภายใน 7 วัน", Db.Scalar("SELECT re_row1 FROM remark WHERE re_id='002'"))
+        Assert.Equal("", Db.Scalar("SELECT re_row1 FROM remark WHERE re_id='001'"))
+    End Sub
+
+    <Fact>
     Public Sub Printer_and_device_settings_are_written_to_Setclient_and_read_back_by_the_main_window()
         Open()
         frm.Cprinter_list.Items.Add("ds_receipt")
